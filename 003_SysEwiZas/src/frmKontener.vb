@@ -79,6 +79,7 @@ Public Class frmKontener
       '2. usuń pliki archiwalne nadmiarowe
       oDirInfo = New IO.DirectoryInfo(oParAplikacji.Odczytaj("PathArchiwum"))
       oPlikiInfo = oDirInfo.GetFiles("EwiZasArchiwum*.xml", IO.SearchOption.TopDirectoryOnly)
+      Array.Sort(oPlikiInfo, Function(a, b) String.CompareOrdinal(a.Name, b.Name))
 
       ' CInt throws if the stored value is not an integer.
       iIloscKopii = CInt(oParAplikacji.Odczytaj("IloscKopii"))
@@ -87,9 +88,9 @@ Public Class frmKontener
       If oPlikiInfo.Length > iIloscKopii Then
         '2.1 usuń pliki nadmiarowe
         j = 0
-        ' GetFiles gives no guaranteed order. The loop keeps the last IloscKopii entries of the
-        ' array and deletes the ones before them. For example, with 7 files and IloscKopii 5, j
-        ' first passes 5 at i = 1, so indexes 1 and 0 are deleted.
+        ' The names sort by date, so the loop keeps the last IloscKopii entries of the sorted
+        ' array (the newest) and deletes the older ones before them. For example, with 7 files
+        ' and IloscKopii 5, j first passes 5 at i = 1, so indexes 1 and 0 are deleted.
         For i = oPlikiInfo.Length - 1 To 0 Step -1
           j += 1
           If j > iIloscKopii Then
@@ -120,6 +121,8 @@ Public Class frmKontener
   Private Sub tsbGorne_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbKsiegaInwentarzowa.Click, tsbAmortyzacjaSrodkowTrwalych.Click, tsbUbezpieczenia.Click, tsbZasobyIT.Click
     '
     ofrmKsiegaInwentarzowa.Hide()
+    ofrmAmortyzacja.Hide()
+    ofrmUbezpieczenia.Hide()
     '
     If sender.GetType.ToString = "System.Windows.Forms.ToolStripButton" Then
       Dim oElement As ToolStripButton

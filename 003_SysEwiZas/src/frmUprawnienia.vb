@@ -49,9 +49,11 @@ Public Class frmUprawnienia
 
 
     Private Sub tsbZapisz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbZapisz.Click
+        ZapiszUprawnienia()
     End Sub
 
     Private Sub tsbZapiszZamknij_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbZapiszZamknij.Click
+        ZapiszUprawnienia()
         Me.Close()
     End Sub
     Private Sub ZapiszUprawnienia()

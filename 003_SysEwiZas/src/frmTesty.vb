@@ -284,7 +284,7 @@ Public Class frmTesty
             ' A row already flagged earlier is matched and counted again, so the total is the
             ' matching rows, not the rows changed by this click. The flag is not saved to
             ' EwiZas.xml here.
-            If dr("NrKSTiNT") = "XVIII-49" Or dr("NrKSTiNT") = "491" Then
+            If dr("NrKSTiNT").ToString = "XVIII-49" Or dr("NrKSTiNT").ToString = "491" Then
                 dr.BeginEdit()
                 dr("IT") = True
                 dr.EndEdit()

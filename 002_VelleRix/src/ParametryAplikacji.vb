@@ -5,15 +5,16 @@ Public Class ParametryAplikacji
     Dim Wartosc_ As String
     Private DSParametry_ As New Data.DataSet
     Dim RijnDael_ As New RijndaelManaged
-    Dim m_PathTo As String = System.IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location)
+    Dim m_PathTo As String
 
     Sub New()
-        UtworzPobierzKlucz()
-        UtworzPlikParametrXML()
+        Me.New(System.IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location))
     End Sub
 
     Sub New(sPathParametryXML As String)
         m_PathTo = sPathParametryXML
+        UtworzPobierzKlucz()
+        UtworzPlikParametrXML()
     End Sub
 
 

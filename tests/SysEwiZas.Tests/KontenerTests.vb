@@ -1,0 +1,92 @@
+''' <summary>The main window and its settings windows: views, closing with archives, permissions, maintenance.</summary>
+Public Class KontenerTests
+    ''' <summary>Points the program's parameters (beside VelleRix.dll) at a new folder and returns them.</summary>
+    Private Shared Function Parametry(sFolder As String) As VelleRix.ParametryAplikacji
+        Dim oPar As New VelleRix.ParametryAplikacji
+        For Each sNazwa As String In {"PrzegladanieKI", "EdycjaKI", "KasacjaKI", "PrzegladanieAM", "EdycjaAM", "PrzegladanieUB", "EdycjaUB", "PrzegladanieIT", "EdycjaIT", "KasacjaIT"}
+            oPar.Dodaj(sNazwa, "True")
+        Next
+        oPar.Dodaj("PIN", "123")
+        oPar.Dodaj("PathBazaGlowna", sFolder)
+        oPar.Dodaj("PathBazaZasobyIT", sFolder)
+        oPar.Dodaj("PathArchiwum", sFolder)
+        oPar.Dodaj("TworzArchiwum", "False")
+        oPar.Dodaj("IloscKopii", "5")
+        SysEwiZas.Globalne.dsEwiZas = New DataSet
+        Return oPar
+    End Function
+
+    <Fact>
+    Public Sub tsbGorne_AmortyzacjaUbezpieczeniaAmortyzacja_PokazujeJedenWidok()
+        Parametry(NowyFolder())
+        Using oKontener As New SysEwiZas.frmKontener
+            oKontener.Show()
+            oKontener.tsbAmortyzacjaSrodkowTrwalych.PerformClick()
+            oKontener.tsbUbezpieczenia.PerformClick()
+            oKontener.tsbAmortyzacjaSrodkowTrwalych.PerformClick()
+            Assert.Equal({"frmAmortyzacja"}, oKontener.MdiChildren.Where(Function(f) f.Visible).Select(Function(f) f.Name))
+            oKontener.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmKontener_Zamkniecie_ZostawiaNajnowszeArchiwa()
+        Dim sFolder As String = NowyFolder()
+        Parametry(sFolder).Dodaj("TworzArchiwum", "True")
+        ' Created out of order, so the order the file system lists them in is not that of the names.
+        For Each sDzien As String In {"004", "007", "001", "006", "002", "005", "003"}
+            File.WriteAllText(Path.Combine(sFolder, "EwiZasArchiwum2020_" & sDzien & ".xml"), "")
+        Next
+        Using oKontener As New SysEwiZas.frmKontener
+            oKontener.Show()
+            oKontener.Close()
+        End Using
+        Dim sDzisiaj As String = "EwiZasArchiwum" & Now.Year & "_" & Now.DayOfYear.ToString("000") & ".xml"
+        Assert.Equal({"EwiZasArchiwum2020_004.xml", "EwiZasArchiwum2020_005.xml", "EwiZasArchiwum2020_006.xml", "EwiZasArchiwum2020_007.xml", sDzisiaj},
+                     Directory.GetFiles(sFolder, "EwiZasArchiwum*.xml").Select(Function(s) Path.GetFileName(s)).OrderBy(Function(s) s, StringComparer.Ordinal))
+    End Sub
+
+    <Fact>
+    Public Sub frmUprawnienia_PinZapiszIZapiszZamknij_ZapisujaZaznaczone()
+        Parametry(NowyFolder())
+        Using oOkno As New SysEwiZas.frmUprawnienia
+            oOkno.Show()
+            oOkno.tbxPIN.Text = "123"
+            oOkno.cbxEdycjaAM.Checked = False
+            oOkno.tsbZapisz.PerformClick()
+            Assert.Equal("False", New VelleRix.ParametryAplikacji().Odczytaj("EdycjaAM"))
+            oOkno.cbxKasacjaIT.Checked = False
+            oOkno.tsbZapiszZamknij.PerformClick()
+            Assert.Equal("False", New VelleRix.ParametryAplikacji().Odczytaj("KasacjaIT"))
+            Assert.True(oOkno.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmTesty_ZaznaczZasobyIT_PustyNrKSTNiePrzerywa()
+        NowaBaza()
+        Dim dt As DataTable = SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot")
+        For Each oNr As Object In {"100", DBNull.Value, "491"}
+            Dim dr As DataRow = dt.NewRow()
+            dr("NrKSTiNT") = oNr
+            dt.Rows.Add(dr)
+        Next
+        ' The click ends with a message box; a timer closes it.
+        Dim oZegar As New Timer With {.Interval = 200}
+        AddHandler oZegar.Tick, Sub()
+                                    For Each oKomunikat As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                                        oKomunikat.Close()
+                                    Next
+                                End Sub
+        Using oOkno As New SysEwiZas.frmTesty
+            oOkno.Show()
+            oZegar.Start()
+            Try
+                oOkno.btnZaznaczZasobyIT.PerformClick()
+            Finally
+                oZegar.Dispose()
+            End Try
+        End Using
+        Assert.Equal({False, False, True}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("IT").Equals(True)))
+    End Sub
+End Class

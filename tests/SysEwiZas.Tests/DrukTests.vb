@@ -65,11 +65,12 @@ Public Class DrukTests
     Private Shared Function PierwszaStrona(oForm As Form, zadanie As Action) As String
         Dim bf As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
         Using tmrZamknij As New Timer With {.Interval = 200}
-            AddHandler tmrZamknij.Tick, Sub() ZamknijPodglady()
+            ' Closes the modal preview, or a message box, so that a failing job cannot hang the test.
+            AddHandler tmrZamknij.Tick, Sub() Zamknij(Function(f) f.Modal)
             tmrZamknij.Start()
             zadanie()
         End Using
-        ZamknijPodglady()
+        Zamknij(Function(f) TypeOf f Is PrintPreviewDialog)
         Dim sTekst As String = CStr(oForm.GetType().GetField("StringToPrint", bf).GetValue(oForm))
         Using bmp As New Drawing.Bitmap(827, 1169), g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
             g.Clear(Drawing.Color.White)
@@ -86,8 +87,8 @@ Public Class DrukTests
         Return sTekst
     End Function
 
-    Private Shared Sub ZamknijPodglady()
-        For Each f As Form In Application.OpenForms.OfType(Of PrintPreviewDialog).ToList
+    Private Shared Sub Zamknij(warunek As Func(Of Form, Boolean))
+        For Each f As Form In Application.OpenForms.OfType(Of Form).Where(warunek).ToList
             f.Close()
         Next
     End Sub

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The print jobs without a printer: each builds its document text the way the program does and
 ''' draws the first page through the form's PrintPage handler onto a bitmap.
@@ -20,21 +18,21 @@ Public Class DrukTests
         NowaBaza()
         If tDruk IsNot Nothing AndAlso Not New Drawing.Printing.PrinterSettings().IsValid Then
             Dim tDrukarka As Type = tDruk.Assembly.GetType("System.Drawing.Printing.SysPrn+Printer")
-            PoleDruku("installed_printers").Item(DrukarkaTestowa) = Activator.CreateInstance(tDrukarka, "", "", "Ready", "")
-            tDruk.GetField("default_printer", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, DrukarkaTestowa)
+            PoleDruku("installed_printers").GetValue(Nothing).Item(DrukarkaTestowa) = Activator.CreateInstance(tDrukarka, "", "", "Ready", "")
+            PoleDruku("default_printer").SetValue(Nothing, DrukarkaTestowa)
             bDrukarkaDodana = True
         End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If bDrukarkaDodana Then
-            PoleDruku("installed_printers").Remove(DrukarkaTestowa)
-            tDruk.GetField("default_printer", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, "")
+            PoleDruku("installed_printers").GetValue(Nothing).Remove(DrukarkaTestowa)
+            PoleDruku("default_printer").SetValue(Nothing, "")
         End If
     End Sub
 
-    Private Function PoleDruku(sPole As String) As Object
-        Return tDruk.GetField(sPole, BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+    Private Function PoleDruku(sPole As String) As Reflection.FieldInfo
+        Return tDruk.GetField(sPole, Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
     End Function
 
     ''' <summary>Adds an item with every column filled (the forms read them with CType).</summary>
@@ -63,7 +61,7 @@ Public Class DrukTests
     ''' the form's PrintPage handler and returns the text.
     ''' </summary>
     Private Shared Function PierwszaStrona(oForm As Form, zadanie As Action) As String
-        Dim bf As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+        Dim bf As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
         Using tmrZamknij As New Timer With {.Interval = 200}
             ' Closes the modal preview, or a message box, so that a failing job cannot hang the test.
             AddHandler tmrZamknij.Tick, Sub() Zamknij(Function(f) f.Modal)
@@ -94,7 +92,7 @@ Public Class DrukTests
     End Sub
 
     Private Shared Sub Wywolaj(o As Object, sMetoda As String, ParamArray args() As Object)
-        o.GetType().GetMethod(sMetoda, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(o, args)
+        o.GetType().GetMethod(sMetoda, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(o, args)
     End Sub
 
     <Fact>

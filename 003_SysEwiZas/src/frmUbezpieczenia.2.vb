@@ -78,9 +78,9 @@ Partial Public Class frmUbezpieczenia
         Dim oDRVacies As DataRowView
         Dim CurrentFont As Font
 
-        ' The row is looked up by position in the table's DefaultView.
-        If dsEwiZas.Tables("dtPrzedmiot").DefaultView.Count >= 1 Then
-            oDRVacies = dsEwiZas.Tables("dtPrzedmiot").DefaultView.Item(e.RowIndex)
+        ' The row is looked up by position in the grid's own view.
+        If oDVUbezpieczenia.Count >= 1 Then
+            oDRVacies = oDVUbezpieczenia.Item(e.RowIndex)
 
             If oDRVacies.Item("IT") = True Then
                 CurrentFont = e.CellStyle.Font
@@ -178,7 +178,7 @@ Partial Public Class frmUbezpieczenia
     ''' The text is checked with CDate under the current culture. If the user declines the prompt,
     ''' the invalid text stays and focus may still leave the box.
     ''' </summary>
-    Private Sub mbxDataAll_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mbxDataNabycia.Validating
+    Private Sub mbxDataAll_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mbxDataNabycia.Validating, mbxDataOd.Validating, mbxDataDo.Validating
         Dim mbxTemp As Control = CType(sender, Control)
         Try
             Dim dTemp As Date = CDate(mbxTemp.Text)

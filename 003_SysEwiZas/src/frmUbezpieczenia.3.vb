@@ -8,10 +8,10 @@ Partial Public Class frmUbezpieczenia
     End Sub
 
     Private Sub cbxWszystkiePokaz_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxZasobyITPokaz.CheckedChanged, cbxZbytePokaz.CheckedChanged
-        ' The base condition is always present, so the list never shows rows that are not fixed
-        ' assets. The checked boxes add their conditions with "and", so both together show only
+        ' The base condition is always present, so the list never shows rows that are not
+        ' insured. The checked boxes add their conditions with "and", so both together show only
         ' liquidated IT items.
-        FiltrDgvUbezpieczenia = "SrodekTrwaly = True"
+        FiltrDgvUbezpieczenia = "Ubezpieczony = True"
         If cbxZbytePokaz.Checked = False And cbxZasobyITPokaz.Checked = False Then
         Else
             If cbxZasobyITPokaz.Checked = True Then
@@ -57,8 +57,12 @@ Partial Public Class frmUbezpieczenia
                         oDVUbezpieczenia.Sort = "NrFaktury"
                     Case "Nr OT"
                         oDVUbezpieczenia.Sort = "NrOT"
+                    Case "Nr produktu"
+                        oDVUbezpieczenia.Sort = "NrProduktu"
+                    Case "Nr seryjny"
+                        oDVUbezpieczenia.Sort = "NrSeryjny"
                     Case "Dowód likwidacji"
-                        oDVUbezpieczenia.Sort = "PowodLikwidacji"
+                        oDVUbezpieczenia.Sort = "DowodLikwidacji"
                 End Select
                 ' Find matches the whole value against the current Sort key, so Sort must name the
                 ' searched column first. The index it returns is a position in this DataView.
@@ -114,7 +118,17 @@ Partial Public Class frmUbezpieczenia
                         FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NazwiskoImie LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
                     Case "Paragraf"
                         FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Paragraf LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
-                    Case "Powod likwidacji"
+                    Case "KŚT"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NrKSTiNT = '" & dlgFiltruj.SzukanyTekst & "'"
+                    Case "Nazwa"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Nazwa LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                    Case "Producent"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NazwaProducent LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                    Case "Stanowiska"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Stanowisko LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                    Case "Sprzedawca"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NazwaSprzedawca LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                    Case "Powód likwidacji"
                         FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "PowodLikwidacji LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
                     Case "Rodzaj przedmiotu"
                         FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "RodzajPrzedmiotu LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
@@ -171,7 +185,8 @@ Partial Public Class frmUbezpieczenia
     Private Sub tsbDrukujSpis_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbDrukujSpis.Click
         Dim dlg As New frmSpisZNaturyParametry
         Dim Filtruj As String
-        If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        dlg.ShowDialog()
+        If dlg.DialogOK Then
 
             Filtruj = ""
             ' Only the first non-empty parameter is used, in this order: location, address, unit,
@@ -197,9 +212,8 @@ Partial Public Class frmUbezpieczenia
         Dim Stronica As Integer = 0
         Dim Wiersz As String = ""
         Dim oDR As DataRowView
-        ' Rows are taken by the checkbox filter and sorted by name. Filtruj appears only in the
-        ' "Parametry" line of the header.
-        oDV = New DataView(dsEwiZas.Tables("dtPrzedmiot"), FiltrDgvUbezpieczenia, "Nazwa", DataViewRowState.CurrentRows)
+        ' Rows are taken by the checkbox filter narrowed by Filtruj and sorted by name.
+        oDV = New DataView(dsEwiZas.Tables("dtPrzedmiot"), FiltrDgvUbezpieczenia & IIf(Filtruj = "", "", " and " & Filtruj), "Nazwa", DataViewRowState.CurrentRows)
         oSB = New System.Text.StringBuilder(Space(30) & "Arkusz spisu z natury.  Wygenerowany " & Now.ToLongDateString & " " & Now.ToShortTimeString & Environment.NewLine)
         oSB.Append("" & Environment.NewLine)
         oSB.Append("Parametry: " & Filtruj & Environment.NewLine)

@@ -385,7 +385,7 @@ Partial Class frmUbezpieczenia
         Me.mbxDataDo.ForeColor = System.Drawing.Color.Black
         resources.ApplyResources(Me.mbxDataDo, "mbxDataDo")
         Me.mbxDataDo.Name = "mbxDataDo"
-        Me.mbxDataDo.Tag = "Data nabycia"
+        Me.mbxDataDo.Tag = "Data do"
         Me.mbxDataDo.ValidatingType = GetType(Date)
         '
         'btnWstawDataDo
@@ -406,7 +406,7 @@ Partial Class frmUbezpieczenia
         Me.mbxDataOd.ForeColor = System.Drawing.Color.Black
         resources.ApplyResources(Me.mbxDataOd, "mbxDataOd")
         Me.mbxDataOd.Name = "mbxDataOd"
-        Me.mbxDataOd.Tag = "Data nabycia"
+        Me.mbxDataOd.Tag = "Data od"
         Me.mbxDataOd.ValidatingType = GetType(Date)
         '
         'btnWstawDataOd

@@ -1,0 +1,166 @@
+''' <summary>
+''' The insurance screen (jobs 27-29): three items, of which Biurko and Komputer are insured and
+''' Samochód is not; the screen is driven through its own buttons and dialogs.
+''' </summary>
+Public Class UbezpieczeniaTests
+    Implements IDisposable
+    Private ReadOnly frm As SysEwiZas.frmUbezpieczenia
+
+    Public Sub New()
+        NowaBaza()
+        Przedmiot("Biurko", "RodzajPrzedmiotu", "Meble", "Ubezpieczony", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój 1", "NrSeryjny", "SN-100")
+        Przedmiot("Komputer", "RodzajPrzedmiotu", "Komputery", "Ubezpieczony", True, "IT", True, "PowodLikwidacji", "SPRZEDAŻ",
+                  "Lokalizacja", "Pokój 2", "NrSeryjny", "SN-200", "NrKSTiNT", "491", "Stanowisko", "Księgowa",
+                  "NazwaProducent", "Firma P", "NazwaSprzedawca", "Firma S")
+        Przedmiot("Samochód", "RodzajPrzedmiotu", "Auta", "IT", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój 2", "NrSeryjny", "SN-300")
+        With SysEwiZas.Globalne.dsEwiZas
+            .Tables("dtSlLokalizacja").Rows.Add("Pokój 2")
+            .Tables("dtSlNazwa").Rows.Add("Komputer")
+            .Tables("dtSlStanowisko").Rows.Add("Księgowa")
+            .Tables("dtSlKST").Rows.Add("491", "Komputery")
+            .Tables("dtSlKontakty").Rows.Add("P", "", "Firma P")
+            .Tables("dtSlKontakty").Rows.Add("S", "", "Firma S")
+        End With
+        frm = New SysEwiZas.frmUbezpieczenia
+        frm.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Polisa_ZmienZapisz_DatyZOknaDatySaOdczytane()
+        Dim opisy As New List(Of String)
+        frm.ButtonsFiveHorizontalUB.btnChange.PerformClick()
+        frm.tbxDokument.Text = "POL/1"
+        For Each oPara In {Tuple.Create(frm.btnWstawDataOd, #1/1/2026#), Tuple.Create(frm.btnWstawDataDo, #12/31/2026#)}
+            Assert.Equal("", ZDialogiem(Of SysEwiZas.frmDataWstawUsun)(AddressOf oPara.Item1.PerformClick,
+                Sub(d)
+                    opisy.Add(d.lblOpis.Text)
+                    d.MonthCalendar1.SetDate(oPara.Item2)
+                    d.btnOK.PerformClick()
+                End Sub))
+        Next
+        frm.ButtonsFiveHorizontalUB.btnWrite.PerformClick()
+
+        Assert.Equal({"Data od", "Data do"}, opisy)
+        Using frm2 As New SysEwiZas.frmUbezpieczenia
+            frm2.Show()
+            Assert.Equal("Biurko", frm2.tbxNazwa.Text)
+            Assert.Equal("POL/1", frm2.tbxDokument.Text)
+            Assert.Equal("01.01.2026", frm2.mbxDataOd.Text)
+            Assert.Equal("31.12.2026", frm2.mbxDataDo.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Lista_WlasneKoloryIPolaWyboruZostajaPrzyUbezpieczonych()
+        Dim kolory As New Dictionary(Of Integer, String)
+        AddHandler frm.dgvUbezpieczenia.CellPainting,
+            Sub(s, e) If e.RowIndex >= 0 Then kolory(e.RowIndex) = e.CellStyle.ForeColor.Name & If(e.CellStyle.Font.Strikeout, "/skreślony", "")
+        frm.dgvUbezpieczenia.Refresh()
+        Application.DoEvents()
+        Assert.NotEqual("Blue", kolory(0))
+        Assert.Equal("Red/skreślony", kolory(1))
+
+        frm.cbxZasobyITPokaz.Checked = True
+        Assert.Equal("Komputer", Lista())
+        frm.cbxZasobyITPokaz.Checked = False
+        Assert.Equal("Biurko,Komputer", Lista())
+    End Sub
+
+    <Fact>
+    Public Sub Szukaj_PoNrSeryjnym_PokazujePrzedmiot()
+        Assert.Equal("", ZDialogiem(Of SysEwiZas.frmSzukajKsiegaInwentarzowa)(AddressOf frm.tsbSzukaj.PerformClick,
+            Sub(d)
+                d.cbxPole.SelectedItem = "Nr seryjny"
+                d.tbxTekst.Text = "SN-200"
+                d.btnOK.PerformClick()
+            End Sub))
+        Assert.Equal("Komputer", frm.tbxNazwa.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Filtruj_PoMiejscuIPozostalychPolach_ZawezaListe()
+        For Each sPara In {"Lokalizacja|Pokój 2", "KŚT|491 Komputery", "Nazwa|Komputer", "Powód likwidacji|SPRZEDAŻ",
+                           "Producent|Firma P", "Stanowiska|Księgowa", "Sprzedawca|Firma S"}
+            Dim oPara() As String = sPara.Split("|"c)
+            Assert.Equal("", ZDialogiem(Of SysEwiZas.frmFiltrujKsiegaInwentarzowa)(AddressOf frm.tsbFiltruj.PerformClick,
+                Sub(d)
+                    d.cbxPole.SelectedItem = oPara(0)
+                    d.cbxTekst.SelectedItem = oPara(1)
+                    d.btnOK.PerformClick()
+                End Sub))
+            Assert.Equal(oPara(0) & ": Komputer", oPara(0) & ": " & Lista())
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SpisZNatury_ZMiejscem_ZawieraUbezpieczonePrzedmiotyMiejsca()
+        Try
+            ' Without a printer the preview ends in the program's own "Błąd" message; the text is built before.
+            Dim sInne As String = ZDialogiem(Of SysEwiZas.frmSpisZNaturyParametry)(AddressOf frm.tsbDrukujSpis.PerformClick,
+                Sub(d)
+                    d.rbnLokalizacja.Checked = True
+                    d.cbxLokalizacja.Text = "Pokój 2"
+                    d.tsbWykonaj.PerformClick()
+                End Sub)
+            Assert.True(sInne = "" OrElse sInne = "Błąd;", sInne)
+            Dim sSpis As String = CStr(GetType(SysEwiZas.frmUbezpieczenia).GetField("sDocToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm))
+            Assert.Contains("Parametry: Lokalizacja = 'Pokój 2'", sSpis)
+            Assert.Contains("|Komputer ", sSpis)
+            Assert.DoesNotContain("Samochód", sSpis)
+            Assert.DoesNotContain("Biurko", sSpis)
+        Finally
+            For Each f In Application.OpenForms.OfType(Of PrintPreviewDialog).ToArray
+                f.Dispose()
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>Adds an item with every column filled (the screen reads them with CStr), then the given column/value pairs.</summary>
+    Private Shared Sub Przedmiot(sNazwa As String, ParamArray pola() As Object)
+        Dim dt As DataTable = SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot")
+        Dim dr As DataRow = dt.NewRow
+        For Each oKol As DataColumn In dt.Columns
+            If oKol.AutoIncrement Then Continue For
+            dr(oKol) = If(oKol.DataType Is GetType(String), "", If(oKol.DataType Is GetType(Date), CObj(#1/2/2025#), If(oKol.DataType Is GetType(Boolean), CObj(False), CObj(0))))
+        Next
+        dr("Nazwa") = sNazwa
+        For i As Integer = 0 To pola.Length - 1 Step 2
+            dr(CStr(pola(i))) = pola(i + 1)
+        Next
+        dt.Rows.Add(dr)
+    End Sub
+
+    Private Function Lista() As String
+        Return String.Join(",", frm.dgvUbezpieczenia.Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)("Nazwa")))
+    End Function
+
+    ''' <summary>
+    ''' Runs klik while a timer, ticking inside the modal loop, hands the dialog of type T to akcja
+    ''' once; any other modal window (a message box) is closed and its caption returned.
+    ''' </summary>
+    Private Shared Function ZDialogiem(Of T As Form)(klik As Action, akcja As Action(Of T)) As String
+        Dim sInne As String = "", bZrobione As Boolean = False
+        Using oTimer As New Timer With {.Interval = 50}
+            AddHandler oTimer.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                        If Not f.Modal OrElse Not f.Visible Then Continue For
+                        If Not TypeOf f Is T Then
+                            sInne &= f.Text & ";"
+                            f.Close()
+                        ElseIf Not bZrobione Then
+                            bZrobione = True
+                            akcja(CType(f, T))
+                        End If
+                    Next
+                End Sub
+            oTimer.Start()
+            klik()
+        End Using
+        Return sInne
+    End Function
+End Class

@@ -247,18 +247,18 @@ Partial Public Class frmUbezpieczenia
         Next
 
         PrintPreviewDlgTest = New PrintPreviewDialog
+        With PrintPageSettings
+            ' Margins are in hundredths of an inch. For example, 50 is half an inch on the left.
+            .Margins.Right = 30
+            .Margins.Left = 50
+            .Margins.Top = 60
+            .Margins.Bottom = 60
+        End With
+
         Try
             StringToPrint = oSB.ToString
-            sDocToPrint = StringToPrint
-            ' Without a printer the margins throw, and the message below tells the user.
-            With PrintPageSettings
-                ' Margins are in hundredths of an inch. For example, 50 is half an inch on the left.
-                .Margins.Right = 30
-                .Margins.Left = 50
-                .Margins.Top = 60
-                .Margins.Bottom = 60
-            End With
             PrintDocument1.DefaultPageSettings = Me.PrintPageSettings
+            sDocToPrint = StringToPrint
             With PrintPreviewDlgTest
                 .Document = PrintDocument1
                 .StartPosition = FormStartPosition.CenterScreen

@@ -115,6 +115,8 @@ Public Class OdpisyAmortyzacji
 #Region "METODY"
     ''' <summary>
     ''' jeżeli rodzaj amortyzacji jest liniowa to stopa amortyzacji idzie do pętli i jest liczona co roku
+    ''' degresywna: odpis roczny = (wartość - umorzenie lat poprzednich) * stawka * współczynnik / 100,
+    ''' od roku, w którym jest niższy od liniowego, odpisy są liniowe
     ''' </summary>
     Public Function ObliczOdpisyAmortyzacji() As DataTable
         ' This local hides the StopaAmortyzacji property, which is not read here.
@@ -132,13 +134,12 @@ Public Class OdpisyAmortyzacji
             .TableName = "dtAmortyzacjaOdpisy"
             .DefaultView.Sort = "Rok, Miesiac"
         End With
-        ' Only the exact uppercase "LINIOWA" sets the period. Lower-case input accepted by the
-        ' setter, or "DEGRESYWNA", leaves it at 0 and the loop adds no rows.
-        If RodzajAmortyzacji_ = "LINIOWA" Then
+        ' The setter takes only LINIOWA or DEGRESYWNA (in any case); without a method the period
+        ' stays 0 and the loop adds no rows.
+        If RodzajAmortyzacji_ IsNot Nothing Then
             Try
-                ' Period in whole years, rounded half to even: rate 20 gives 5 years (60 rows),
-                ' rate 30 gives 3, and rate 40 gives 2.5, which rounds to 2. A rate of 0 throws,
-                ' and after the message the period stays 0.
+                ' Period in whole years, rounded half to even, kept only in the StopaAmortyzacji
+                ' column. A rate of 0 throws, and after the message the period stays 0.
                 StopaAmortyzacji = Math.Round(100 / StawkaRocznaAmortyzacji_, 0)
             Catch ex As Exception
                 MessageBox.Show("Nie poprawna stawka amortyzacyjna.")
@@ -147,7 +148,24 @@ Public Class OdpisyAmortyzacji
 
         Dim RocznySuma As Decimal = 0
         Dim Miesieczny_suma As Decimal = 0
-        For i As Short = 0 To ((StopaAmortyzacji * 12) - 1)
+        Dim Wartosc As Decimal = WartoscPoczatkowaST
+        Dim UmorzenieLatPoprzednich As Decimal = 0
+        Dim OdpisRoczny As Decimal
+        Dim Liniowa As Boolean = UCase(RodzajAmortyzacji_) <> "DEGRESYWNA"
+        Do While StopaAmortyzacji > 0 And Miesieczny_suma < Wartosc
+
+            'wartość do umorzenia rośnie o podwyższenia od ich miesiąca i roku
+            Wartosc = WartoscPoczatkowaST
+            If AmortyzacjaPodwyzszenie_ IsNot Nothing Then
+                For Each PodwyzszenieRow As DataRow In AmortyzacjaPodwyzszenie_.Select("Rok * 12 + Miesiac <= " & (Me.Rok * 12 + Me.Miesiac))
+                    Wartosc += PodwyzszenieRow("ZmianaWartosci")
+                Next
+            End If
+            If Not Liniowa Then
+                OdpisRoczny = (Wartosc - UmorzenieLatPoprzednich) * StawkaRocznaAmortyzacji_ * WspolczynnikPodwyzszenia_ / 100
+                Liniowa = OdpisRoczny < Wartosc * StawkaRocznaAmortyzacji_ / 100
+            End If
+            If Liniowa Then OdpisRoczny = Wartosc * StawkaRocznaAmortyzacji_ / 100
 
             'dla każdego miesiąca po kolej tworzymy wiersz i go uzupełniamy wyliczonymi wartościami
             Dim OdpisRow As DataRow
@@ -155,10 +173,8 @@ Public Class OdpisyAmortyzacji
             OdpisRow.BeginEdit()
             OdpisRow("Miesiac") = Me.Miesiac()
             OdpisRow("Rok") = Me.Rok()
-            ' Every month gets the same rounded amount, so totals can differ from the start value.
-            ' For example, 10000 over 60 months gives 166.67 a month, so after 60 rows the
-            ' accumulated value is 10000.20 and the remaining value is -0.20.
-            OdpisRow("OdpisMiesieczny") = Math.Round(WartoscPoczatkowaST / (StopaAmortyzacji * 12), 2)
+            ' A twelfth of the yearly amount, rounded; the last month takes what remains.
+            OdpisRow("OdpisMiesieczny") = Math.Min(Math.Round(OdpisRoczny / 12, 2), Wartosc - Miesieczny_suma)
             OdpisRow("PozostaloscBiezaca") = 0
             OdpisRow("UmozenieBiezace") = 0
             OdpisRow("StopaAmortyzacji") = StopaAmortyzacji
@@ -172,22 +188,24 @@ Public Class OdpisyAmortyzacji
                 OdpisRow("OdpisRoczny") = RocznySuma
                 ' Nothing resets the Decimal total to 0 for the next year.
                 RocznySuma = Nothing
+                UmorzenieLatPoprzednich = Miesieczny_suma
             Else
                 Me.Miesiac += 1
                 OdpisRow("OdpisRoczny") = 0
                 RocznySuma += OdpisRow("OdpisMiesieczny")
             End If
 
-            If i = ((StopaAmortyzacji * 12) - 1) Then
+            ' The last row carries its year's sum, unless December has already written it.
+            If Miesieczny_suma >= Wartosc And OdpisRow("OdpisRoczny") = 0 Then
                 OdpisRow("OdpisRoczny") = RocznySuma
             End If
 
-            OdpisRow("PozostaloscBiezaca") = WartoscPoczatkowaST - Miesieczny_suma
+            OdpisRow("PozostaloscBiezaca") = Wartosc - Miesieczny_suma
             OdpisRow("UmozenieBiezace") = Miesieczny_suma
 
             OdpisRow.EndEdit()
             OdpisyTable.Rows.Add(OdpisRow)
-        Next
+        Loop
         Return OdpisyTable
     End Function
 #End Region

@@ -93,8 +93,11 @@ Public Class frmKwotaOdpisówAmartyzacja
     End Sub
 
     Private Sub frmKwotaOdpisówAmartyzacja_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' With DropDownList, Text only selects a listed item, so the current year is picked only
-        ' if listed.
+        ' The designer's list ends in 2015; the years after it up to the current one are added.
+        For iRok As Integer = CInt(cbxRok.Items(cbxRok.Items.Count - 1)) + 1 To Now.Year
+            cbxRok.Items.Add(iRok.ToString)
+        Next
+        ' With DropDownList, Text only selects a listed item.
         cbxRok.Text = Now.Year.ToString
         cbxMiesiac.Text = "styczeń"
     End Sub

@@ -53,16 +53,16 @@ Partial Public Class frmAmortyzacja
 
     ''' <summary>
     ''' Header cells have RowIndex -1 and keep the default style. Colouring reads the row at
-    ''' e.RowIndex from the table's DefaultView.
+    ''' e.RowIndex from the grid's own view, oDVAmortyzacja.
     ''' </summary>
     Private Sub dgvAmortyzacja_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles dgvAmortyzacja.CellPainting
         'Kolorowanie komórek datagridview
         If e.RowIndex >= 0 Then
-            If dsEwiZas.Tables("dtPrzedmiot").DefaultView.Count >= 1 Then
+            If oDVAmortyzacja.Count >= 1 Then
                 Dim RowsFont As Font
                 Dim RowsItFont As Font
                 Dim RowsArchiveFont As Font
-                Dim drvPrzedmiot As DataRowView = dsEwiZas.Tables("dtPrzedmiot").DefaultView(e.RowIndex)
+                Dim drvPrzedmiot As DataRowView = oDVAmortyzacja(e.RowIndex)
                 If drvPrzedmiot.Item("IT") = True Then
                     RowsFont = e.CellStyle.Font
                     e.CellStyle.ForeColor = Color.Blue

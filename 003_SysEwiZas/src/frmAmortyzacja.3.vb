@@ -165,7 +165,8 @@ Partial Public Class frmAmortyzacja
                                       )
                     'Sprawdzanie ilości DataRowViev
                     If oDVAmortyzacjaPodwyzszenie.Count > 0 Then
-                        Me.dgvAmortyzacjaPodwyzszenie.DataSource = oDVAmortyzacjaPodwyzszenie
+                        ' The grid edits a copy of the increases until Zapisz.
+                        Me.dgvAmortyzacjaPodwyzszenie.DataSource = oDVAmortyzacjaPodwyzszenie.ToTable
                     Else
                         ' With no increases, the grid is unbound rather than bound to an empty
                         ' view.
@@ -267,6 +268,7 @@ Partial Public Class frmAmortyzacja
         Przedmiot.NrFaktury = tbxNrFaktury.Text
         Przedmiot.Paragraf = tbxParagraf.Text
         Przedmiot.PozycjaKsiegowa = tbxPozycjaKsiegowa.Text
+        Przedmiot.KSTOpis = lblKSTOpis.Text
 
         ' These conversions use the current culture and throw on empty or non-numeric text.
         Przedmiot.WartoscKoncaAmortyzacji = CType(Me.tbxWartoscKoncaAmortyzacji.Text, Decimal)
@@ -315,7 +317,8 @@ Partial Public Class frmAmortyzacja
 
             End If
             '----------------------------------------------------------------------------------------------------------------
-            If dtAmortyzacjaPodwyzszenie.DefaultView.Count > 0 Then
+            ' A bound grid shows the item's stored increases, so emptying it removes them too.
+            If dtAmortyzacjaPodwyzszenie.DefaultView.Count > 0 Or dgvAmortyzacjaPodwyzszenie.DataSource IsNot Nothing Then
 
                 Dim oDVAmortyzacjaPodwyzszenie = New DataView(dsEwiZas.Tables("dtAmortyzacjaPodwyzszenie"), _
                                                               "ID = " + .Item("ID").ToString, _
@@ -464,27 +467,27 @@ Partial Public Class frmAmortyzacja
                     ' DataView.Find searches only the sort key, so the sort must be set to the
                     ' searched column first. An unknown field name keeps the current sort.
                     Case "Pozycja KŚTiNT"
-                        dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "Pozycja"
+                        oDVAmortyzacja.Sort = "Pozycja"
                     Case "Nr faktury"
-                        dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "NrFaktury"
+                        oDVAmortyzacja.Sort = "NrFaktury"
                     Case "Nr OT"
-                        dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "NrOT"
+                        oDVAmortyzacja.Sort = "NrOT"
                     Case "Nr produktu"
-                        dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "NrProduktu"
+                        oDVAmortyzacja.Sort = "NrProduktu"
                     Case "Nr seryjny"
-                        dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "NrSeryjny"
+                        oDVAmortyzacja.Sort = "NrSeryjny"
                     Case "Dowód likwidacji"
-                        dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "PowodLikwidacji"
+                        oDVAmortyzacja.Sort = "DowodLikwidacji"
                 End Select
                 '------------------------------------------------------------------------------------------------------
-                Dim iRowIndex As Integer = dsEwiZas.Tables("dtPrzedmiot").DefaultView.Find(oSelectDialogBoxForm.SzukanyTekst)
+                Dim iRowIndex As Integer = oDVAmortyzacja.Find(oSelectDialogBoxForm.SzukanyTekst)
                 ' Find returns -1 when no row matches the key.
                 If iRowIndex > -1 Then
-                    Dim cm As CurrencyManager = CType(Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView), CurrencyManager)
+                    Dim cm As CurrencyManager = CType(Me.BindingContext(oDVAmortyzacja), CurrencyManager)
                     cm.Position = iRowIndex
                 Else
                     MessageBox.Show("Brak " & oSelectDialogBoxForm.SzukanyTekst & " w " & oSelectDialogBoxForm.SzukanePole & ".", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = SortPrzedSzukaniem
+                    oDVAmortyzacja.Sort = SortPrzedSzukaniem
                 End If
                 WypelnijKontrolki(True)
 

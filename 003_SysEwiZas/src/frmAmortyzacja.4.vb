@@ -34,18 +34,18 @@ Partial Public Class frmAmortyzacja
                     Case "Powod likwidacji"
                         filtr += IIf(filtr = "", "", " and ") & "PowodLikwidacji = '" & fi.SzukanyTekst & "'"
                     Case "Producent"
-                        filtr += IIf(filtr = "", "", " and ") & "Producent = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "NazwaProducent = '" & fi.SzukanyTekst & "'"
                     Case "Rodzaj przedmiotu"
                         filtr += IIf(filtr = "", "", " and ") & "RodzajPrzedmiotu = '" & fi.SzukanyTekst & "'"
                     Case "Stanowiska"
                         filtr += IIf(filtr = "", "", " and ") & "Stanowisko = '" & fi.SzukanyTekst & "'"
                     Case "Sprzedawca"
-                        filtr += IIf(filtr = "", "", " and ") & "Sprzedawca = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "NazwaSprzedawca = '" & fi.SzukanyTekst & "'"
                 End Select
                 ' Without tables the "dtPrzedmiot" lookup would fail, so the filter is only set
                 ' when data is loaded.
                 If Globalne.dsEwiZas.Tables.Count > 0 Then
-                    Globalne.dsEwiZas.Tables("dtPrzedmiot").DefaultView.RowFilter = filtr
+                    oDVAmortyzacja.RowFilter = filtr
                     WypelnijKontrolki(True)
                 Else
                     WypelnijKontrolki(False)
@@ -134,6 +134,8 @@ Partial Public Class frmAmortyzacja
         sb.Append("".PadRight(102, "-") & Environment.NewLine)
 
         For Each row As DataRowView In dvOdpisyim
+            ' Plan rows of a deleted item are left out.
+            If New Przedmiot().RowViewPrzedmiot(row.Item("ID")) Is Nothing Then Continue For
             If Miesiac = 0 Then
                 If row.Item("Rok") = Rok And row.Item("Miesiac") = 12 Then
                     wterm += 1
@@ -186,6 +188,11 @@ Partial Public Class frmAmortyzacja
         sb.Append(wterm1)
         sb.Append("".PadRight(102, "-") & Environment.NewLine)
 
+        ' The text is kept before the page settings, whose margins throw without a printer.
+        StringToPrint = sb.ToString
+        ' Keeps the full report text; PrintPage consumes StringToPrint page by page and uses
+        ' this copy to refill it at the end.
+        sDocToPrint = StringToPrint
         Dim Pw As New PrintPreviewDialog
         ' PrintPageSettings must already be set here; margins are in hundredths of an inch.
         With PrintPageSettings
@@ -195,11 +202,7 @@ Partial Public Class frmAmortyzacja
             .Margins.Bottom = 60
         End With
         Try
-            StringToPrint = sb.ToString
             PrintDocument1.DefaultPageSettings = PrintPageSettings
-            ' Keeps the full report text; PrintPage consumes StringToPrint page by page and uses
-            ' this copy to refill it at the end.
-            sDocToPrint = StringToPrint
             With Pw
                 .Document = PrintDocument1
                 .StartPosition = FormStartPosition.CenterScreen
@@ -251,6 +254,7 @@ Partial Public Class frmAmortyzacja
         oda.RodzajAmortyzacji = cbxRodzajAmortyzacji.Text
         oda.AmortyzacjaPodwyzszenie = PobierzPodwyzszenieAmortyzacji_z_DGV()
         oda.StawkaRocznaAmortyzacji = CType(tbxStawkaRocznaAmortyzacji.Text, Decimal)
+        oda.WspolczynnikPodwyzszenia = CType(tbxPodwyzszenieStawkiAmortyzacji.Text, Decimal)
 
         Return oda.ObliczOdpisyAmortyzacji
     End Function

@@ -1,0 +1,160 @@
+Imports SysEwiZas.Globalne
+
+''' <summary>
+''' Depreciation (jobs 23–26): the write-off plan of OdpisyAmortyzacji, computed and saved on the
+''' screen frmAmortyzacja, and the write-off statement for a year.
+''' </summary>
+Public Class AmortyzacjaTests
+    ''' <summary>A plan for 10 000 from January 2024, as the screen asks for one.</summary>
+    Private Shared Function Plan(ByVal Stawka As Decimal, Optional ByVal Podwyzszenie As DataTable = Nothing) As DataTable
+        Dim oda As New SysEwiZas.OdpisyAmortyzacji
+        oda.Rok = 2024
+        oda.Miesiac = 1
+        oda.WartoscPoczatkowaST = 10000
+        oda.RodzajAmortyzacji = "LINIOWA"
+        oda.AmortyzacjaPodwyzszenie = Podwyzszenie
+        oda.StawkaRocznaAmortyzacji = Stawka
+        Return oda.ObliczOdpisyAmortyzacji
+    End Function
+
+    ''' <summary>Adds a fixed asset of 10 000 at 20 % from January 2024, every field filled.</summary>
+    Private Shared Function DodajSrodekTrwaly() As DataRow
+        Dim dtPrzedmiot As DataTable = dsEwiZas.Tables("dtPrzedmiot")
+        ' The saves write a "KST" column that TworzBaze gets in another branch (issue 6).
+        If Not dtPrzedmiot.Columns.Contains("KST") Then dtPrzedmiot.Columns.Add("KST", GetType(String))
+        Dim dr As DataRow = dtPrzedmiot.NewRow
+        For Each dc As DataColumn In dtPrzedmiot.Columns
+            If dc.DataType Is GetType(String) Then
+                dr(dc) = ""
+            ElseIf dc.DataType Is GetType(DateTime) Then
+                dr(dc) = New DateTime(2023, 12, 15)
+            ElseIf Not dc.AutoIncrement Then
+                dr(dc) = Convert.ChangeType(0, dc.DataType)
+            End If
+        Next
+        dr("SrodekTrwaly") = True
+        dr("Nazwa") = "Komputer"
+        dr("KSTOpis") = "Zestawy komputerowe"
+        dr("WartoscSzacunkowaOT") = 10000D
+        dr("StawkaRocznaAmortyzacji") = 20D
+        dr("RokOdAmortyzacja") = 2024
+        dr("MiesiacOdAmortyzacja") = 1
+        dr("RodzajAmortyzacji") = "LINIOWA"
+        dtPrzedmiot.Rows.Add(dr)
+        Return dr
+    End Function
+
+    <Fact>
+    Public Sub PlanLiniowy_20i30Procent_MiesiecznieWartoscRazyStawka_SumaRownaWartosci()
+        Dim dt As DataTable = Plan(20)
+        Assert.Equal(60, dt.Rows.Count)
+        Assert.Equal(166.67D, CDec(dt.Rows(0)("OdpisMiesieczny")))
+        Assert.Equal(10000D, CDec(dt.Compute("Sum(OdpisMiesieczny)", "")))
+        Assert.Equal(0D, CDec(dt.Rows(59)("PozostaloscBiezaca")))
+        ' The last row is December 2028: the sum of that year's months.
+        Assert.Equal(1999.84D, CDec(dt.Rows(59)("OdpisRoczny")))
+
+        dt = Plan(30)
+        Assert.Equal(40, dt.Rows.Count)
+        Assert.Equal(250D, CDec(dt.Rows(0)("OdpisMiesieczny")))
+        Assert.Equal(10000D, CDec(dt.Compute("Sum(OdpisMiesieczny)", "")))
+        Assert.Equal(3000D, CDec(dt.Rows(35)("OdpisRoczny")))
+        Assert.Equal(1000D, CDec(dt.Rows(39)("OdpisRoczny")))
+    End Sub
+
+    <Fact>
+    Public Sub PlanZPodwyzszeniem_OdJegoMiesiacaLiczyOdPodwyzszonejWartosci()
+        Dim dtPodwyzszenie As New DataTable
+        dtPodwyzszenie.Columns.Add("ZmianaWartosci", GetType(Decimal))
+        dtPodwyzszenie.Columns.Add("Rok", GetType(Int16))
+        dtPodwyzszenie.Columns.Add("Miesiac", GetType(Int16))
+        dtPodwyzszenie.Rows.Add(2000D, 2025, 1)
+
+        Dim dt As DataTable = Plan(20, dtPodwyzszenie)
+        Assert.Equal(166.67D, CDec(dt.Rows(11)("OdpisMiesieczny")))
+        Assert.Equal(200D, CDec(dt.Rows(12)("OdpisMiesieczny")))
+        Assert.Equal(62, dt.Rows.Count)
+        Assert.Equal(12000D, CDec(dt.Compute("Sum(OdpisMiesieczny)", "")))
+    End Sub
+
+    <Fact>
+    Public Sub Oblicz_Degresywna2_PrzechodziNaLiniowa()
+        NowaBaza()
+        DodajSrodekTrwaly()
+        Using frm As New SysEwiZas.frmAmortyzacja
+            frm.Show()
+            frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()
+            frm.cbxRodzajAmortyzacji.Text = "DEGRESYWNA"
+            frm.tbxPodwyzszenieStawkiAmortyzacji.Text = "2"
+            frm.btnObliczAmortyzacje.PerformClick()
+            Dim dt As DataTable = CType(frm.dgvAmortyzacjaOdpisy.DataSource, DataView).Table
+            ' 2024: 10 000 × 40 %; 2025: 6 000 × 40 %; 2026: 1 440 < 2 000, so linear from there.
+            Assert.Equal(3999.96D, CDec(dt.Rows(11)("OdpisRoczny")))
+            Assert.Equal(2400D, CDec(dt.Rows(23)("OdpisRoczny")))
+            Assert.Equal(2000.04D, CDec(dt.Rows(35)("OdpisRoczny")))
+            Assert.Equal(46, dt.Rows.Count)
+            Assert.Equal(1600D, CDec(dt.Rows(45)("OdpisRoczny")))
+            Assert.Equal(10000D, CDec(dt.Compute("Sum(OdpisMiesieczny)", "")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Zapisz_ZachowujeKSTOpisIPodwyzszenieDopisaneWSiatce()
+        NowaBaza()
+        Dim drPrzedmiot As DataRow = DodajSrodekTrwaly()
+        Dim dtPodwyzszenie As DataTable = dsEwiZas.Tables("dtAmortyzacjaPodwyzszenie")
+        dtPodwyzszenie.Rows.Add(drPrzedmiot("ID"), 1000D, 2025, 1, "podwyższenie")
+        Using frm As New SysEwiZas.frmAmortyzacja
+            frm.Show()
+            frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()
+            ' A new row typed into the increases grid.
+            Dim cm As CurrencyManager = CType(frm.BindingContext(frm.dgvAmortyzacjaPodwyzszenie.DataSource), CurrencyManager)
+            cm.AddNew()
+            With CType(cm.Current, DataRowView)
+                .Item("ZmianaWartosci") = 500D
+                .Item("Miesiac") = 1
+                .Item("Rok") = 2026
+                .Item("Opis") = "podwyższenie"
+            End With
+            cm.EndCurrentEdit()
+            frm.ButtonsFiveHorizontalAM.btnWrite.PerformClick()
+        End Using
+        Assert.Equal("Zestawy komputerowe", drPrzedmiot("KSTOpis").ToString)
+        Assert.Equal(2, dtPodwyzszenie.Select("ID = " & drPrzedmiot("ID").ToString).Length)
+        Assert.Equal(11500D, CDec(dsEwiZas.Tables("dtAmortyzacjaOdpisy").Compute("Sum(OdpisMiesieczny)", "ID = " & drPrzedmiot("ID").ToString)))
+    End Sub
+
+    <Fact>
+    Public Sub Zestawienie_ZaBiezacyRok_PomijaPlanUsunietegoPrzedmiotu()
+        NowaBaza()
+        Dim drPrzedmiot As DataRow = DodajSrodekTrwaly()
+        ' A plan row of the item and one of an item deleted since.
+        dsEwiZas.Tables("dtAmortyzacjaOdpisy").Rows.Add(drPrzedmiot("ID"), Now.Year, 12, 2000D, 166.67D, 5D, 6000D, 4000D)
+        dsEwiZas.Tables("dtAmortyzacjaOdpisy").Rows.Add(999, Now.Year, 12, 3000D, 250D, 3D, 0D, 10000D)
+        Dim Rok As Int16
+        Using fdo As New SysEwiZas.frmKwotaOdpisówAmartyzacja
+            fdo.Show()
+            Rok = fdo.RokGet
+            Assert.Equal(0S, fdo.MiesiacGet())
+        End Using
+        Assert.Equal(Now.Year, CInt(Rok))
+
+        Using frm As New SysEwiZas.frmAmortyzacja
+            frm.Show()
+            Dim Flagi As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Try
+                GetType(SysEwiZas.frmAmortyzacja).GetMethod("TworzDokumentOdpisyAmortyzacja", Flagi).Invoke(frm, New Object() {Rok, 0S, "", ""})
+            Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is Drawing.Printing.InvalidPrinterException
+                ' Without a printer the preview can't be set up; the text is already built.
+            End Try
+            Dim sTekst As String = GetType(SysEwiZas.frmAmortyzacja).GetField("sDocToPrint", Flagi).GetValue(frm)
+            For Each oPodglad As PrintPreviewDialog In Application.OpenForms.OfType(Of PrintPreviewDialog).ToList
+                oPodglad.Close()
+            Next
+            Assert.Contains("Odpisy za rok " & Now.Year, sTekst)
+            Assert.Contains("|Komputer ", sTekst)
+            Assert.Contains("|" & Format(2000D, "#,###,##0.00").PadLeft(12) & "|", sTekst)
+            Assert.DoesNotContain(Format(3000D, "#,###,##0.00"), sTekst)
+        End Using
+    End Sub
+End Class

@@ -173,8 +173,9 @@ Public Class OdpisyAmortyzacji
             OdpisRow.BeginEdit()
             OdpisRow("Miesiac") = Me.Miesiac()
             OdpisRow("Rok") = Me.Rok()
-            ' A twelfth of the yearly amount, rounded; the last month takes what remains.
-            OdpisRow("OdpisMiesieczny") = Math.Min(Math.Round(OdpisRoczny / 12, 2), Wartosc - Miesieczny_suma)
+            ' A twelfth of the yearly amount, rounded (at least 0,01, so the plan ends); the last
+            ' month takes what remains.
+            OdpisRow("OdpisMiesieczny") = Math.Min(Math.Max(Math.Round(OdpisRoczny / 12, 2), 0.01D), Wartosc - Miesieczny_suma)
             OdpisRow("PozostaloscBiezaca") = 0
             OdpisRow("UmozenieBiezace") = 0
             OdpisRow("StopaAmortyzacji") = StopaAmortyzacji

@@ -188,11 +188,6 @@ Partial Public Class frmAmortyzacja
         sb.Append(wterm1)
         sb.Append("".PadRight(102, "-") & Environment.NewLine)
 
-        ' The text is kept before the page settings, whose margins throw without a printer.
-        StringToPrint = sb.ToString
-        ' Keeps the full report text; PrintPage consumes StringToPrint page by page and uses
-        ' this copy to refill it at the end.
-        sDocToPrint = StringToPrint
         Dim Pw As New PrintPreviewDialog
         ' PrintPageSettings must already be set here; margins are in hundredths of an inch.
         With PrintPageSettings
@@ -202,7 +197,11 @@ Partial Public Class frmAmortyzacja
             .Margins.Bottom = 60
         End With
         Try
+            StringToPrint = sb.ToString
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            ' Keeps the full report text; PrintPage consumes StringToPrint page by page and uses
+            ' this copy to refill it at the end.
+            sDocToPrint = StringToPrint
             With Pw
                 .Document = PrintDocument1
                 .StartPosition = FormStartPosition.CenterScreen

@@ -682,7 +682,7 @@ Partial Class frmAmortyzacja
         '
         'RatadgvAmortyzacjaOdpisy
         '
-        Me.RatadgvAmortyzacjaOdpisy.DataPropertyName = "Rata"
+        Me.RatadgvAmortyzacjaOdpisy.DataPropertyName = "StopaAmortyzacji"
         DataGridViewCellStyle19.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle19.Format = "C2"
         DataGridViewCellStyle19.NullValue = Nothing

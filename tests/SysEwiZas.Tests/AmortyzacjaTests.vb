@@ -139,13 +139,14 @@ Public Class AmortyzacjaTests
         End Using
         Assert.Equal(Now.Year, CInt(Rok))
 
+        Dim bDrukarka As Boolean = DodajDrukarkeTestowa()
         Using frm As New SysEwiZas.frmAmortyzacja
             frm.Show()
             Dim Flagi As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
             Try
                 GetType(SysEwiZas.frmAmortyzacja).GetMethod("TworzDokumentOdpisyAmortyzacja", Flagi).Invoke(frm, New Object() {Rok, 0S, "", ""})
-            Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is Drawing.Printing.InvalidPrinterException
-                ' Without a printer the preview can't be set up; the text is already built.
+            Finally
+                If bDrukarka Then UsunDrukarkeTestowa()
             End Try
             Dim sTekst As String = GetType(SysEwiZas.frmAmortyzacja).GetField("sDocToPrint", Flagi).GetValue(frm)
             For Each oPodglad As PrintPreviewDialog In Application.OpenForms.OfType(Of PrintPreviewDialog).ToList

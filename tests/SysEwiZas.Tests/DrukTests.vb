@@ -5,35 +5,16 @@
 Public Class DrukTests
     Implements IDisposable
 
-    Private Const DrukarkaTestowa As String = "SysEwiZasTest"
-    Private ReadOnly tDruk As Type = GetType(Drawing.Printing.PrinterSettings).Assembly.GetType("System.Drawing.Printing.PrintingServicesUnix")
-    Private bDrukarkaDodana As Boolean
+    Private ReadOnly bDrukarkaDodana As Boolean
 
-    ''' <summary>
-    ''' Mono throws InvalidPrinterException ("No printers are installed") once a job reads its page
-    ''' margins. Without a printer the test lists a queue name in Mono's printer list (before the
-    ''' forms make their PageSettings) and takes it out in Dispose.
-    ''' </summary>
     Public Sub New()
         NowaBaza()
-        If tDruk IsNot Nothing AndAlso Not New Drawing.Printing.PrinterSettings().IsValid Then
-            Dim tDrukarka As Type = tDruk.Assembly.GetType("System.Drawing.Printing.SysPrn+Printer")
-            PoleDruku("installed_printers").GetValue(Nothing).Item(DrukarkaTestowa) = Activator.CreateInstance(tDrukarka, "", "", "Ready", "")
-            PoleDruku("default_printer").SetValue(Nothing, DrukarkaTestowa)
-            bDrukarkaDodana = True
-        End If
+        bDrukarkaDodana = DodajDrukarkeTestowa()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If bDrukarkaDodana Then
-            PoleDruku("installed_printers").GetValue(Nothing).Remove(DrukarkaTestowa)
-            PoleDruku("default_printer").SetValue(Nothing, "")
-        End If
+        If bDrukarkaDodana Then UsunDrukarkeTestowa()
     End Sub
-
-    Private Function PoleDruku(sPole As String) As Reflection.FieldInfo
-        Return tDruk.GetField(sPole, Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
-    End Function
 
     ''' <summary>Adds an item with every column filled (the forms read them with CType).</summary>
     Private Shared Function DodajPrzedmiot(sNazwa As String) As Integer

@@ -5,9 +5,11 @@
 Public Class UbezpieczeniaTests
     Implements IDisposable
     Private ReadOnly frm As SysEwiZas.frmUbezpieczenia
+    Private ReadOnly bDrukarkaDodana As Boolean
 
     Public Sub New()
         NowaBaza()
+        bDrukarkaDodana = DodajDrukarkeTestowa()
         Przedmiot("Biurko", "RodzajPrzedmiotu", "Meble", "Ubezpieczony", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój 1", "NrSeryjny", "SN-100")
         Przedmiot("Komputer", "RodzajPrzedmiotu", "Komputery", "Ubezpieczony", True, "IT", True, "PowodLikwidacji", "SPRZEDAŻ",
                   "Lokalizacja", "Pokój 2", "NrSeryjny", "SN-200", "NrKSTiNT", "491", "Stanowisko", "Księgowa",
@@ -27,6 +29,7 @@ Public Class UbezpieczeniaTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         frm.Dispose()
+        If bDrukarkaDodana Then UsunDrukarkeTestowa()
     End Sub
 
     <Fact>
@@ -99,14 +102,13 @@ Public Class UbezpieczeniaTests
     <Fact>
     Public Sub SpisZNatury_ZMiejscem_ZawieraUbezpieczonePrzedmiotyMiejsca()
         Try
-            ' Without a printer the preview ends in the program's own "Błąd" message; the text is built before.
             Dim sInne As String = ZDialogiem(Of SysEwiZas.frmSpisZNaturyParametry)(AddressOf frm.tsbDrukujSpis.PerformClick,
                 Sub(d)
                     d.rbnLokalizacja.Checked = True
                     d.cbxLokalizacja.Text = "Pokój 2"
                     d.tsbWykonaj.PerformClick()
                 End Sub)
-            Assert.True(sInne = "" OrElse sInne = "Błąd;", sInne)
+            Assert.Equal("", sInne)
             Dim sSpis As String = CStr(GetType(SysEwiZas.frmUbezpieczenia).GetField("sDocToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm))
             Assert.Contains("Parametry: Lokalizacja = 'Pokój 2'", sSpis)
             Assert.Contains("|Komputer ", sSpis)

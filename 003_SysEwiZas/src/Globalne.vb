@@ -51,8 +51,8 @@ Module Globalne
         If sBaza = "EwiZas" Then
             dtIST = New DataTable()
             With dtIST
-                ' ID is the only auto-increment column in the file. The seed is left at its
-                ' default of 0, so the first record gets ID 0, then 1, 2 and so on.
+                ' ID is the only auto-increment column in the file. The seed is set to 1 below, so
+                ' the first record gets ID 1, then 2, 3 and so on; 0 means "no link".
                 .Columns.Add("ID", Type.GetType("System.Int32"))
                 .Columns.Add("SrodekTrwaly", Type.GetType("System.Boolean"))
                 .Columns.Add("IT", Type.GetType("System.Boolean"))
@@ -124,6 +124,7 @@ Module Globalne
                 .Columns.Add("PocztaSprzedawca", Type.GetType("System.String"))
                 .Columns.Add("AdresSprzedawca", Type.GetType("System.String"))
                 .Columns.Add("WartoscAmortyzacji", Type.GetType("System.Decimal"))
+                .Columns.Add("KST", Type.GetType("System.String"))
                 .Columns.Add("KSTOpis", Type.GetType("System.String"))
                 .Columns.Add("KluczKlasyfikacji", Type.GetType("System.String"))
                 ' Depreciation start and end are kept as separate year and month numbers, not as
@@ -146,6 +147,7 @@ Module Globalne
                 ' Set after the table joins the data set. WriteSchema stores it in the file, so it
                 ' still applies after the file is read back.
                 dsEwiZas.Tables(0).Columns(0).AutoIncrement = True
+                dsEwiZas.Tables(0).Columns(0).AutoIncrementSeed = 1
                 ' The sort lives only on the view in memory and is not written to the XML. Tables
                 ' later loaded from an existing file come back unsorted.
                 dsEwiZas.Tables(0).DefaultView.Sort = "RodzajPrzedmiotu"

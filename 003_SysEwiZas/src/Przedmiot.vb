@@ -1060,12 +1060,13 @@ Public Class Przedmiot
     End Function
 
     ''' <summary>
-    ''' Both parameters share their names with private fields and hide them, so this method reads
-    ''' only its arguments and never the object's own NrKSTiNT_ or Pozycja_. It returns True when
+    ''' The parameters share their names with private fields and hide them, so this method reads
+    ''' only its arguments and never the object's own NrKSTiNT_, Pozycja_ or ID_. It returns True when
     ''' Pozycja_ is "0" or when a current row with the same NrKSTiNT already holds that position. It
-    ''' returns False otherwise, including when no row has that number.
+    ''' returns False otherwise, including when no row has that number. The row whose ID is ID_,
+    ''' the item being checked, is not counted.
     ''' </summary>
-    Public Function IsNrKSTiNT(ByVal NrKSTiNT_ As String, ByVal Pozycja_ As String) As Boolean
+    Public Function IsNrKSTiNT(ByVal NrKSTiNT_ As String, ByVal Pozycja_ As String, Optional ByVal ID_ As Int32 = -1) As Boolean
         Dim Wynik_ As Boolean = False
 
         If Pozycja_ = "0" Then 'możliwość wpisania wpisania wartości 0 i zerowania pozycji
@@ -1091,7 +1092,7 @@ Public Class Przedmiot
                     ' CType throw InvalidCastException instead of returning False. The loop does
                     ' not stop at the first match; that changes only the time taken, not the
                     ' result.
-                    If rwPozycja("Pozycja") = CType(Pozycja_, Single) Then
+                    If rwPozycja("Pozycja") = CType(Pozycja_, Single) And rwPozycja("ID") <> ID_ Then
                         Wynik_ = True
                     End If
                 Next

@@ -129,6 +129,16 @@ Public Class frmEditSlJednoWartosciowe
                         Next
                         MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
+                Case "dtSlPowodLikwidacji"
+                    dvTemp = New DataView(dsEwiZas.Tables("dtPrzedmiot"), "PowodLikwidacji = '" + Replace(sWartoscOld, "'", "''") + "'", "Nazwa", DataViewRowState.CurrentRows)
+                    If dvTemp.Count > 0 Then
+                        For Each drvTemp In dvTemp
+                            drvTemp.BeginEdit()
+                            drvTemp.Item("PowodLikwidacji") = sWartoscNew
+                            drvTemp.EndEdit()
+                        Next
+                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End If
             End Select
             ' Set only after a confirmed update. CellBeginEdit overwrites it on the next edit.
             sWartoscOld = sWartoscNew

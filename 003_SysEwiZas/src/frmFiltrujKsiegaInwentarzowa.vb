@@ -36,12 +36,11 @@ Public Class frmFiltrujKsiegaInwentarzowa
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
-        ' For KŚT only the leading three characters of each text are kept. cbxTekst.Text must then
-        ' be at least three characters long, or Substring throws; with an empty KŚT list the text
-        ' is "".
+        ' For KŚT only the leading three characters of each text are kept; a shorter text, such as
+        ' "" with an empty KŚT list, is kept whole.
         If cbxPole.Text.IndexOf("KŚT") > -1 Then
             SzukanePole_ = cbxPole.Text.Substring(0, 3)
-            SzukanyTekst_ = cbxTekst.Text.Substring(0, 3)
+            SzukanyTekst_ = Strings.Left(cbxTekst.Text, 3)
         Else
             SzukanePole_ = cbxPole.Text
             SzukanyTekst_ = cbxTekst.Text

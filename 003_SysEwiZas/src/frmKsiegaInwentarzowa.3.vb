@@ -126,7 +126,9 @@ Partial Public Class frmKsiegaInwentarzowa
     Private Sub UstawKontrolkiPowiazaneZRodzajemPrzedmiotu(ByVal sRodzajPrzedmiotu As String)
         Dim SlRodzajuPrzedmiotu As New SlRodzajuPrzedmiotu
         SlRodzajuPrzedmiotu.Show(sRodzajPrzedmiotu)
+        ControlKeycbxRodzajPrzedmiotu = True
         Me.cbxRodzajPrzedmiotu.Text = SlRodzajuPrzedmiotu.RodzajPrzedmiotu
+        ControlKeycbxRodzajPrzedmiotu = False
         Me.tbxNazwa.Text = Me.cbxRodzajPrzedmiotu.Text
         ' A fixed asset takes its KST number, paragraph, description and depreciation rate from
         ' the item type. Low-value equipment takes its KSNT number and a rate of 100.00.

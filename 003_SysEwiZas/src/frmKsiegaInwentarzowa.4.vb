@@ -90,7 +90,10 @@ Partial Public Class frmKsiegaInwentarzowa
     ''' </summary>
     Private Sub tbxPozycja_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles tbxPozycja.Validating
         Dim Prd As New Przedmiot
-        If Prd.IsNrKSTiNT(tbxNrKSTiNT.Text, tbxPozycja.Text) Then
+        Dim wID As Integer = -1
+        ' While browsing or changing, the item shown is the current row and is not a clash.
+        If ButtonsFiveHorizontalKI.MyDialog <> "Add" And Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Count > 0 Then wID = CType(Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Current, DataRowView).Item("ID")
+        If Prd.IsNrKSTiNT(tbxNrKSTiNT.Text, tbxPozycja.Text, wID) Then
             If System.Windows.Forms.MessageBox.Show _
           ("Numer " & tbxNrKSTiNT.Text & " poz. " & tbxPozycja.Text & " już istnieje w spisie. " & Environment.NewLine & _
             "Czy wygenerować nową pozycję?", "Komunikat", MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = System.Windows.Forms.DialogResult.OK Then

@@ -25,7 +25,9 @@ Partial Public Class frmKsiegaInwentarzowa
                     chbSrodekTrwaly.Checked = CType(.Item("SrodekTrwaly"), Boolean)
                     chbIT.Checked = CType(.Item("IT"), Boolean)
                     chbUbezpieczony.Checked = CType(.Item("Ubezpieczony"), Boolean)
+                    ControlKeycbxRodzajPrzedmiotu = True
                     cbxRodzajPrzedmiotu.Text = CType(.Item("RodzajPrzedmiotu"), String)
+                    ControlKeycbxRodzajPrzedmiotu = False
                     tbxNrKSTiNT.Text = CType(.Item("NrKSTiNT"), String)
                     tbxPozycja.Text = CType(.Item("Pozycja"), String)
                     tbxNazwa.Text = CType(.Item("Nazwa"), String)
@@ -72,8 +74,8 @@ Partial Public Class frmKsiegaInwentarzowa
                     tbxNrLikwidacji.Text = CType(.Item("NrLikwidacji"), String)
                     tbxOpisLikwidacji.Text = CType(.Item("OpisLikwidacji"), String)
 
-                    ' This is read after the rate text is shown. It keeps the unformatted value,
-                    ' which the save uses for fixed assets.
+                    ' This is read after the rate text is shown. It keeps the unformatted value;
+                    ' the save takes the rate the form shows.
                     m_StawkaRocznaAmortyzacji = CType(.Item("StawkaRocznaAmortyzacji"), Decimal)
 
                     tbxNazwaProducent.Text = CType(.Item("NazwaProducent"), String)
@@ -110,8 +112,10 @@ Partial Public Class frmKsiegaInwentarzowa
             chbSrodekTrwaly.Checked = False
             chbIT.Checked = False
             chbUbezpieczony.Checked = False
+            ControlKeycbxRodzajPrzedmiotu = True
             cbxRodzajPrzedmiotu.Text = ""
             cbxRodzajPrzedmiotu.SelectedIndex = -1
+            ControlKeycbxRodzajPrzedmiotu = False
             tbxNrKSTiNT.Text = ""
             ' "0" here tells the save to assign a new position.
             tbxPozycja.Text = "0"
@@ -129,6 +133,7 @@ Partial Public Class frmKsiegaInwentarzowa
             cbxStatus.Text = "UŻYTKOWANY"
 
             tbxLokalizacja.Text = ""
+            tbxAdres.Text = ""
             tbxJednostkaOrganizacyjna.Text = ""
             tbxNazwiskoImie.Text = ""
             tbxStanowisko.Text = ""
@@ -182,13 +187,12 @@ Partial Public Class frmKsiegaInwentarzowa
 
             lblKSTOpis.Text = ""
 
-            ' This is cleared together with the fields, so a saved fixed asset never reuses the
-            ' previous item's rate.
+            ' This is cleared together with the fields.
             m_StawkaRocznaAmortyzacji = 0.0
 
             ' Only the linked-items grid is emptied here. The history grid keeps its previous
             ' rows.
-            dgvKsiegaInwentarzowaChildren.DataSource = Nothing
+            dgvKsiegaInwentarzowaChildren.Rows.Clear()
         End If
     End Sub
 
@@ -480,10 +484,9 @@ Partial Public Class frmKsiegaInwentarzowa
             wprz.MiesiacOdAmortyzacja = CType(CType(mbxDataNabycia.Text, Date).AddMonths(1).Month, Short)
             wprz.RokOdAmortyzacja = CType(CType(mbxDataNabycia.Text, Date).AddMonths(1).Year, Short)
         End If
-        ' Fixed assets are saved as LINIOWA with the rate held in m_StawkaRocznaAmortyzacji.
-        ' Everything else is saved as JEDNORAZOWA at 100.
+        ' Fixed assets are saved as LINIOWA with the rate the form shows. Everything else is
+        ' saved as JEDNORAZOWA at 100.
         If chbSrodekTrwaly.Checked Then
-            wprz.StawkaRocznaAmortyzacji = m_StawkaRocznaAmortyzacji
             wprz.RodzajAmortyzacji = "LINIOWA"
         Else
             wprz.StawkaRocznaAmortyzacji = 100
@@ -513,6 +516,8 @@ Partial Public Class frmKsiegaInwentarzowa
                 ' ID is kept for the link update below.
                 wrow = CType(Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Current, DataRowView)
                 wid = CType(wrow.Item("ID"), Integer)
+                wprz.IDChildren = CType(wrow.Item("IDChildren"), Integer)
+                wprz.WartoscKoncaAmortyzacji = CType(wrow.Item("WartoscKoncaAmortyzacji"), Decimal)
                 Call ZapiszZmiany(wrow, wprz)
                 wprz.Change(CType(Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Current, DataRowView), "all")
 
@@ -604,6 +609,7 @@ Partial Public Class frmKsiegaInwentarzowa
         ' Controls are locked only after the item, links, lookup lists and contacts are all
         ' written. If any step throws, the form stays in edit mode.
         Call AktywujKontrolki(False)
+        Call WypelnijKontrolki(True)
 
     End Sub
 

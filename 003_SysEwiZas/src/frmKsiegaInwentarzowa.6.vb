@@ -240,7 +240,7 @@ Partial Public Class frmKsiegaInwentarzowa
                     Case "Nr seryjny"
                         dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "NrSeryjny"
                     Case "Dowód likwidacji"
-                        dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "PowodLikwidacji"
+                        dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "DowodLikwidacji"
 
                 End Select
 
@@ -337,13 +337,13 @@ Partial Public Class frmKsiegaInwentarzowa
                     Case "Powod likwidacji"
                         sFilter = sFilter & IIf(sFilter = "", "", " and ") & "PowodLikwidacji = '" & sTekst & "'"
                     Case "Producent"
-                        sFilter = sFilter & IIf(sFilter = "", "", " and ") & "Producent = '" & sTekst & "'"
+                        sFilter = sFilter & IIf(sFilter = "", "", " and ") & "NazwaProducent = '" & sTekst & "'"
                     Case "Rodzaj przedmiotu"
                         sFilter = sFilter & IIf(sFilter = "", "", " and ") & "RodzajPrzedmiotu = '" & sTekst & "'"
                     Case "Stanowiska"
                         sFilter = sFilter & IIf(sFilter = "", "", " and ") & "Stanowisko = '" & sTekst & "'"
                     Case "Sprzedawca"
-                        sFilter = sFilter & IIf(sFilter = "", "", " and ") & "Sprzedawca = '" & sTekst & "'"
+                        sFilter = sFilter & IIf(sFilter = "", "", " and ") & "NazwaSprzedawca = '" & sTekst & "'"
 
                 End Select
 

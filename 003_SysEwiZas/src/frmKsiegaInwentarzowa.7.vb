@@ -6,7 +6,7 @@ Partial Public Class frmKsiegaInwentarzowa
         Dim ColIndex As Integer = 0, Linia As String = "", wd As DataView
         ' The grid filter is added only when it is longer than 3 characters, so an empty or very
         ' short filter leaves the criteria unchanged.
-        If FiltrDgvKsiegaInwentarzowa.Length > 3 Then Filtruj &= " and " & FiltrDgvKsiegaInwentarzowa
+        If FiltrDgvKsiegaInwentarzowa.Length > 3 Then Filtruj &= IIf(Filtruj = "", "", " and ") & FiltrDgvKsiegaInwentarzowa
         ' CurrentRows leaves deleted rows out of the listing.
         wd = New DataView(dsEwiZas.Tables("dtPrzedmiot"), Filtruj, SortujWg, DataViewRowState.CurrentRows)
         Dim sDoc As New System.Text.StringBuilder(Space(30) & "Wykaz środków trwałych.  Wygenerowany " & Now.ToLongDateString & " " & Now.ToShortTimeString & System.Environment.NewLine)

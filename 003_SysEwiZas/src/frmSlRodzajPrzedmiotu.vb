@@ -10,10 +10,10 @@ Public Class frmSlRodzajPrzedmiotu
     End Sub
     ''' <summary>
     ''' The button's DialogResult is OK, so the dialog closes after this handler either way. sMemo
-    ''' gets the saved name, or "" when AddNew fails. An empty name saves nothing and leaves sMemo
-    ''' unchanged.
+    ''' gets the saved name, or "" when AddNew fails or the name is empty, which saves nothing.
     ''' </summary>
     Private Sub btnZapisz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZapisz.Click
+        sMemo = ""
         If tbxRodzajPrzedmiotu.Text.Length > 0 Then
             Dim oSlRodPrz As New SlRodzajuPrzedmiotu
             oSlRodPrz.RodzajPrzedmiotu = tbxRodzajPrzedmiotu.Text

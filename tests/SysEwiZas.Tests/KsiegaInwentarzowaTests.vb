@@ -1,0 +1,253 @@
+''' <summary>
+''' The inventory book (frmKsiegaInwentarzowa) driven as a user drives it: its five-button strip, its
+''' tool buttons and the dialogs they open. A timer answers what opens modally: a message box gets OK
+''' and its caption is kept in Komunikaty, any other dialog gets the next step from Dialogi (or is
+''' closed when none is left).
+''' </summary>
+Public Class KsiegaInwentarzowaTests
+    Implements IDisposable
+
+    Private WithEvents Zegar As New Timer With {.Interval = 50}
+    Private ReadOnly Komunikaty As New List(Of String)
+    Private ReadOnly Dialogi As New Queue(Of Action(Of Form))
+
+    Public Sub New()
+        NowaBaza()
+        Dim oRodzaj As New SysEwiZas.SlRodzajuPrzedmiotu With {.RodzajPrzedmiotu = "KRZESŁO", .NrKST = "808", .ParagrafKST = "4210", .Jm = "SZT", .StawkaRocznaAmortyzacji = 20D}
+        oRodzaj.AddNew()
+        Zegar.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Zegar.Dispose()
+    End Sub
+
+    Private Sub Zegar_Tick(sender As Object, e As EventArgs) Handles Zegar.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse f.DialogResult <> DialogResult.None Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Komunikaty.Add(f.Text)
+                f.DialogResult = DialogResult.OK
+            ElseIf Dialogi.Count > 0 Then
+                Dialogi.Dequeue()(f)
+            Else
+                f.DialogResult = DialogResult.Cancel
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub Klik(ki As SysEwiZas.frmKsiegaInwentarzowa, sPrzycisk As String)
+        CType(ki.ButtonsFiveHorizontalKI.Controls(sPrzycisk), Button).PerformClick()
+    End Sub
+
+    Private Shared Function Wiersz(iID As Integer) As DataRow
+        Return SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").Select("ID = " & iID)(0)
+    End Function
+
+    ''' <summary>Dodaj, a kind typed in, the name, place and producer, then Zapisz.</summary>
+    Private Shared Sub Dodaj(ki As SysEwiZas.frmKsiegaInwentarzowa, sNazwa As String, Optional sLokalizacja As String = "", Optional sProducent As String = "")
+        Klik(ki, "btnAdd")
+        ki.cbxRodzajPrzedmiotu.Text = "KRZ"
+        ki.tbxNazwa.Focus()
+        ki.tbxNazwa.Text = sNazwa
+        ki.tbxLokalizacja.Text = sLokalizacja
+        ki.tbxNazwaProducent.Text = sProducent
+        Klik(ki, "btnWrite")
+    End Sub
+
+    <Fact>
+    Public Sub Przedmiot_DodajZmienUsun()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Klik(ki, "btnAdd")
+            ki.chbSrodekTrwaly.Checked = True
+            ki.cbxRodzajPrzedmiotu.Text = "KRZ"
+            Assert.Equal("808", ki.tbxNrKSTiNT.Text)
+            ki.tbxNazwa.Focus()
+            ki.tbxNazwa.Text = "KRZESŁO BIUROWE"
+            ki.tbxLokalizacja.Text = "POKÓJ 1"
+            ki.tbxAdres.Text = "UL. POLNA 1"
+            Klik(ki, "btnWrite")
+            Dim dr1 As DataRow = Wiersz(1)
+            Assert.Equal("KRZESŁO BIUROWE", dr1("Nazwa"))
+            Assert.Equal(20D, dr1("StawkaRocznaAmortyzacji"))
+            Assert.Equal("LINIOWA", dr1("RodzajAmortyzacji"))
+            Assert.Equal(1S, dr1("Pozycja"))
+
+            Klik(ki, "btnAdd")
+            Assert.Equal("", ki.tbxAdres.Text)
+            ki.cbxRodzajPrzedmiotu.Text = "KRZ"
+            ki.tbxNazwa.Focus()
+            ki.tbxNazwa.Text = "TABORET"
+            Klik(ki, "btnWrite")
+            Assert.Equal("JEDNORAZOWA", Wiersz(2)("RodzajAmortyzacji"))
+
+            ' Values kept on the depreciation screen and the link to the item it belongs to.
+            dr1("WartoscKoncaAmortyzacji") = 500D
+            dr1("IDChildren") = 2
+            Dim cm As CurrencyManager = CType(ki.BindingContext(SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").DefaultView), CurrencyManager)
+            cm.Position = 0
+            Klik(ki, "btnChange")
+            ki.tbxPozycja.Focus()
+            ki.tbxNazwa.Focus()
+            ki.tbxLokalizacja.Text = "POKÓJ 2"
+            Klik(ki, "btnWrite")
+            Assert.Empty(Komunikaty)
+            Assert.Equal("POKÓJ 2", dr1("Lokalizacja"))
+            Assert.Equal(500D, dr1("WartoscKoncaAmortyzacji"))
+            Assert.Equal(2, dr1("IDChildren"))
+            Dim drHistoria As DataRow = SysEwiZas.Globalne.dsEwiZas.Tables("dtHistoria").Select("ID = 1")(0)
+            Assert.Equal("POKÓJ 1", drHistoria("Bylo"))
+
+            cm.Position = 1
+            Klik(ki, "btnDelete")
+            Klik(ki, "btnWrite")
+            Assert.Single(Komunikaty)
+            Assert.Equal(1, SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").DefaultView.Count)
+            Assert.Equal("KRZESŁO BIUROWE", ki.tbxNazwa.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Skladnik_DolaczDoPierwszegoPrzedmiotuIUsun()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Dodaj(ki, "BIURKO")
+            Dodaj(ki, "LAMPA")
+            ' A field left empty, as in data written by older code.
+            Wiersz(2)("NrSeryjny") = DBNull.Value
+            Dim cm As CurrencyManager = CType(ki.BindingContext(SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").DefaultView), CurrencyManager)
+            cm.Position = 0
+            Klik(ki, "btnChange")
+            ki.tbcKsiegaInwentarzowa.SelectedTab = ki.tpgPowiazanie
+            Dialogi.Enqueue(Sub(f) CType(f, SysEwiZas.frmMikroKsiegaInwentarzowa).btnWybierz.PerformClick())
+            ki.btnWstawChildenDGV.PerformClick()
+            Klik(ki, "btnWrite")
+            Assert.Equal(1, Wiersz(2)("IDChildren"))
+            Assert.Equal(1, ki.dgvKsiegaInwentarzowaChildren.Rows.Count)
+
+            ' A new item entered right after does not take the component over.
+            Dodaj(ki, "REGAŁ")
+            Assert.Equal(1, Wiersz(2)("IDChildren"))
+
+            cm.Position = 0
+            Klik(ki, "btnChange")
+            ki.tbcKsiegaInwentarzowa.SelectedTab = ki.tpgPowiazanie
+            ki.dgvKsiegaInwentarzowaChildren.Rows(0).Selected = True
+            ki.btnUsunChildenDGV.PerformClick()
+            Klik(ki, "btnWrite")
+            Assert.Equal(0, Wiersz(2)("IDChildren"))
+            Assert.Empty(Komunikaty)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SzukajIFiltruj_DowodLikwidacjiIProducent()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Dodaj(ki, "BIURKO", sProducent:="FABRYKA MEBLI")
+            Wiersz(1)("DowodLikwidacji") = "LT 1/2024"
+            Dodaj(ki, "LAMPA")
+
+            Dialogi.Enqueue(Sub(f)
+                                Dim oSzukaj As SysEwiZas.frmSzukajKsiegaInwentarzowa = CType(f, SysEwiZas.frmSzukajKsiegaInwentarzowa)
+                                oSzukaj.cbxPole.Text = "Dowód likwidacji"
+                                oSzukaj.tbxTekst.Text = "LT 1/2024"
+                                oSzukaj.btnOK.PerformClick()
+                            End Sub)
+            ki.tsbSzukaj.PerformClick()
+            Assert.Empty(Komunikaty)
+            Assert.Equal("BIURKO", ki.tbxNazwa.Text)
+
+            Dialogi.Enqueue(Sub(f)
+                                Dim oFiltruj As SysEwiZas.frmFiltrujKsiegaInwentarzowa = CType(f, SysEwiZas.frmFiltrujKsiegaInwentarzowa)
+                                oFiltruj.cbxPole.Text = "Producent"
+                                oFiltruj.cbxTekst.Text = "FABRYKA MEBLI"
+                                oFiltruj.btnOK.PerformClick()
+                            End Sub)
+            ki.tsbFiltruj.PerformClick()
+            Dim dv As DataView = SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").DefaultView
+            Assert.Equal(1, dv.Count)
+            Assert.Equal("BIURKO", dv(0)("Nazwa"))
+
+            ' KŚT with an empty KŚT list gives an empty text, which the book reports.
+            Dialogi.Enqueue(Sub(f)
+                                Dim oFiltruj As SysEwiZas.frmFiltrujKsiegaInwentarzowa = CType(f, SysEwiZas.frmFiltrujKsiegaInwentarzowa)
+                                oFiltruj.cbxPole.Text = "KŚT"
+                                oFiltruj.btnOK.PerformClick()
+                            End Sub)
+            ki.tsbFiltruj.PerformClick()
+            Assert.Equal({"Komunikat"}, Komunikaty)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SpisZNatury_ZMiejscemIBezPrzyFiltrzeIT()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Dodaj(ki, "DRUKARKA", "POKÓJ 1")
+            Wiersz(1)("IT") = True
+            Dodaj(ki, "SZAFA", "POKÓJ 1")
+            ki.cbxZasobyITPokaz.Checked = True
+            Dim oDokument As Reflection.FieldInfo = GetType(SysEwiZas.frmKsiegaInwentarzowa).GetField("sDocToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+            Dialogi.Enqueue(Sub(f) CType(f, SysEwiZas.frmSpisZNaturyParametry).tsbWykonaj.PerformClick())
+            ki.tsbDrukujSpis.PerformClick()
+            Dim sSpis As String = CStr(oDokument.GetValue(ki))
+            Assert.Contains("Parametry: IT = True", sSpis)
+            Assert.Contains("DRUKARKA", sSpis)
+            Assert.DoesNotContain("SZAFA", sSpis)
+
+            Dialogi.Enqueue(Sub(f)
+                                Dim oParam As SysEwiZas.frmSpisZNaturyParametry = CType(f, SysEwiZas.frmSpisZNaturyParametry)
+                                oParam.rbnLokalizacja.Checked = True
+                                oParam.cbxLokalizacja.Text = "POKÓJ 1"
+                                oParam.tsbWykonaj.PerformClick()
+                            End Sub)
+            ki.tsbDrukujSpis.PerformClick()
+            sSpis = CStr(oDokument.GetValue(ki))
+            Assert.Contains("Parametry: Lokalizacja = 'POKÓJ 1' and IT = True", sSpis)
+            Assert.Contains("DRUKARKA", sSpis)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NowyRodzajPrzedmiotu_BezNazwyNicNieUstawia()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Klik(ki, "btnAdd")
+            Dialogi.Enqueue(Sub(f)
+                                Dim oRodzaj As SysEwiZas.frmSlRodzajPrzedmiotu = CType(f, SysEwiZas.frmSlRodzajPrzedmiotu)
+                                oRodzaj.tbxRodzajPrzedmiotu.Text = "BIURKO"
+                                oRodzaj.tbxNrKST.Text = "802"
+                                oRodzaj.btnZapisz.PerformClick()
+                            End Sub)
+            ki.btnDodajRodzajPrzedmiotu.PerformClick()
+            Assert.Equal("BIURKO", ki.cbxRodzajPrzedmiotu.Text)
+
+            Klik(ki, "btnCancel")
+            Klik(ki, "btnAdd")
+            Dialogi.Enqueue(Sub(f) CType(f, SysEwiZas.frmSlRodzajPrzedmiotu).btnZapisz.PerformClick())
+            ki.btnDodajRodzajPrzedmiotu.PerformClick()
+            Assert.Equal("", ki.cbxRodzajPrzedmiotu.Text)
+            Assert.Equal(2, SysEwiZas.Globalne.dsEwiZas.Tables("dtSlRodzajuPrzedmiotu").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PowodLikwidacji_ZmianaNazwyWSlownikuPoprawiaPrzedmioty()
+        Dim oPrzedmiot As New SysEwiZas.Przedmiot With {.Nazwa = "SZAFA", .Pozycja = "1", .PowodLikwidacji = "SPRZEDAŻ"}
+        Dim iID As Integer = oPrzedmiot.AddNew()
+        Using oEdit As New SysEwiZas.frmEditSlJednoWartosciowe
+            oEdit.InitForm("dtSlPowodLikwidacji")
+            oEdit.Show()
+            Dim dgv As DataGridView = oEdit.dgvSlownikiJednowartosciowe
+            dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "SPRZEDAŻ").Cells(0)
+            dgv.BeginEdit(True)
+            dgv.EditingControl.Text = "ODSPRZEDAŻ"
+            dgv.EndEdit()
+        End Using
+        Assert.Equal("ODSPRZEDAŻ", Wiersz(iID)("PowodLikwidacji"))
+        Assert.Equal(2, Komunikaty.Count)
+    End Sub
+End Class

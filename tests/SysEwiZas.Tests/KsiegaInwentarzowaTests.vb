@@ -100,10 +100,17 @@ Public Class KsiegaInwentarzowaTests
             Assert.Equal("POKÓJ 1", drHistoria("Bylo"))
 
             cm.Position = 1
+            ki.Odswierz()
             Klik(ki, "btnDelete")
             Klik(ki, "btnWrite")
             Assert.Single(Komunikaty)
             Assert.Equal(1, SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").DefaultView.Count)
+            Assert.Equal("KRZESŁO BIUROWE", ki.tbxNazwa.Text)
+        End Using
+
+        ' Opened again, the book shows the stored item as it is.
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
             Assert.Equal("KRZESŁO BIUROWE", ki.tbxNazwa.Text)
         End Using
     End Sub

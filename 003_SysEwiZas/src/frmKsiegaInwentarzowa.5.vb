@@ -352,6 +352,7 @@ Partial Public Class frmKsiegaInwentarzowa
             If MessageBox.Show("Czy chcesz usunąć przedmiot " & .Item("NrKSTiNT") & " p" & .Item("Pozycja") & "?", "Komunikat", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
                 .Delete()
                 Call AktywujKontrolki(False)
+                Call WypelnijKontrolki(True)
             End If
         End With
 
@@ -609,7 +610,6 @@ Partial Public Class frmKsiegaInwentarzowa
         ' Controls are locked only after the item, links, lookup lists and contacts are all
         ' written. If any step throws, the form stays in edit mode.
         Call AktywujKontrolki(False)
-        Call WypelnijKontrolki(True)
 
     End Sub
 

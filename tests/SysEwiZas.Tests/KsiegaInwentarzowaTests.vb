@@ -15,6 +15,7 @@ Public Class KsiegaInwentarzowaTests
         NowaBaza()
         Dim oRodzaj As New SysEwiZas.SlRodzajuPrzedmiotu With {.RodzajPrzedmiotu = "KRZESŁO", .NrKST = "808", .ParagrafKST = "4210", .Jm = "SZT", .StawkaRocznaAmortyzacji = 20D}
         oRodzaj.AddNew()
+        ' Messages left by forms of earlier tests would otherwise end the first dialog at once.
         Application.DoEvents()
         Zegar.Start()
     End Sub
@@ -89,6 +90,7 @@ Public Class KsiegaInwentarzowaTests
             Dim cm As CurrencyManager = CType(ki.BindingContext(SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").DefaultView), CurrencyManager)
             cm.Position = 0
             Klik(ki, "btnChange")
+            ' Leaving the position box checks the number; the item's own row is no clash.
             ki.tbxPozycja.Focus()
             ki.tbxNazwa.Focus()
             ki.tbxLokalizacja.Text = "POKÓJ 2"

@@ -10,9 +10,11 @@ Public Class KsiegaInwentarzowaTests
     Private WithEvents Zegar As New Timer With {.Interval = 50}
     Private ReadOnly Komunikaty As New List(Of String)
     Private ReadOnly Dialogi As New Queue(Of Action(Of Form))
+    Private ReadOnly bDrukarkaDodana As Boolean
 
     Public Sub New()
         NowaBaza()
+        bDrukarkaDodana = DodajDrukarkeTestowa()
         Dim oRodzaj As New SysEwiZas.SlRodzajuPrzedmiotu With {.RodzajPrzedmiotu = "KRZESŁO", .NrKST = "808", .ParagrafKST = "4210", .Jm = "SZT", .StawkaRocznaAmortyzacji = 20D}
         oRodzaj.AddNew()
         ' Messages left by forms of earlier tests would otherwise end the first dialog at once.
@@ -22,6 +24,10 @@ Public Class KsiegaInwentarzowaTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Zegar.Dispose()
+        For Each f As PrintPreviewDialog In Application.OpenForms.OfType(Of PrintPreviewDialog).ToList()
+            f.Close()
+        Next
+        If bDrukarkaDodana Then UsunDrukarkeTestowa()
     End Sub
 
     Private Sub Zegar_Tick(sender As Object, e As EventArgs) Handles Zegar.Tick
@@ -190,20 +196,13 @@ Public Class KsiegaInwentarzowaTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' Runs the stocktaking list with the given choice in its dialog and returns the list text, or
-    ''' Nothing where the machine has no printer: the list is built, but the preview cannot open.
-    ''' </summary>
+    ''' <summary>Runs the stocktaking list with the given choice in its dialog and returns the list text.</summary>
     Private Function Spis(ki As SysEwiZas.frmKsiegaInwentarzowa, krok As Action(Of SysEwiZas.frmSpisZNaturyParametry)) As String
         Dialogi.Enqueue(Sub(f)
                             krok(CType(f, SysEwiZas.frmSpisZNaturyParametry))
                             CType(f, SysEwiZas.frmSpisZNaturyParametry).tsbWykonaj.PerformClick()
                         End Sub)
-        Try
-            ki.tsbDrukujSpis.PerformClick()
-        Catch ex As Drawing.Printing.InvalidPrinterException
-            Return Nothing
-        End Try
+        ki.tsbDrukujSpis.PerformClick()
         Return CStr(GetType(SysEwiZas.frmKsiegaInwentarzowa).GetField("sDocToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ki))
     End Function
 
@@ -217,17 +216,15 @@ Public Class KsiegaInwentarzowaTests
             ki.cbxZasobyITPokaz.Checked = True
 
             Dim sSpis As String = Spis(ki, Sub(oParam) oParam.rbnJednostkaOrganizacyjna.Checked = True)
-            If sSpis IsNot Nothing Then
-                Assert.Contains("Parametry: IT = True", sSpis)
-                Assert.Contains("DRUKARKA", sSpis)
-                Assert.DoesNotContain("SZAFA", sSpis)
-            End If
+            Assert.Contains("Parametry: IT = True", sSpis)
+            Assert.Contains("DRUKARKA", sSpis)
+            Assert.DoesNotContain("SZAFA", sSpis)
 
             sSpis = Spis(ki, Sub(oParam)
                                  oParam.rbnLokalizacja.Checked = True
                                  oParam.cbxLokalizacja.Text = "POKÓJ 1"
                              End Sub)
-            If sSpis IsNot Nothing Then Assert.Contains("Parametry: Lokalizacja = 'POKÓJ 1' and IT = True", sSpis)
+            Assert.Contains("Parametry: Lokalizacja = 'POKÓJ 1' and IT = True", sSpis)
         End Using
     End Sub
 

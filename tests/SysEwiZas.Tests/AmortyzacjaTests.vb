@@ -148,7 +148,7 @@ Public Class AmortyzacjaTests
             Finally
                 If bDrukarka Then UsunDrukarkeTestowa()
             End Try
-            Dim sTekst As String = GetType(SysEwiZas.frmAmortyzacja).GetField("sDocToPrint", Flagi).GetValue(frm)
+            Dim sTekst As String = PierwszaStrona(frm)
             For Each oPodglad As PrintPreviewDialog In Application.OpenForms.OfType(Of PrintPreviewDialog).ToList
                 oPodglad.Close()
             Next

@@ -196,14 +196,14 @@ Public Class KsiegaInwentarzowaTests
         End Using
     End Sub
 
-    ''' <summary>Runs the stocktaking list with the given choice in its dialog and returns the list text.</summary>
+    ''' <summary>Runs the stocktaking list with the given choice in its dialog and returns the list text, its first page drawn.</summary>
     Private Function Spis(ki As SysEwiZas.frmKsiegaInwentarzowa, krok As Action(Of SysEwiZas.frmSpisZNaturyParametry)) As String
         Dialogi.Enqueue(Sub(f)
                             krok(CType(f, SysEwiZas.frmSpisZNaturyParametry))
                             CType(f, SysEwiZas.frmSpisZNaturyParametry).tsbWykonaj.PerformClick()
                         End Sub)
         ki.tsbDrukujSpis.PerformClick()
-        Return CStr(GetType(SysEwiZas.frmKsiegaInwentarzowa).GetField("sDocToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ki))
+        Return PierwszaStrona(ki)
     End Function
 
     <Fact>

@@ -21,6 +21,29 @@ Module Pomocnicze
         Return SysEwiZas.Globalne.sPathBazaGlowna
     End Function
 
+    ''' <summary>
+    ''' Draws the first page of the text a form's print job has built (its StringToPrint) through
+    ''' the form's PrintPage handler onto a bitmap, checks that the page is not blank and returns
+    ''' the text.
+    ''' </summary>
+    Function PierwszaStrona(oForm As Form) As String
+        Dim bf As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim sTekst As String = CStr(oForm.GetType().GetField("StringToPrint", bf).GetValue(oForm))
+        Using bmp As New Drawing.Bitmap(827, 1169), g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
+            g.Clear(Drawing.Color.White)
+            Dim e As New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(50, 60, 747, 1049), New Drawing.Rectangle(0, 0, 827, 1169), New Drawing.Printing.PageSettings)
+            oForm.GetType().GetMethod("PrintDocument1_PrintPage", bf).Invoke(oForm, {Nothing, e})
+            Dim iCzarne As Integer = 0
+            For x As Integer = 50 To 796
+                For y As Integer = 60 To 90
+                    If bmp.GetPixel(x, y).GetBrightness < 0.5 Then iCzarne += 1
+                Next
+            Next
+            Assert.True(iCzarne > 0, "Pierwsza strona jest pusta.")
+        End Using
+        Return sTekst
+    End Function
+
     Private Const DrukarkaTestowa As String = "SysEwiZasTest"
     Private ReadOnly tDruk As Type = GetType(Drawing.Printing.PrinterSettings).Assembly.GetType("System.Drawing.Printing.PrintingServicesUnix")
 

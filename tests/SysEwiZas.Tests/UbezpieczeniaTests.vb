@@ -109,7 +109,7 @@ Public Class UbezpieczeniaTests
                     d.tsbWykonaj.PerformClick()
                 End Sub)
             Assert.Equal("", sInne)
-            Dim sSpis As String = CStr(GetType(SysEwiZas.frmUbezpieczenia).GetField("sDocToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm))
+            Dim sSpis As String = PierwszaStrona(frm)
             Assert.Contains("Parametry: Lokalizacja = 'Pokój 2'", sSpis)
             Assert.Contains("|Komputer ", sSpis)
             Assert.DoesNotContain("Samochód", sSpis)

@@ -96,7 +96,7 @@ Public Class ParametryAplikacji
         msEncrypt.Write(RijnDael_.IV, 0, RijnDael_.IV.Length)
         csEncrypt = New CryptoStream(msEncrypt, RijnDael_.CreateEncryptor, CryptoStreamMode.Write)
         bwEncrypt = New BinaryWriter(csEncrypt)
-        ' BinaryWriter puts a length prefix before the UTF-8 bytes. Deszyfruj skips this prefix.
+        ' BinaryWriter puts a length prefix before the UTF-8 bytes. Deszyfruj reads it back.
         bwEncrypt.Write(sText)
         ' Writes the final padded block so that ToArray holds the complete ciphertext.
         csEncrypt.FlushFinalBlock()
@@ -121,12 +121,8 @@ Public Class ParametryAplikacji
             Dim iv(RijnDael_.IV.Length - 1) As Byte
             msDecrypt.Read(iv, 0, iv.Length)
             Dim csDecrypt As New CryptoStream(msDecrypt, RijnDael_.CreateDecryptor(RijnDael_.Key, iv), CryptoStreamMode.Read)
-            Dim fromEncrypt(ByteTekstSzyfr.Length) As Byte
-            Dim read As Integer = csDecrypt.Read(fromEncrypt, 0, fromEncrypt.Length)
+            DT = New BinaryReader(csDecrypt).ReadString()
             csDecrypt.Close()
-            ' Starts at index 1 to skip the single length-prefix byte. One prefix byte encodes
-            ' lengths of 0 to 127.
-            DT = Text.Encoding.UTF8.GetString(fromEncrypt, 1, read - 1)
         Catch ex As Exception
             MsgBox("Deszyfrowanie zakończone niepowodzeniem. " & ex.ToString(), MsgBoxStyle.Critical)
         Finally

@@ -61,83 +61,83 @@ Public Class frmEditSlJednoWartosciowe
                     ' out.
                     dvTemp = New DataView(dsEwiZas.Tables("dtPrzedmiot"), "Lokalizacja = '" + Replace(sWartoscOld, "'", "''") + "'", "Nazwa", DataViewRowState.CurrentRows)
                     If dvTemp.Count > 0 Then
+                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         For Each drvTemp In dvTemp
                             ' EndEdit commits the proposed value into the row's current version.
                             drvTemp.BeginEdit()
                             drvTemp.Item("Lokalizacja") = sWartoscNew
                             drvTemp.EndEdit()
                         Next
-                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Case "dtSlAdres"
                     dvTemp = New DataView(dsEwiZas.Tables("dtPrzedmiot"), "Adres = '" + Replace(sWartoscOld, "'", "''") + "'", "Nazwa", DataViewRowState.CurrentRows)
                     If dvTemp.Count > 0 Then
+                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         For Each drvTemp In dvTemp
                             drvTemp.BeginEdit()
                             drvTemp.Item("Adres") = sWartoscNew
                             drvTemp.EndEdit()
                         Next
-                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Case "dtSlJednostkaOrganizacyjna"
                     dvTemp = New DataView(dsEwiZas.Tables("dtPrzedmiot"), "JednostkaOrganizacyjna = '" + Replace(sWartoscOld, "'", "''") + "'", "Nazwa", DataViewRowState.CurrentRows)
                     If dvTemp.Count > 0 Then
+                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         For Each drvTemp In dvTemp
                             drvTemp.BeginEdit()
                             drvTemp.Item("JednostkaOrganizacyjna") = sWartoscNew
                             drvTemp.EndEdit()
                         Next
-                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Case "dtSlNazwiskoImie"
                     dvTemp = New DataView(dsEwiZas.Tables("dtPrzedmiot"), "NazwiskoImie = '" + Replace(sWartoscOld, "'", "''") + "'", "Nazwa", DataViewRowState.CurrentRows)
                     If dvTemp.Count > 0 Then
+                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         For Each drvTemp In dvTemp
                             drvTemp.BeginEdit()
                             drvTemp.Item("NazwiskoImie") = sWartoscNew
                             drvTemp.EndEdit()
                         Next
-                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Case "dtSlStanowisko"
                     dvTemp = New DataView(dsEwiZas.Tables("dtPrzedmiot"), "Stanowisko = '" + Replace(sWartoscOld, "'", "''") + "'", "Nazwa", DataViewRowState.CurrentRows)
                     If dvTemp.Count > 0 Then
+                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         For Each drvTemp In dvTemp
                             drvTemp.BeginEdit()
                             drvTemp.Item("Stanowisko") = sWartoscNew
                             drvTemp.EndEdit()
                         Next
-                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Case "dtSlFormaNabycja"
                     dvTemp = New DataView(dsEwiZas.Tables("dtPrzedmiot"), "FormaNabycja = '" + Replace(sWartoscOld, "'", "''") + "'", "Nazwa", DataViewRowState.CurrentRows)
                     If dvTemp.Count > 0 Then
+                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         For Each drvTemp In dvTemp
                             drvTemp.BeginEdit()
                             drvTemp.Item("FormaNabycja") = sWartoscNew
                             drvTemp.EndEdit()
                         Next
-                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Case "dtSlNazwa"
                     dvTemp = New DataView(dsEwiZas.Tables("dtPrzedmiot"), "Nazwa = '" + Replace(sWartoscOld, "'", "''") + "'", "Nazwa", DataViewRowState.CurrentRows)
                     If dvTemp.Count > 0 Then
+                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         For Each drvTemp In dvTemp
                             drvTemp.BeginEdit()
                             drvTemp.Item("Nazwa") = sWartoscNew
                             drvTemp.EndEdit()
                         Next
-                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Case "dtSlPowodLikwidacji"
                     dvTemp = New DataView(dsEwiZas.Tables("dtPrzedmiot"), "PowodLikwidacji = '" + Replace(sWartoscOld, "'", "''") + "'", "Nazwa", DataViewRowState.CurrentRows)
                     If dvTemp.Count > 0 Then
+                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         For Each drvTemp In dvTemp
                             drvTemp.BeginEdit()
                             drvTemp.Item("PowodLikwidacji") = sWartoscNew
                             drvTemp.EndEdit()
                         Next
-                        MessageBox.Show("Poprawiono " + dvTemp.Count.ToString + " wierszy w Księdze Inwentarzowej", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
             End Select
             ' Set only after a confirmed update. CellBeginEdit overwrites it on the next edit.

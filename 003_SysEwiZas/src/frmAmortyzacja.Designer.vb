@@ -357,7 +357,6 @@ Partial Class frmAmortyzacja
         resources.ApplyResources(Me.ZmianaWartosciAmortyzacjaPodwyzszenie, "ZmianaWartosciAmortyzacjaPodwyzszenie")
         Me.ZmianaWartosciAmortyzacjaPodwyzszenie.MaxInputLength = 12
         Me.ZmianaWartosciAmortyzacjaPodwyzszenie.Name = "ZmianaWartosciAmortyzacjaPodwyzszenie"
-        Me.ZmianaWartosciAmortyzacjaPodwyzszenie.ReadOnly = True
         '
         'MiesiacAmortyzacjaPodwyzszenie
         '
@@ -369,7 +368,6 @@ Partial Class frmAmortyzacja
         resources.ApplyResources(Me.MiesiacAmortyzacjaPodwyzszenie, "MiesiacAmortyzacjaPodwyzszenie")
         Me.MiesiacAmortyzacjaPodwyzszenie.MaxInputLength = 2
         Me.MiesiacAmortyzacjaPodwyzszenie.Name = "MiesiacAmortyzacjaPodwyzszenie"
-        Me.MiesiacAmortyzacjaPodwyzszenie.ReadOnly = True
         Me.MiesiacAmortyzacjaPodwyzszenie.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         '
         'RokAmortyzacjaPodwyzszenie
@@ -382,7 +380,6 @@ Partial Class frmAmortyzacja
         resources.ApplyResources(Me.RokAmortyzacjaPodwyzszenie, "RokAmortyzacjaPodwyzszenie")
         Me.RokAmortyzacjaPodwyzszenie.MaxInputLength = 4
         Me.RokAmortyzacjaPodwyzszenie.Name = "RokAmortyzacjaPodwyzszenie"
-        Me.RokAmortyzacjaPodwyzszenie.ReadOnly = True
         '
         'OpisAmortyzacjaPodwyzszenie
         '
@@ -392,7 +389,6 @@ Partial Class frmAmortyzacja
         resources.ApplyResources(Me.OpisAmortyzacjaPodwyzszenie, "OpisAmortyzacjaPodwyzszenie")
         Me.OpisAmortyzacjaPodwyzszenie.Items.AddRange(New Object() {"podwyższenie", "obniżenie"})
         Me.OpisAmortyzacjaPodwyzszenie.Name = "OpisAmortyzacjaPodwyzszenie"
-        Me.OpisAmortyzacjaPodwyzszenie.ReadOnly = True
         Me.OpisAmortyzacjaPodwyzszenie.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.OpisAmortyzacjaPodwyzszenie.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
         '

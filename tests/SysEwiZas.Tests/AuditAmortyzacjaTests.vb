@@ -1,0 +1,37 @@
+Imports SysEwiZas.Globalne
+
+''' <summary>
+''' Depreciation screen as a user meets it under Mono (jobs 24-25): values typed into the grid of value increases after Zmień.
+''' </summary>
+Public Class AuditAmortyzacjaTests
+    <Fact>
+    Public Sub Zmien_PodwyzszenieWpisaneWSiatce_WchodziDoPlanu()
+        NowaBaza()
+        Dim dt As DataTable = dsEwiZas.Tables("dtPrzedmiot")
+        Dim dr As DataRow = dt.NewRow
+        For Each dc As DataColumn In dt.Columns
+            If Not dc.AutoIncrement Then dr(dc) = If(dc.DataType Is GetType(String), "", If(dc.DataType Is GetType(Date), CObj(#12/15/2023#), Convert.ChangeType(0, dc.DataType)))
+        Next
+        For Each oPara In {Tuple.Create("SrodekTrwaly", CObj(True)), Tuple.Create("Nazwa", CObj("Komputer")), Tuple.Create("WartoscSzacunkowaOT", CObj(10000D)),
+                           Tuple.Create("StawkaRocznaAmortyzacji", CObj(20D)), Tuple.Create("RokOdAmortyzacja", CObj(2024)), Tuple.Create("MiesiacOdAmortyzacja", CObj(1))}
+            dr(oPara.Item1) = oPara.Item2
+        Next
+        dt.Rows.Add(dr)
+        Using frm As New SysEwiZas.frmAmortyzacja
+            frm.Show()
+            frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()
+            ' The user types 2000 from 1/2025 into the new row, cell by cell.
+            With frm.dgvAmortyzacjaPodwyzszenie
+                For Each oKomorka In {Tuple.Create(0, "2000"), Tuple.Create(1, "1"), Tuple.Create(2, "2025")}
+                    .CurrentCell = .Rows(0).Cells(oKomorka.Item1)
+                    Assert.True(.BeginEdit(True), "Komórka " & oKomorka.Item1 & " nie daje się edytować.")
+                    .EditingControl.Text = oKomorka.Item2
+                    .EndEdit()
+                Next
+            End With
+            frm.btnObliczAmortyzacje.PerformClick()
+            Dim dtPlan As DataTable = CType(frm.dgvAmortyzacjaOdpisy.DataSource, DataView).Table
+            Assert.Equal(12000D, CDec(dtPlan.Compute("Sum(OdpisMiesieczny)", "")))
+        End Using
+    End Sub
+End Class

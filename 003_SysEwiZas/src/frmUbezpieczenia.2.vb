@@ -130,6 +130,8 @@ Partial Public Class frmUbezpieczenia
     ''' </summary>
     Private Sub Formatownie_kontrola_Amortyzacji_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxWysokoscSkladki.Validated, tbxSumaUbezpieczenia.Validated
 
+        ' With no insured item listed the boxes stay empty: there is nothing to check.
+        If Me.BindingContext(oDVUbezpieczenia).Count = 0 Then Exit Sub
         tbxSumaUbezpieczenia.Text = Format(CDec(tbxSumaUbezpieczenia.Text), "##,###,##0.00")
         tbxWysokoscSkladki.Text = Format(CDec(tbxWysokoscSkladki.Text), "##,###,##0.00")
 
@@ -179,6 +181,8 @@ Partial Public Class frmUbezpieczenia
     ''' the invalid text stays and focus may still leave the box.
     ''' </summary>
     Private Sub mbxDataAll_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mbxDataNabycia.Validating, mbxDataOd.Validating, mbxDataDo.Validating
+        ' With no insured item listed the boxes stay empty: there is nothing to check.
+        If Me.BindingContext(oDVUbezpieczenia).Count = 0 Then Exit Sub
         Dim mbxTemp As Control = CType(sender, Control)
         Try
             Dim dTemp As Date = CDate(mbxTemp.Text)

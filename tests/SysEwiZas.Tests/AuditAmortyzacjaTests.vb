@@ -1,9 +1,21 @@
 Imports SysEwiZas.Globalne
 
 ''' <summary>
-''' Depreciation screen as a user meets it under Mono (jobs 24-25): values typed into the grid of value increases after Zmień.
+''' Depreciation screen as a user meets it under Mono (jobs 23-25): browsing a list without fixed
+''' assets, values typed into the grid of value increases after Zmień.
 ''' </summary>
 Public Class AuditAmortyzacjaTests
+    <Fact>
+    Public Sub PustaLista_KlikniecieWKwoteIDalej_NieRzucaWyjatku()
+        NowaBaza()
+        Using frm As New SysEwiZas.frmAmortyzacja
+            frm.Show()
+            frm.tbxWartoscKoncaAmortyzacji.Focus()
+            frm.dgvAmortyzacja.Focus()
+            Assert.False(frm.tbxWartoscKoncaAmortyzacji.Focused)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Zmien_PodwyzszenieWpisaneWSiatce_WchodziDoPlanu()
         NowaBaza()

@@ -207,6 +207,8 @@ Partial Public Class frmKsiegaInwentarzowa
     End Sub
 
     Private Sub tbxIlosc_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxIlosc.Validated
+        ' With no item listed and none being added the boxes stay empty: there is nothing to check.
+        If Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Count = 0 And ButtonsFiveHorizontalKI.MyDialog <> "Add" Then Exit Sub
         ' A quantity of zero or less becomes 1. It is shown with one decimal, so 3 becomes 3,0.
         If CDec(tbxIlosc.Text) <= 0 Then tbxIlosc.Text = 1
         tbxIlosc.Text = CDec(Me.tbxIlosc.Text).ToString("##,###,##0.0")

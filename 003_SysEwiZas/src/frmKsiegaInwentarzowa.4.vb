@@ -53,6 +53,8 @@ Partial Public Class frmKsiegaInwentarzowa
     ''' </summary>
     Private Sub mbxDataAll_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) _
     Handles mbxDataNabycia.Validating, mbxDataOT.Validating, mbxDataOdGwarancja.Validating, mbxDataLikwidacji.Validating
+        ' With no item listed and none being added the boxes stay empty: there is nothing to check.
+        If Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Count = 0 And ButtonsFiveHorizontalKI.MyDialog <> "Add" Then Exit Sub
         Dim mbx As Control = CType(sender, Control)
         Try
             ' The parsed value is not used; only the exception from CDate matters. CDate follows

@@ -47,4 +47,14 @@ Public Class AuditKsiegaTests
         Assert.Equal(2, SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").Select("Lokalizacja = 'POKÓJ 2'").Length)
         Assert.Contains("Poprawiono 2 wierszy w Księdze Inwentarzowej", Komunikaty)
     End Sub
+
+    <Fact>
+    Public Sub PustaKsiega_KlikniecieWIloscIDalej_NieRzucaWyjatku()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            ki.tbxIlosc.Focus()
+            ki.tbxNrSeryjny.Focus()
+            Assert.False(ki.tbxIlosc.Focused)
+        End Using
+    End Sub
 End Class

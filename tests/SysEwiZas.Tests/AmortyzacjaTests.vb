@@ -19,29 +19,8 @@ Public Class AmortyzacjaTests
 
     ''' <summary>Adds a fixed asset of 10 000 at 20 % from January 2024, every field filled.</summary>
     Private Shared Function DodajSrodekTrwaly() As DataRow
-        Dim dtPrzedmiot As DataTable = dsEwiZas.Tables("dtPrzedmiot")
-        ' The saves write a "KST" column that TworzBaze gets in another branch (issue 6).
-        If Not dtPrzedmiot.Columns.Contains("KST") Then dtPrzedmiot.Columns.Add("KST", GetType(String))
-        Dim dr As DataRow = dtPrzedmiot.NewRow
-        For Each dc As DataColumn In dtPrzedmiot.Columns
-            If dc.DataType Is GetType(String) Then
-                dr(dc) = ""
-            ElseIf dc.DataType Is GetType(DateTime) Then
-                dr(dc) = New DateTime(2023, 12, 15)
-            ElseIf Not dc.AutoIncrement Then
-                dr(dc) = Convert.ChangeType(0, dc.DataType)
-            End If
-        Next
-        dr("SrodekTrwaly") = True
-        dr("Nazwa") = "Komputer"
-        dr("KSTOpis") = "Zestawy komputerowe"
-        dr("WartoscSzacunkowaOT") = 10000D
-        dr("StawkaRocznaAmortyzacji") = 20D
-        dr("RokOdAmortyzacja") = 2024
-        dr("MiesiacOdAmortyzacja") = 1
-        dr("RodzajAmortyzacji") = "LINIOWA"
-        dtPrzedmiot.Rows.Add(dr)
-        Return dr
+        Return DodajPrzedmiot("Komputer", "SrodekTrwaly", True, "KSTOpis", "Zestawy komputerowe", "WartoscSzacunkowaOT", 10000D,
+                              "StawkaRocznaAmortyzacji", 20D, "RokOdAmortyzacja", 2024, "MiesiacOdAmortyzacja", 1, "RodzajAmortyzacji", "LINIOWA")
     End Function
 
     <Fact>

@@ -19,16 +19,8 @@ Public Class AuditAmortyzacjaTests
     <Fact>
     Public Sub Zmien_PodwyzszenieWpisaneWSiatce_WchodziDoPlanu()
         NowaBaza()
-        Dim dt As DataTable = dsEwiZas.Tables("dtPrzedmiot")
-        Dim dr As DataRow = dt.NewRow
-        For Each dc As DataColumn In dt.Columns
-            If Not dc.AutoIncrement Then dr(dc) = If(dc.DataType Is GetType(String), "", If(dc.DataType Is GetType(Date), CObj(#12/15/2023#), Convert.ChangeType(0, dc.DataType)))
-        Next
-        For Each oPara In {Tuple.Create("SrodekTrwaly", CObj(True)), Tuple.Create("Nazwa", CObj("Komputer")), Tuple.Create("WartoscSzacunkowaOT", CObj(10000D)),
-                           Tuple.Create("StawkaRocznaAmortyzacji", CObj(20D)), Tuple.Create("RokOdAmortyzacja", CObj(2024)), Tuple.Create("MiesiacOdAmortyzacja", CObj(1))}
-            dr(oPara.Item1) = oPara.Item2
-        Next
-        dt.Rows.Add(dr)
+        DodajPrzedmiot("Komputer", "SrodekTrwaly", True, "WartoscSzacunkowaOT", 10000D, "StawkaRocznaAmortyzacji", 20D,
+                       "RokOdAmortyzacja", 2024, "MiesiacOdAmortyzacja", 1)
         Using frm As New SysEwiZas.frmAmortyzacja
             frm.Show()
             frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()

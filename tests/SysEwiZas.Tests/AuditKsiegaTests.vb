@@ -10,7 +10,6 @@ Public Class AuditKsiegaTests
 
     Public Sub New()
         NowaBaza()
-        Application.DoEvents()
         Zegar.Start()
     End Sub
 

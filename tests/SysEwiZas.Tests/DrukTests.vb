@@ -16,25 +16,11 @@ Public Class DrukTests
         If bDrukarkaDodana Then UsunDrukarkeTestowa()
     End Sub
 
-    ''' <summary>Adds an item with every column filled (the forms read them with CType).</summary>
-    Private Shared Function DodajPrzedmiot(sNazwa As String) As Integer
-        Dim dt As DataTable = SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot")
-        Dim dr As DataRow = dt.NewRow
-        For Each col As DataColumn In dt.Columns
-            If col.DataType Is GetType(String) Then
-                dr(col) = ""
-            ElseIf col.DataType Is GetType(DateTime) Then
-                dr(col) = #3/5/2024#
-            ElseIf Not col.AutoIncrement Then
-                dr(col) = 0
-            End If
-        Next
-        dr("SrodekTrwaly") = True : dr("Ubezpieczony") = True : dr("Nazwa") = sNazwa
-        dr("NrKSTiNT") = "803" : dr("Pozycja") = 7 : dr("Jm") = "SZT" : dr("Ilosc") = 1
-        dr("CenaJednostkowa") = 234.5D : dr("Wartosc") = 234.5D : dr("WartoscNabyciaOT") = 234.5D
-        dr("WartoscSzacunkowaOT") = 234.5D : dr("NrOT") = "12/24" : dr("Lokalizacja") = "Pokój 12"
-        dt.Rows.Add(dr)
-        Return CInt(dr("ID"))
+    ''' <summary>Adds the item the print jobs show and returns its ID.</summary>
+    Private Shared Function DodajDoDruku(sNazwa As String) As Integer
+        Return CInt(DodajPrzedmiot(sNazwa, "SrodekTrwaly", True, "Ubezpieczony", True, "NrKSTiNT", "803", "Pozycja", 7, "Jm", "SZT", "Ilosc", 1,
+                                   "CenaJednostkowa", 234.5D, "Wartosc", 234.5D, "WartoscNabyciaOT", 234.5D, "WartoscSzacunkowaOT", 234.5D,
+                                   "NrOT", "12/24", "Lokalizacja", "Pokój 12")("ID"))
     End Function
 
     ''' <summary>Runs the job, closing its preview, and returns the first page's text.</summary>
@@ -57,7 +43,7 @@ Public Class DrukTests
 
     <Fact>
     Public Sub KartaOT_ZawieraPrzedmiotIWartosc()
-        DodajPrzedmiot("Szafa aktowa")
+        DodajDoDruku("Szafa aktowa")
         Using oKsiega As New SysEwiZas.frmKsiegaInwentarzowa
             oKsiega.Show()
             oKsiega.tbcKsiegaInwentarzowa.SelectedTab = oKsiega.tpgNabycie
@@ -70,7 +56,7 @@ Public Class DrukTests
 
     <Fact>
     Public Sub DokumentPrzeniesienia_ZawieraMiejscaZHistorii()
-        Dim iID As Integer = DodajPrzedmiot("Regał")
+        Dim iID As Integer = DodajDoDruku("Regał")
         SysEwiZas.Globalne.dsEwiZas.Tables("dtHistoria").Rows.Add(iID, #4/1/2024#, "Lokalizacja", "Pokój 12", "Pokój 3", "Anonim", "PC")
         Using oKsiega As New SysEwiZas.frmKsiegaInwentarzowa
             oKsiega.Show()

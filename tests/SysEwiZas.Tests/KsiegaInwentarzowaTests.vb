@@ -17,8 +17,6 @@ Public Class KsiegaInwentarzowaTests
         bDrukarkaDodana = DodajDrukarkeTestowa()
         Dim oRodzaj As New SysEwiZas.SlRodzajuPrzedmiotu With {.RodzajPrzedmiotu = "KRZESŁO", .NrKST = "808", .ParagrafKST = "4210", .Jm = "SZT", .StawkaRocznaAmortyzacji = 20D}
         oRodzaj.AddNew()
-        ' Messages left by forms of earlier tests would otherwise end the first dialog at once.
-        Application.DoEvents()
         Zegar.Start()
     End Sub
 

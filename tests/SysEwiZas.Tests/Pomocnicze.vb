@@ -13,12 +13,33 @@ Module Pomocnicze
 
     ''' <summary>Opens a fresh EwiZas.xml and Setup.xml in a new folder and returns the folder.</summary>
     Function NowaBaza() As String
+        ' Messages left by forms of earlier tests would otherwise end a test's first dialog at once.
+        Application.DoEvents()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
         SysEwiZas.Globalne.dsEwiZas = New DataSet
         SysEwiZas.Globalne.dsSetup = New DataSet
         SysEwiZas.Globalne.sPathBazaGlowna = NowyFolder()
         SysEwiZas.Globalne.OtworzBazyDanych()
         Return SysEwiZas.Globalne.sPathBazaGlowna
+    End Function
+
+    ''' <summary>
+    ''' Adds an item to dtPrzedmiot with every column filled ("", 2.1.2025, False or 0; the screens
+    ''' read them with CStr and CType), named sNazwa, then the given column/value pairs.
+    ''' </summary>
+    Function DodajPrzedmiot(sNazwa As String, ParamArray pola() As Object) As DataRow
+        Dim dt As DataTable = SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot")
+        Dim dr As DataRow = dt.NewRow
+        For Each oKol As DataColumn In dt.Columns
+            If oKol.AutoIncrement Then Continue For
+            dr(oKol) = If(oKol.DataType Is GetType(String), "", If(oKol.DataType Is GetType(Date), CObj(#1/2/2025#), If(oKol.DataType Is GetType(Boolean), CObj(False), CObj(0))))
+        Next
+        dr("Nazwa") = sNazwa
+        For i As Integer = 0 To pola.Length - 1 Step 2
+            dr(CStr(pola(i))) = pola(i + 1)
+        Next
+        dt.Rows.Add(dr)
+        Return dr
     End Function
 
     ''' <summary>

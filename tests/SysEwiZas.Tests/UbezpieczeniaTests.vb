@@ -10,11 +10,11 @@ Public Class UbezpieczeniaTests
     Public Sub New()
         NowaBaza()
         bDrukarkaDodana = DodajDrukarkeTestowa()
-        Przedmiot("Biurko", "RodzajPrzedmiotu", "Meble", "Ubezpieczony", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój 1", "NrSeryjny", "SN-100")
-        Przedmiot("Komputer", "RodzajPrzedmiotu", "Komputery", "Ubezpieczony", True, "IT", True, "PowodLikwidacji", "SPRZEDAŻ",
+        DodajPrzedmiot("Biurko", "RodzajPrzedmiotu", "Meble", "Ubezpieczony", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój 1", "NrSeryjny", "SN-100")
+        DodajPrzedmiot("Komputer", "RodzajPrzedmiotu", "Komputery", "Ubezpieczony", True, "IT", True, "PowodLikwidacji", "SPRZEDAŻ",
                   "Lokalizacja", "Pokój 2", "NrSeryjny", "SN-200", "NrKSTiNT", "491", "Stanowisko", "Księgowa",
                   "NazwaProducent", "Firma P", "NazwaSprzedawca", "Firma S")
-        Przedmiot("Samochód", "RodzajPrzedmiotu", "Auta", "IT", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój 2", "NrSeryjny", "SN-300")
+        DodajPrzedmiot("Samochód", "RodzajPrzedmiotu", "Auta", "IT", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój 2", "NrSeryjny", "SN-300")
         With SysEwiZas.Globalne.dsEwiZas
             .Tables("dtSlLokalizacja").Rows.Add("Pokój 2")
             .Tables("dtSlNazwa").Rows.Add("Komputer")
@@ -119,21 +119,6 @@ Public Class UbezpieczeniaTests
                 f.Dispose()
             Next
         End Try
-    End Sub
-
-    ''' <summary>Adds an item with every column filled (the screen reads them with CStr), then the given column/value pairs.</summary>
-    Private Shared Sub Przedmiot(sNazwa As String, ParamArray pola() As Object)
-        Dim dt As DataTable = SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot")
-        Dim dr As DataRow = dt.NewRow
-        For Each oKol As DataColumn In dt.Columns
-            If oKol.AutoIncrement Then Continue For
-            dr(oKol) = If(oKol.DataType Is GetType(String), "", If(oKol.DataType Is GetType(Date), CObj(#1/2/2025#), If(oKol.DataType Is GetType(Boolean), CObj(False), CObj(0))))
-        Next
-        dr("Nazwa") = sNazwa
-        For i As Integer = 0 To pola.Length - 1 Step 2
-            dr(CStr(pola(i))) = pola(i + 1)
-        Next
-        dt.Rows.Add(dr)
     End Sub
 
     Private Function Lista() As String

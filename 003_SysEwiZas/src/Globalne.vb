@@ -540,4 +540,13 @@ Module Globalne
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' A date as its box shows it. The save stores a date left empty as 01.01.0001, which CStr
+    ''' gives as "00:00:00"; that date is shown as an empty box.
+    ''' </summary>
+    Public Function TekstDaty(ByVal oData As Object) As String
+        If CDate(oData) = Nothing Then Return ""
+        Return CStr(oData)
+    End Function
+
 End Module

@@ -127,8 +127,9 @@ Partial Public Class frmAmortyzacja
                                                                                                                       tbxWartoscKoncaAmortyzacji.Validated, _
                                                                                                                       tbxStawkaRocznaAmortyzacji.Validated, _
                                                                                                                       tbxPodwyzszenieStawkiAmortyzacji.Validated
-        ' With no fixed asset listed the boxes stay empty: there is nothing to check.
-        If Me.BindingContext(oDVAmortyzacja).Count = 0 Then Exit Sub
+        ' With no fixed asset listed, or the view never shown, the boxes stay empty: there is
+        ' nothing to check.
+        If oDVAmortyzacja Is Nothing OrElse Me.BindingContext(oDVAmortyzacja).Count = 0 Then Exit Sub
         ' The annual rate is capped at 100 percent, and a negative rate increase is replaced by 1.
         If CDec(tbxStawkaRocznaAmortyzacji.Text) > 100 Then tbxStawkaRocznaAmortyzacji.Text = 100
         If CDec(tbxPodwyzszenieStawkiAmortyzacji.Text) < 0 Then tbxPodwyzszenieStawkiAmortyzacji.Text = 1
@@ -144,8 +145,8 @@ Partial Public Class frmAmortyzacja
     End Sub
 
     Private Sub mbxDataAll_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mbxDataNabycia.Validating
-        ' With no fixed asset listed the boxes stay empty: there is nothing to check.
-        If Me.BindingContext(oDVAmortyzacja).Count = 0 Then Exit Sub
+        ' An empty box is no bad date: there is nothing to check.
+        If CType(sender, MaskedTextBox).MaskedTextProvider.AssignedEditPositionCount = 0 Then Exit Sub
         Dim ctrl As Control = CType(sender, Control)
         Try
             ' The date is only parsed to check it. If the user chooses Cancel, the text is kept

@@ -201,26 +201,26 @@ Partial Public Class frmAmortyzacja
                     tbxStanowisko.Text = .Item("Stanowisko")
 
                     tbxFormaNabycja.Text = .Item("FormaNabycja")
-                    mbxDataNabycia.Text = .Item("DataNabycja")
+                    mbxDataNabycia.Text = TekstDaty(.Item("DataNabycja"))
 
                     tbxNrFaktury.Text = .Item("NrFaktury")
                     tbxParagraf.Text = .Item("Paragraf")
                     tbxPozycjaKsiegowa.Text = .Item("PozycjaKsiegowa")
 
-                    mbxDataOdGwarancja.Text = .Item("DataOdGwarancja")
+                    mbxDataOdGwarancja.Text = TekstDaty(.Item("DataOdGwarancja"))
                     cbxOkresGwarancja.Text = .Item("OkresGwarancja")
-                    lblDataDoGwarancja.Text = .Item("DataDoGwarancja")
+                    lblDataDoGwarancja.Text = TekstDaty(.Item("DataDoGwarancja"))
                     cbxRodzajGwarancja.Text = .Item("RodzajGwarancja")
 
                     tbxNrOT.Text = .Item("NrOT")
-                    mbxDataOT.Text = .Item("DataOT")
+                    mbxDataOT.Text = TekstDaty(.Item("DataOT"))
                     tbxWartoscNabyciaOT.Text = .Item("WartoscNabyciaOT")
                     tbxKosztyOT.Text = .Item("KosztyOT")
                     lblWartoscSzacunkowaOT.Text = .Item("WartoscSzacunkowaOT")
                     tbxOpisOT.Text = .Item("OpisOT")
 
                     tbxPowodLikwidacji.Text = .Item("PowodLikwidacji")
-                    mbxDataLikwidacji.Text = .Item("DataLikwidacji")
+                    mbxDataLikwidacji.Text = TekstDaty(.Item("DataLikwidacji"))
                     tbxDowodLikwidacji.Text = .Item("DowodLikwidacji")
                     tbxNrLikwidacji.Text = .Item("NrLikwidacji")
                     tbxOpisLikwidacji.Text = .Item("OpisLikwidacji")

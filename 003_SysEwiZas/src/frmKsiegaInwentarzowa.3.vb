@@ -95,6 +95,8 @@ Partial Public Class frmKsiegaInwentarzowa
             Else
             End If
         End If
+        ' A form shown with ShowDialog is not disposed on close, so it is disposed here.
+        frmSlRodzajPrzedmiotu.Dispose()
 
     End Sub
 
@@ -198,6 +200,8 @@ Partial Public Class frmKsiegaInwentarzowa
         e.Handled = True
     End Sub
     Private Sub tbxStawkaRocznaAmortyzacji_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxStawkaRocznaAmortyzacji.Validated
+        ' Until an item is shown or added the boxes are empty: there is nothing to check.
+        If lblWartosc.Text.Length = 0 Then Exit Sub
         ' The rate is capped at 100 and shown with two decimals. For example, 150 becomes 100,00
         ' and 12,5 becomes 12,50.
         If CDec(tbxStawkaRocznaAmortyzacji.Text) > 100 Then
@@ -207,8 +211,8 @@ Partial Public Class frmKsiegaInwentarzowa
     End Sub
 
     Private Sub tbxIlosc_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxIlosc.Validated
-        ' With no item listed and none being added the boxes stay empty: there is nothing to check.
-        If Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Count = 0 And ButtonsFiveHorizontalKI.MyDialog <> "Add" Then Exit Sub
+        ' Until an item is shown or added the boxes are empty: there is nothing to check.
+        If lblWartosc.Text.Length = 0 Then Exit Sub
         ' A quantity of zero or less becomes 1. It is shown with one decimal, so 3 becomes 3,0.
         If CDec(tbxIlosc.Text) <= 0 Then tbxIlosc.Text = 1
         tbxIlosc.Text = CDec(Me.tbxIlosc.Text).ToString("##,###,##0.0")

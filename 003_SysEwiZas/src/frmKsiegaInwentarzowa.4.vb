@@ -10,6 +10,8 @@ Partial Public Class frmKsiegaInwentarzowa
     ''' comparison with lblWartosc.
     ''' </summary>
     Private Sub tbxWartoscNabycia_Koszty_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxWartoscNabyciaOT.Validated, tbxKosztyOT.Validated
+        ' Until an item is shown or added the boxes are empty: there is nothing to check.
+        If lblWartosc.Text.Length = 0 Then Exit Sub
         If tbxKosztyOT.Text.Length = 0 Then tbxKosztyOT.Text = Format(0, "##,###,##0.00")
         If tbxWartoscNabyciaOT.Text.Length = 0 Then
             tbxWartoscNabyciaOT.Text = Format(0, "##,###,##0.00")
@@ -53,8 +55,8 @@ Partial Public Class frmKsiegaInwentarzowa
     ''' </summary>
     Private Sub mbxDataAll_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) _
     Handles mbxDataNabycia.Validating, mbxDataOT.Validating, mbxDataOdGwarancja.Validating, mbxDataLikwidacji.Validating
-        ' With no item listed and none being added the boxes stay empty: there is nothing to check.
-        If Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Count = 0 And ButtonsFiveHorizontalKI.MyDialog <> "Add" Then Exit Sub
+        ' An empty box is no bad date: there is nothing to check.
+        If CType(sender, MaskedTextBox).MaskedTextProvider.AssignedEditPositionCount = 0 Then Exit Sub
         Dim mbx As Control = CType(sender, Control)
         Try
             ' The parsed value is not used; only the exception from CDate matters. CDate follows
@@ -72,8 +74,9 @@ Partial Public Class frmKsiegaInwentarzowa
     End Sub
     Private Sub mbxDataOdGwarancja_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles mbxDataOdGwarancja.Validated, cbxOkresGwarancja.Validated
-        ' Only a full 10-character date is used, so an empty or partly typed mask leaves the end
-        ' date unchanged.
+        ' Only a full 10-character date is used, so a partly typed mask leaves the end date
+        ' unchanged; with no start there is no end.
+        If mbxDataOdGwarancja.MaskedTextProvider.AssignedEditPositionCount = 0 Then lblDataDoGwarancja.Text = ""
         If mbxDataOdGwarancja.Text.Length = 10 Then
             ' The warranty period is in months. CInt throws on an empty or non-numeric period.
             ' AddMonths clamps to the month's last day, so the 31st plus one month can give the

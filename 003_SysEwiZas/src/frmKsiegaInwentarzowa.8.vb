@@ -168,6 +168,8 @@ Partial Public Class frmKsiegaInwentarzowa
             Me.dgvKsiegaInwentarzowaChildren.Rows(iRow).Cells(2).Value = frm.DataRowViewMikroKsiegaInwentarzowa.Item("Pozycja").ToString
             Me.dgvKsiegaInwentarzowaChildren.Rows(iRow).Cells(3).Value = frm.DataRowViewMikroKsiegaInwentarzowa.Item("ID").ToString
         End If
+        ' A form shown with ShowDialog is not disposed on close, so it is disposed here.
+        frm.Dispose()
     End Sub
 
     Private Sub btnUsunChildenDGV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUsunChildenDGV.Click

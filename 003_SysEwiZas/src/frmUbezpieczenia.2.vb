@@ -130,8 +130,9 @@ Partial Public Class frmUbezpieczenia
     ''' </summary>
     Private Sub Formatownie_kontrola_Amortyzacji_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxWysokoscSkladki.Validated, tbxSumaUbezpieczenia.Validated
 
-        ' With no insured item listed the boxes stay empty: there is nothing to check.
-        If Me.BindingContext(oDVUbezpieczenia).Count = 0 Then Exit Sub
+        ' With no insured item listed, or the view never shown, the boxes stay empty: there is
+        ' nothing to check.
+        If oDVUbezpieczenia Is Nothing OrElse Me.BindingContext(oDVUbezpieczenia).Count = 0 Then Exit Sub
         tbxSumaUbezpieczenia.Text = Format(CDec(tbxSumaUbezpieczenia.Text), "##,###,##0.00")
         tbxWysokoscSkladki.Text = Format(CDec(tbxWysokoscSkladki.Text), "##,###,##0.00")
 
@@ -181,8 +182,8 @@ Partial Public Class frmUbezpieczenia
     ''' the invalid text stays and focus may still leave the box.
     ''' </summary>
     Private Sub mbxDataAll_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mbxDataNabycia.Validating, mbxDataOd.Validating, mbxDataDo.Validating
-        ' With no insured item listed the boxes stay empty: there is nothing to check.
-        If Me.BindingContext(oDVUbezpieczenia).Count = 0 Then Exit Sub
+        ' An empty box is no bad date: there is nothing to check.
+        If CType(sender, MaskedTextBox).MaskedTextProvider.AssignedEditPositionCount = 0 Then Exit Sub
         Dim mbxTemp As Control = CType(sender, Control)
         Try
             Dim dTemp As Date = CDate(mbxTemp.Text)
@@ -294,25 +295,25 @@ Partial Public Class frmUbezpieczenia
                 tbxStanowisko.Text = CStr(oDRV("Stanowisko"))
 
                 tbxFormaNabycja.Text = CStr(oDRV("FormaNabycja"))
-                mbxDataNabycia.Text = CStr(oDRV("DataNabycja"))
+                mbxDataNabycia.Text = TekstDaty(oDRV("DataNabycja"))
                 tbxNrFaktury.Text = CStr(oDRV("NrFaktury"))
                 tbxParagraf.Text = CStr(oDRV("Paragraf"))
                 tbxPozycjaKsiegowa.Text = CStr(oDRV("PozycjaKsiegowa"))
 
-                mbxDataOdGwarancja.Text = CStr(oDRV("DataOdGwarancja"))
+                mbxDataOdGwarancja.Text = TekstDaty(oDRV("DataOdGwarancja"))
                 cbxOkresGwarancja.Text = CStr(oDRV("OkresGwarancja"))
-                lblDataDoGwarancja.Text = CStr(oDRV("DataDoGwarancja"))
+                lblDataDoGwarancja.Text = TekstDaty(oDRV("DataDoGwarancja"))
                 cbxRodzajGwarancja.Text = CStr(oDRV("RodzajGwarancja"))
 
                 tbxNrOT.Text = CStr(oDRV("NrOT"))
-                mbxDataOT.Text = CStr(oDRV("DataOT"))
+                mbxDataOT.Text = TekstDaty(oDRV("DataOT"))
                 tbxWartoscNabyciaOT.Text = CStr(oDRV("WartoscNabyciaOT"))
                 tbxKosztyOT.Text = CStr(oDRV("KosztyOT"))
                 lblWartoscSzacunkowaOT.Text = CStr(oDRV("WartoscSzacunkowaOT"))
                 tbxOpisOT.Text = CStr(oDRV("OpisOT"))
 
                 tbxPowodLikwidacji.Text = CStr(oDRV("PowodLikwidacji"))
-                mbxDataLikwidacji.Text = CStr(oDRV("DataLikwidacji"))
+                mbxDataLikwidacji.Text = TekstDaty(oDRV("DataLikwidacji"))
                 tbxDowodLikwidacji.Text = CStr(oDRV("DowodLikwidacji"))
                 tbxNrLikwidacji.Text = CStr(oDRV("NrLikwidacji"))
                 tbxOpisLikwidacji.Text = CStr(oDRV("OpisLikwidacji"))

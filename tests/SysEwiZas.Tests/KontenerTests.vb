@@ -89,4 +89,44 @@ Public Class KontenerTests
         End Using
         Assert.Equal({False, False, True}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("IT").Equals(True)))
     End Sub
+
+    <Theory>
+    <InlineData("tsbKsiegaInwentarzowa")>
+    <InlineData("tsbAmortyzacjaSrodkowTrwalych")>
+    <InlineData("tsbUbezpieczenia")>
+    Public Sub frmKontener_ZamkniecieZJednymWidokiem_NicNiePytaIZapisujePrzedmioty(sWidok As String)
+        Dim sFolder As String = NowaBaza()
+        ' Items saved with dates left empty, as the book stores them.
+        For i As Short = 1 To 2
+            DodajPrzedmiot("BIURKO " & i, "Pozycja", i, "SrodekTrwaly", True, "Ubezpieczony", True, "DataNabycja", Date.MinValue, "DataOdGwarancja", Date.MinValue, "DataDoGwarancja", Date.MinValue, "DataLikwidacji", Date.MinValue)
+        Next
+        SysEwiZas.Globalne.dsEwiZas.WriteXml(Path.Combine(sFolder, "EwiZas.xml"), XmlWriteMode.WriteSchema)
+        Parametry(sFolder)
+        Dim Komunikaty As New List(Of String)
+        Dim oZegar As New Timer With {.Interval = 50}
+        AddHandler oZegar.Tick, Sub()
+                                    For Each oKomunikat As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                                        Komunikaty.Add(oKomunikat.Text)
+                                        oKomunikat.Close()
+                                    Next
+                                End Sub
+        ' What a handler throws while the window closes reaches the message loop's ThreadException.
+        Dim oWyjatek As Threading.ThreadExceptionEventHandler = Sub(o, ev) Komunikaty.Add(ev.Exception.ToString)
+        AddHandler Application.ThreadException, oWyjatek
+        oZegar.Start()
+        Try
+            Using oKontener As New SysEwiZas.frmKontener
+                oKontener.Show()
+                CType(oKontener.tlsGorny.Items(sWidok), ToolStripButton).PerformClick()
+                oKontener.Close()
+            End Using
+        Finally
+            oZegar.Dispose()
+            RemoveHandler Application.ThreadException, oWyjatek
+        End Try
+        Assert.Empty(Komunikaty)
+        Dim dsZapisany As New DataSet
+        dsZapisany.ReadXml(Path.Combine(sFolder, "EwiZas.xml"))
+        Assert.Equal(2, dsZapisany.Tables("dtPrzedmiot").Rows.Count)
+    End Sub
 End Class

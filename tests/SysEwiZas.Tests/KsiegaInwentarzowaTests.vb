@@ -265,6 +265,37 @@ Public Class KsiegaInwentarzowaTests
         Assert.Equal("ODSPRZEDAŻ", Wiersz(iID)("PowodLikwidacji"))
         Assert.Equal(2, Komunikaty.Count)
     End Sub
+
+    <Fact>
+    Public Sub DataWstawUsun_UsunPoczatekGwarancji_OprozniaKoniecBezPytania()
+        DodajPrzedmiot("BIURKO", "OkresGwarancja", 24S, "DataDoGwarancja", #1/2/2027#)
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Klik(ki, "btnChange")
+            ki.tbcKsiegaInwentarzowa.SelectedTab = ki.tpgNabycie
+            Dialogi.Enqueue(Sub(f) CType(f, SysEwiZas.frmDataWstawUsun).btnUsun.PerformClick())
+            ki.btnWstawDataOdGwarancja.PerformClick()
+            ki.tbxNrFaktury.Focus()
+            Assert.Equal("", ki.mbxDataOdGwarancja.Text.Trim(" "c, "."c))
+            Assert.Equal("", ki.lblDataDoGwarancja.Text)
+            Klik(ki, "btnWrite")
+        End Using
+        Assert.Empty(Komunikaty)
+        Assert.Equal(Date.MinValue, Wiersz(1)("DataDoGwarancja"))
+    End Sub
+
+    <Fact>
+    Public Sub Przedmiot_ZapisanyBezDatyLikwidacji_PokazujePustaDate()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Dodaj(ki, "BIURKO")
+        End Using
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Assert.Equal("BIURKO", ki.tbxNazwa.Text)
+            Assert.Equal("", ki.mbxDataLikwidacji.Text.Trim(" "c, "."c))
+        End Using
+    End Sub
 End Class
 
 ''' <summary>

@@ -169,8 +169,9 @@ Partial Public Class frmAmortyzacja
                         Me.dgvAmortyzacjaPodwyzszenie.DataSource = oDVAmortyzacjaPodwyzszenie.ToTable
                     Else
                         ' With no increases, the grid is unbound rather than bound to an empty
-                        ' view.
+                        ' view, and rows typed into it for another item are dropped.
                         Me.dgvAmortyzacjaPodwyzszenie.DataSource = Nothing
+                        Me.dgvAmortyzacjaPodwyzszenie.Rows.Clear()
                     End If
 
 

@@ -177,4 +177,36 @@ Public Class AuditAmortyzacjaTests
             Assert.Equal(12000D, CDec(dtPlan.Compute("Sum(OdpisMiesieczny)", "")))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PodwyzszenieZapisaneNaJednym_NieWchodziDoSiatkiAniPlanuInnego()
+        NowaBaza()
+        DodajPrzedmiot("REGAL", "SrodekTrwaly", True, "WartoscSzacunkowaOT", 5000D, "StawkaRocznaAmortyzacji", 20D,
+                       "RokOdAmortyzacja", 2024, "MiesiacOdAmortyzacja", 1)
+        Dim drSerwer As DataRow = DodajPrzedmiot("SERWER", "SrodekTrwaly", True, "WartoscSzacunkowaOT", 12000D, "StawkaRocznaAmortyzacji", 20D,
+                                                 "RokOdAmortyzacja", 2024, "MiesiacOdAmortyzacja", 1)
+        Using frm As New SysEwiZas.frmAmortyzacja
+            frm.Show()
+            ' REGAL, the first by name, gets 400 from 1/2025 typed into its grid and saved.
+            frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()
+            With frm.dgvAmortyzacjaPodwyzszenie
+                For Each oKomorka In {Tuple.Create(0, "400"), Tuple.Create(1, "1"), Tuple.Create(2, "2025")}
+                    .CurrentCell = .Rows(0).Cells(oKomorka.Item1)
+                    .BeginEdit(True)
+                    .EditingControl.Text = oKomorka.Item2
+                    .EndEdit()
+                Next
+            End With
+            frm.ButtonsFiveHorizontalAM.btnWrite.PerformClick()
+            ' Then SERWER is selected, changed and saved as it is.
+            frm.BindingContext(frm.dgvAmortyzacja.DataSource).Position = 1
+            frm.Odswierz()
+            Assert.Equal(0, frm.dgvAmortyzacjaPodwyzszenie.Rows.Count)
+            frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()
+            frm.ButtonsFiveHorizontalAM.btnWrite.PerformClick()
+        End Using
+        Dim sFiltr As String = "ID = " & drSerwer("ID").ToString
+        Assert.Empty(dsEwiZas.Tables("dtAmortyzacjaPodwyzszenie").Select(sFiltr))
+        Assert.Equal(60, dsEwiZas.Tables("dtAmortyzacjaOdpisy").Select(sFiltr & " And OdpisMiesieczny = 200").Length)
+    End Sub
 End Class

@@ -325,8 +325,8 @@ Partial Public Class frmUbezpieczenia
                     Dim oDRVTemp As DataRowView
                     For Each oDRVTemp In oDV
                         tbxDokument.Text = CStr(oDRVTemp("Dokument"))
-                        mbxDataOd.Text = CStr(oDRVTemp("DataOd"))
-                        mbxDataDo.Text = CStr(oDRVTemp("DataDo"))
+                        mbxDataOd.Text = IIf(IsDBNull(oDRVTemp("DataOd")), "", oDRVTemp("DataOd"))
+                        mbxDataDo.Text = IIf(IsDBNull(oDRVTemp("DataDo")), "", oDRVTemp("DataDo"))
                         tbxSumaUbezpieczenia.Text = Format(oDRVTemp("SumaUbezpieczenia"), "##,###,##0.00")
                         tbxWysokoscSkladki.Text = Format(oDRVTemp("WysokoscSkladki"), "##,###,##0.00")
                         tbxZakres.Text = CStr(oDRVTemp("Zakres"))
@@ -400,8 +400,8 @@ Partial Public Class frmUbezpieczenia
         oDR.BeginEdit()
         oDR("ID") = oDRVTemp("ID")
         oDR("Dokument") = tbxDokument.Text
-        oDR("DataOd") = mbxDataOd.Text
-        oDR("DataDo") = mbxDataDo.Text
+        oDR("DataOd") = IIf(mbxDataOd.MaskedTextProvider.AssignedEditPositionCount = 0, DBNull.Value, mbxDataOd.Text)
+        oDR("DataDo") = IIf(mbxDataDo.MaskedTextProvider.AssignedEditPositionCount = 0, DBNull.Value, mbxDataDo.Text)
         oDR("SumaUbezpieczenia") = tbxSumaUbezpieczenia.Text
         oDR("WysokoscSkladki") = tbxWysokoscSkladki.Text
         oDR("Zakres") = tbxZakres.Text

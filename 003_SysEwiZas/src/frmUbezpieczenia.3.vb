@@ -35,6 +35,7 @@ Partial Public Class frmUbezpieczenia
         ' The guard keeps the filter from being applied before the data set is loaded.
         If dsEwiZas.Tables.Count > 0 Then
             oDVUbezpieczenia.RowFilter = FiltrDgvUbezpieczenia.ToString
+            WypelnijKontrolki(True)
         End If
     End Sub
 
@@ -135,6 +136,7 @@ Partial Public Class frmUbezpieczenia
                 End Select
                 If dsEwiZas.Tables.Count > 0 Then
                     oDVUbezpieczenia.RowFilter = FiltrowaneDane
+                    WypelnijKontrolki(True)
                 End If
             Else
                 MessageBox.Show("Nie wprowadzono parametrów wyszukiwania.", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)

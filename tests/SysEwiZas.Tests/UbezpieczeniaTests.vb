@@ -58,6 +58,24 @@ Public Class UbezpieczeniaTests
     End Sub
 
     <Fact>
+    Public Sub Polisa_DataDoUsunieta_ZapisanaBezDatyIOdczytanaPusta()
+        frm.ButtonsFiveHorizontalUB.btnChange.PerformClick()
+        frm.tbxDokument.Text = "POL/2"
+        frm.mbxDataOd.Text = "01.01.2026"
+        frm.mbxDataDo.Text = "31.12.2026"
+        Assert.Equal("", ZDialogiem(Of SysEwiZas.frmDataWstawUsun)(AddressOf frm.btnWstawDataDo.PerformClick, Sub(d) d.btnUsun.PerformClick()))
+        frm.ButtonsFiveHorizontalUB.btnWrite.PerformClick()
+
+        Dim oPolisa As DataRow = SysEwiZas.Globalne.dsEwiZas.Tables("dtSkladkiUbezpieczenia").Select("Dokument = 'POL/2'").Single
+        Assert.True(IsDBNull(oPolisa("DataDo")))
+        Using frm2 As New SysEwiZas.frmUbezpieczenia
+            frm2.Show()
+            Assert.Equal("01.01.2026", frm2.mbxDataOd.Text)
+            Assert.Equal(0, frm2.mbxDataDo.MaskedTextProvider.AssignedEditPositionCount)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Lista_WlasneKoloryIPolaWyboruZostajaPrzyUbezpieczonych()
         Dim kolory As New Dictionary(Of Integer, String)
         AddHandler frm.dgvUbezpieczenia.CellPainting,
@@ -97,6 +115,18 @@ Public Class UbezpieczeniaTests
                 End Sub))
             Assert.Equal(oPara(0) & ": Komputer", oPara(0) & ": " & Lista())
         Next
+    End Sub
+
+    <Fact>
+    Public Sub Filtruj_ZostajeInnyPrzedmiot_ZakladkiGoPokazuja()
+        Assert.Equal("Biurko", frm.tbxNazwa.Text)
+        Assert.Equal("", ZDialogiem(Of SysEwiZas.frmFiltrujKsiegaInwentarzowa)(AddressOf frm.tsbFiltruj.PerformClick,
+            Sub(d)
+                d.cbxPole.SelectedItem = "Lokalizacja"
+                d.cbxTekst.SelectedItem = "Pokój 2"
+                d.btnOK.PerformClick()
+            End Sub))
+        Assert.Equal("Komputer", frm.tbxNazwa.Text)
     End Sub
 
     <Fact>

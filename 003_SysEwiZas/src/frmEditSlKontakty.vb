@@ -1,10 +1,8 @@
 Public Class frmEditSlKontakty
 
     Private Sub frmEditSlKontakty_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Sort is set on the table's shared DefaultView, so other controls bound to that view see
-        ' this order too.
-        Dim vSortedView As DataView = dsEwiZas.Tables("dtSlKontakty").DefaultView
-        vSortedView.Sort = "Nazwa"
+        ' A view of its own in table order, not sorted: see frmEditSlJednoWartosciowe_Load.
+        Dim vSortedView As New DataView(dsEwiZas.Tables("dtSlKontakty"))
         dgvSlKontakty.DataSource = vSortedView
     End Sub
 

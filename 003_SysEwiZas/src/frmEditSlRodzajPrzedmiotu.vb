@@ -3,8 +3,8 @@ Public Class frmEditSlRodzajPrzedmiotu
     Private Sub tsbEditSlRodzajPrzedmiotu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'podpinam dana
         Dim dv As DataView
-        dv = dsEwiZas.Tables("dtSlRodzajuPrzedmiotu").DefaultView
-        dv.Sort = "RodzajPrzedmiotu"
+        ' A view of its own in table order, not sorted: see frmEditSlJednoWartosciowe_Load.
+        dv = New DataView(dsEwiZas.Tables("dtSlRodzajuPrzedmiotu"))
 
         dgvtSlRodzajPrzedmiotu.DataSource = dv
     End Sub

@@ -317,6 +317,45 @@ Public Class AuditKsiegaTests
     End Sub
 
     <Fact>
+    Public Sub Lokalizacja_ZmianaNazwyPrzenoszacaWierszNaLiscie_PoprawiaPrzedmioty()
+        For Each sWartosc As String In {"POKÓJ 101", "POKÓJ 102"}
+            Dim oSlownik As New SysEwiZas.SlJednoWartosciowe("dtSlLokalizacja") With {.Wartosc = sWartosc}
+            oSlownik.AddNew()
+        Next
+        Dim oPrzedmiot As New SysEwiZas.Przedmiot With {.Nazwa = "BIURKO", .Pozycja = "1", .Lokalizacja = "POKÓJ 101"}
+        oPrzedmiot.AddNew()
+        Using oEdit As New SysEwiZas.frmEditSlJednoWartosciowe
+            oEdit.InitForm("dtSlLokalizacja")
+            oEdit.Show()
+            Dim dgv As DataGridView = oEdit.dgvSlownikiJednowartosciowe
+            dgv.CurrentCell = dgv.Rows(0).Cells(0)
+            dgv.BeginEdit(True)
+            dgv.EditingControl.Text = "POKÓJ 201"
+            dgv.CurrentCell = dgv.Rows(1).Cells(0)
+        End Using
+        Assert.Equal(1, SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").Select("Lokalizacja = 'POKÓJ 201'").Length)
+    End Sub
+
+    <Fact>
+    Public Sub KST_KodyWpisaneWDwaWierszeZostajaWNich()
+        Dim dtKST As DataTable = SysEwiZas.Globalne.dsEwiZas.Tables("dtSlKST")
+        dtKST.Rows.Add("101", "BUDYNKI BIUROWE")
+        dtKST.Rows.Add("802", "NARZĘDZIA")
+        Using oEdit As New SysEwiZas.frmEditSlKST
+            oEdit.Show()
+            Dim dgv As DataGridView = oEdit.dgvtSlKST
+            For i As Integer = 0 To 1
+                dgv.CurrentCell = dgv.Rows(i).Cells(0)
+                dgv.EditingControl.Text = {"491", "808"}(i)
+                dgv.CurrentCell = dgv.Rows(i).Cells(1)
+                dgv.EditingControl.Text = {"ZESPOŁY KOMPUTEROWE", "MEBLE BIUROWE"}(i)
+            Next
+            dgv.CurrentCell = dgv.Rows(0).Cells(0)
+        End Using
+        Assert.Equal({"491 ZESPOŁY KOMPUTEROWE", "808 MEBLE BIUROWE"}, dtKST.Rows.Cast(Of DataRow).Select(Function(r) r("Kod") & " " & r("Opis")))
+    End Sub
+
+    <Fact>
     Public Sub PustaKsiega_KlikniecieWIloscIDalej_NieRzucaWyjatku()
         Using ki As New SysEwiZas.frmKsiegaInwentarzowa
             ki.Show()

@@ -199,6 +199,7 @@ Partial Public Class frmAmortyzacja
         Try
             StringToPrint = sb.ToString
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            PrintDocument1.PrintController = New Printing.StandardPrintController ' without it Mono shows no page in a second preview
             ' Keeps the full report text; PrintPage consumes StringToPrint page by page and uses
             ' this copy to refill it at the end.
             sDocToPrint = StringToPrint

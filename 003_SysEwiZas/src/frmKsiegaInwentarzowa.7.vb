@@ -78,6 +78,7 @@ Partial Public Class frmKsiegaInwentarzowa
         Try
             StringToPrint = sDoc.ToString
             Me.PrintDocument1.DefaultPageSettings = PrintPageSettings
+            Me.PrintDocument1.PrintController = New Printing.StandardPrintController ' without it Mono shows no page in a second preview
             sDocToPrint = StringToPrint
 
             With PrintDocument
@@ -209,6 +210,7 @@ Partial Public Class frmKsiegaInwentarzowa
             Try
                 StringToPrint = sDoc.ToString
                 Me.PrintDocument1.DefaultPageSettings = PrintPageSettings
+                Me.PrintDocument1.PrintController = New Printing.StandardPrintController ' without it Mono shows no page in a second preview
                 sDocToPrint = StringToPrint
 
                 With PrintDocument

@@ -120,6 +120,7 @@ Partial Public Class frmKsiegaInwentarzowa
 
             ' The same PageSettings object is reused on every click, so these margins persist.
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            PrintDocument1.PrintController = New Printing.StandardPrintController ' without it Mono shows no page in a second preview
 
             ' Send the string contained in the string variable
             ' to the print document event handler.

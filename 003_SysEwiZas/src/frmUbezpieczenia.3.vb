@@ -258,6 +258,7 @@ Partial Public Class frmUbezpieczenia
         Try
             StringToPrint = oSB.ToString
             PrintDocument1.DefaultPageSettings = Me.PrintPageSettings
+            PrintDocument1.PrintController = New Printing.StandardPrintController ' without it Mono shows no page in a second preview
             sDocToPrint = StringToPrint
             With PrintPreviewDlgTest
                 .Document = PrintDocument1

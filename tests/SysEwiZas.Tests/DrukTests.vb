@@ -35,6 +35,24 @@ Public Class DrukTests
         Return Pomocnicze.PierwszaStrona(oForm)
     End Function
 
+    ''' <summary>Runs the job and returns how many pages its preview shows, closing it.</summary>
+    Private Shared Function StronyPodgladu(zadanie As Action) As Integer
+        Dim iStrony As Integer = -1
+        Using tmrZamknij As New Timer With {.Interval = 200}
+            AddHandler tmrZamknij.Tick, Sub()
+                                            For Each p As PrintPreviewDialog In Application.OpenForms.OfType(Of PrintPreviewDialog).ToList
+                                                ' Mono's preview keeps the pages it got from the document in page_infos.
+                                                p.PrintPreviewControl.Refresh()
+                                                iStrony = CType(GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(p.PrintPreviewControl), Array).Length
+                                                p.Close()
+                                            Next
+                                        End Sub
+            tmrZamknij.Start()
+            zadanie()
+        End Using
+        Return iStrony
+    End Function
+
     Private Shared Sub Zamknij(warunek As Func(Of Form, Boolean))
         For Each f As Form In Application.OpenForms.OfType(Of Form).Where(warunek).ToList
             f.Close()
@@ -51,6 +69,17 @@ Public Class DrukTests
             Assert.Contains("| Nazwa środka trwałego: Szafa aktowa ", sTekst)
             Assert.Contains("| Nr OT: 12/24 ", sTekst)
             Assert.Contains("Wartość nabycia lub wytworzenia:       234,50 zł.", sTekst)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KartaOT_DrugiPodgladTezMaStrone()
+        DodajDoDruku("Szafa aktowa")
+        Using oKsiega As New SysEwiZas.frmKsiegaInwentarzowa
+            oKsiega.Show()
+            oKsiega.tbcKsiegaInwentarzowa.SelectedTab = oKsiega.tpgNabycie
+            Assert.True(StronyPodgladu(Sub() oKsiega.btnDrukujOT.PerformClick()) > 0)
+            Assert.True(StronyPodgladu(Sub() oKsiega.btnDrukujOT.PerformClick()) > 0)
         End Using
     End Sub
 

@@ -441,8 +441,8 @@ Partial Public Class frmKsiegaInwentarzowa
             TworzDokumentSpisZNatury(sFiltr _
                                      , oParam.WyswietlKwoty _
                                      , oParam.Sortuj _
-                                     , "" _
-                                     , "")
+                                     , String.Join(", ", {oParam.Komisja1, oParam.Komisja2, oParam.Komisja3}.Where(Function(s) s <> "")) _
+                                     , String.Join(", ", {oParam.InneOsoby1, oParam.InneOsoby2, oParam.InneOsoby3}.Where(Function(s) s <> "")))
         End If
     End Sub
 

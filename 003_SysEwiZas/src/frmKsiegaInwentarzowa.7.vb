@@ -64,6 +64,8 @@ Partial Public Class frmKsiegaInwentarzowa
             End If
 
         Next
+        If Komisja <> "" Then sDoc.Append("Komisja: " & Komisja & System.Environment.NewLine)
+        If InneOsoby <> "" Then sDoc.Append("Inne osoby: " & InneOsoby & System.Environment.NewLine)
 
         'printDocument
         Dim PrintDocument As New PrintPreviewDialog

@@ -200,7 +200,8 @@ Partial Public Class frmUbezpieczenia
             ElseIf dlg.NazwiskoImie.Length > 0 Then
                 Filtruj = "NazwiskoImie = '" & dlg.NazwiskoImie & "'"
             End If
-            TworzDokumentSpisZNatury(Filtruj, dlg.WyswietlKwoty, "", "")
+            TworzDokumentSpisZNatury(Filtruj, dlg.WyswietlKwoty, String.Join(", ", {dlg.Komisja1, dlg.Komisja2, dlg.Komisja3}.Where(Function(s) s <> "")), _
+                                     String.Join(", ", {dlg.InneOsoby1, dlg.InneOsoby2, dlg.InneOsoby3}.Where(Function(s) s <> "")))
         End If
     End Sub
 
@@ -245,6 +246,8 @@ Partial Public Class frmUbezpieczenia
             oSB.Append(Wiersz)
             oSB.Append("".PadRight(102, "-"c) & Environment.NewLine)
         Next
+        If Komisja <> "" Then oSB.Append("Komisja: " & Komisja & Environment.NewLine)
+        If InneOsoby <> "" Then oSB.Append("Inne osoby: " & InneOsoby & Environment.NewLine)
 
         PrintPreviewDlgTest = New PrintPreviewDialog
         With PrintPageSettings

@@ -227,6 +227,19 @@ Public Class KsiegaInwentarzowaTests
     End Sub
 
     <Fact>
+    Public Sub SpisZNatury_KonczySieKomisjaIInnymiOsobami()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Dim sSpis As String = Spis(ki, Sub(oParam)
+                                               oParam.tbxKomisja1.Text = "Jan Nowak"
+                                               oParam.tbxKomisja3.Text = "Ewa Lis"
+                                               oParam.tbxInneOsoby2.Text = "Adam Kot"
+                                           End Sub)
+            Assert.EndsWith("Komisja: Jan Nowak, Ewa Lis" & Environment.NewLine & "Inne osoby: Adam Kot" & Environment.NewLine, sSpis)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NowyRodzajPrzedmiotu_BezNazwyNicNieUstawia()
         Using ki As New SysEwiZas.frmKsiegaInwentarzowa
             ki.Show()

@@ -64,6 +64,8 @@ Partial Public Class frmKsiegaInwentarzowa
             End If
 
         Next
+        If Komisja <> "" Then sDoc.Append("Komisja: " & Komisja & System.Environment.NewLine)
+        If InneOsoby <> "" Then sDoc.Append("Inne osoby: " & InneOsoby & System.Environment.NewLine)
 
         'printDocument
         Dim PrintDocument As New PrintPreviewDialog
@@ -78,6 +80,7 @@ Partial Public Class frmKsiegaInwentarzowa
         Try
             StringToPrint = sDoc.ToString
             Me.PrintDocument1.DefaultPageSettings = PrintPageSettings
+            Me.PrintDocument1.PrintController = New Printing.StandardPrintController ' without it Mono shows no page in a second preview
             sDocToPrint = StringToPrint
 
             With PrintDocument
@@ -209,6 +212,7 @@ Partial Public Class frmKsiegaInwentarzowa
             Try
                 StringToPrint = sDoc.ToString
                 Me.PrintDocument1.DefaultPageSettings = PrintPageSettings
+                Me.PrintDocument1.PrintController = New Printing.StandardPrintController ' without it Mono shows no page in a second preview
                 sDocToPrint = StringToPrint
 
                 With PrintDocument

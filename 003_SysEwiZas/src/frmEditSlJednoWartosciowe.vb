@@ -11,9 +11,7 @@ Public Class frmEditSlJednoWartosciowe
             MessageBox.Show("Nie zdefinowano słownika jednowartosciowego", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
-        ' The grid gets a view of its own in table order: under Mono a grid on a view sorted by the
-        ' column being edited fails once the edited row moves.
-        Dim vSortedView As New DataView(dsEwiZas.Tables(sTablica))
+        Dim vSortedView As DataView = WidokSlownika(dgvSlownikiJednowartosciowe, dsEwiZas.Tables(sTablica))
         dgvSlownikiJednowartosciowe.DataSource = vSortedView
     End Sub
 

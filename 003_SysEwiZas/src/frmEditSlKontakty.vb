@@ -1,8 +1,7 @@
 Public Class frmEditSlKontakty
 
     Private Sub frmEditSlKontakty_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' A view of its own in table order, not sorted: see frmEditSlJednoWartosciowe_Load.
-        Dim vSortedView As New DataView(dsEwiZas.Tables("dtSlKontakty"))
+        Dim vSortedView As DataView = WidokSlownika(dgvSlKontakty, dsEwiZas.Tables("dtSlKontakty"))
         dgvSlKontakty.DataSource = vSortedView
     End Sub
 

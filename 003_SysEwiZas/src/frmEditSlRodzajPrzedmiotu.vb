@@ -3,8 +3,7 @@ Public Class frmEditSlRodzajPrzedmiotu
     Private Sub tsbEditSlRodzajPrzedmiotu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'podpinam dana
         Dim dv As DataView
-        ' A view of its own in table order, not sorted: see frmEditSlJednoWartosciowe_Load.
-        dv = New DataView(dsEwiZas.Tables("dtSlRodzajuPrzedmiotu"))
+        dv = WidokSlownika(dgvtSlRodzajPrzedmiotu, dsEwiZas.Tables("dtSlRodzajuPrzedmiotu"))
 
         dgvtSlRodzajPrzedmiotu.DataSource = dv
     End Sub

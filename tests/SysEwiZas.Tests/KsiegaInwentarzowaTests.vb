@@ -381,20 +381,21 @@ Public Class AuditKsiegaTests
     End Sub
 
     <Fact>
-    Public Sub KST_KodyWpisaneWDwaWierszeZostajaWNich()
+    Public Sub KST_DwaKodyDopisaneWEdytorze_ZostajaJakWpisane()
         Dim dtKST As DataTable = SysEwiZas.Globalne.dsEwiZas.Tables("dtSlKST")
-        dtKST.Rows.Add("101", "BUDYNKI BIUROWE")
-        dtKST.Rows.Add("802", "NARZĘDZIA")
         Using oEdit As New SysEwiZas.frmEditSlKST
             oEdit.Show()
             Dim dgv As DataGridView = oEdit.dgvtSlKST
-            For i As Integer = 0 To 1
-                dgv.CurrentCell = dgv.Rows(i).Cells(0)
-                dgv.EditingControl.Text = {"491", "808"}(i)
-                dgv.CurrentCell = dgv.Rows(i).Cells(1)
-                dgv.EditingControl.Text = {"ZESPOŁY KOMPUTEROWE", "MEBLE BIUROWE"}(i)
+            ' As typed: a code, Tab, its description, then on into the row below for the next one.
+            For Each oKod In {Tuple.Create("491", "ZESPOŁY KOMPUTEROWE"), Tuple.Create("808", "MEBLE BIUROWE")}
+                Dim iWiersz As Integer = dgv.Rows.Count - 1
+                dgv.CurrentCell = dgv.Rows(iWiersz).Cells(0)
+                dgv.EditingControl.Text = oKod.Item1
+                dgv.CurrentCell = dgv.Rows(iWiersz).Cells(1)
+                dgv.EditingControl.Text = oKod.Item2
             Next
             dgv.CurrentCell = dgv.Rows(0).Cells(0)
+            oEdit.Close()
         End Using
         Assert.Equal({"491 ZESPOŁY KOMPUTEROWE", "808 MEBLE BIUROWE"}, dtKST.Rows.Cast(Of DataRow).Select(Function(r) r("Kod") & " " & r("Opis")))
     End Sub

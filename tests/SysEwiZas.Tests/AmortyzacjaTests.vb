@@ -144,6 +144,18 @@ End Class
 ''' assets, values typed into the grid of value increases after Zmień.
 ''' </summary>
 Public Class AuditAmortyzacjaTests
+    ''' <summary>The user types an increase into the first row of the increases grid, cell by cell.</summary>
+    Private Shared Sub WpiszPodwyzszenie(frm As SysEwiZas.frmAmortyzacja, ParamArray sKomorki() As String)
+        With frm.dgvAmortyzacjaPodwyzszenie
+            For i As Integer = 0 To sKomorki.Length - 1
+                .CurrentCell = .Rows(0).Cells(i)
+                Assert.True(.BeginEdit(True), "Komórka " & i & " nie daje się edytować.")
+                .EditingControl.Text = sKomorki(i)
+                .EndEdit()
+            Next
+        End With
+    End Sub
+
     <Fact>
     Public Sub PustaLista_KlikniecieWKwoteIDalej_NieRzucaWyjatku()
         NowaBaza()
@@ -163,15 +175,7 @@ Public Class AuditAmortyzacjaTests
         Using frm As New SysEwiZas.frmAmortyzacja
             frm.Show()
             frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()
-            ' The user types 2000 from 1/2025 into the new row, cell by cell.
-            With frm.dgvAmortyzacjaPodwyzszenie
-                For Each oKomorka In {Tuple.Create(0, "2000"), Tuple.Create(1, "1"), Tuple.Create(2, "2025")}
-                    .CurrentCell = .Rows(0).Cells(oKomorka.Item1)
-                    Assert.True(.BeginEdit(True), "Komórka " & oKomorka.Item1 & " nie daje się edytować.")
-                    .EditingControl.Text = oKomorka.Item2
-                    .EndEdit()
-                Next
-            End With
+            WpiszPodwyzszenie(frm, "2000", "1", "2025")
             frm.btnObliczAmortyzacje.PerformClick()
             Dim dtPlan As DataTable = CType(frm.dgvAmortyzacjaOdpisy.DataSource, DataView).Table
             Assert.Equal(12000D, CDec(dtPlan.Compute("Sum(OdpisMiesieczny)", "")))
@@ -189,14 +193,7 @@ Public Class AuditAmortyzacjaTests
             frm.Show()
             ' REGAL, the first by name, gets 400 from 1/2025 typed into its grid and saved.
             frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()
-            With frm.dgvAmortyzacjaPodwyzszenie
-                For Each oKomorka In {Tuple.Create(0, "400"), Tuple.Create(1, "1"), Tuple.Create(2, "2025")}
-                    .CurrentCell = .Rows(0).Cells(oKomorka.Item1)
-                    .BeginEdit(True)
-                    .EditingControl.Text = oKomorka.Item2
-                    .EndEdit()
-                Next
-            End With
+            WpiszPodwyzszenie(frm, "400", "1", "2025")
             frm.ButtonsFiveHorizontalAM.btnWrite.PerformClick()
             ' Then SERWER is selected, changed and saved as it is.
             frm.BindingContext(frm.dgvAmortyzacja.DataSource).Position = 1

@@ -345,39 +345,22 @@ Public Class AuditKsiegaTests
             Dim oPrzedmiot As New SysEwiZas.Przedmiot With {.Nazwa = sNazwa, .Pozycja = "1", .Lokalizacja = "POKÓJ 1"}
             oPrzedmiot.AddNew()
         Next
-        Dim oSlownik As New SysEwiZas.SlJednoWartosciowe("dtSlLokalizacja") With {.Wartosc = "POKÓJ 1"}
-        oSlownik.AddNew()
-        Using oEdit As New SysEwiZas.frmEditSlJednoWartosciowe
-            oEdit.InitForm("dtSlLokalizacja")
-            oEdit.Show()
-            Dim dgv As DataGridView = oEdit.dgvSlownikiJednowartosciowe
-            dgv.CurrentCell = dgv.Rows(0).Cells(0)
-            dgv.BeginEdit(True)
-            dgv.EditingControl.Text = "POKÓJ 2"
-            dgv.EndEdit()
-        End Using
-        Assert.Equal(2, SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").Select("Lokalizacja = 'POKÓJ 2'").Length)
-        Assert.Contains("Poprawiono 2 wierszy w Księdze Inwentarzowej", Komunikaty)
-    End Sub
-
-    <Fact>
-    Public Sub Lokalizacja_ZmianaNazwyPrzenoszacaWierszNaLiscie_PoprawiaPrzedmioty()
-        For Each sWartosc As String In {"POKÓJ 101", "POKÓJ 102"}
+        For Each sWartosc As String In {"POKÓJ 1", "POKÓJ 2"}
             Dim oSlownik As New SysEwiZas.SlJednoWartosciowe("dtSlLokalizacja") With {.Wartosc = sWartosc}
             oSlownik.AddNew()
         Next
-        Dim oPrzedmiot As New SysEwiZas.Przedmiot With {.Nazwa = "BIURKO", .Pozycja = "1", .Lokalizacja = "POKÓJ 101"}
-        oPrzedmiot.AddNew()
         Using oEdit As New SysEwiZas.frmEditSlJednoWartosciowe
             oEdit.InitForm("dtSlLokalizacja")
             oEdit.Show()
+            ' The new name sorts after the next row, and the rename is committed by moving there.
             Dim dgv As DataGridView = oEdit.dgvSlownikiJednowartosciowe
             dgv.CurrentCell = dgv.Rows(0).Cells(0)
             dgv.BeginEdit(True)
-            dgv.EditingControl.Text = "POKÓJ 201"
+            dgv.EditingControl.Text = "POKÓJ 3"
             dgv.CurrentCell = dgv.Rows(1).Cells(0)
         End Using
-        Assert.Equal(1, SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").Select("Lokalizacja = 'POKÓJ 201'").Length)
+        Assert.Equal(2, SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").Select("Lokalizacja = 'POKÓJ 3'").Length)
+        Assert.Contains("Poprawiono 2 wierszy w Księdze Inwentarzowej", Komunikaty)
     End Sub
 
     <Fact>

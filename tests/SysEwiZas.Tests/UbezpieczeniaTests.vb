@@ -114,19 +114,9 @@ Public Class UbezpieczeniaTests
                     d.btnOK.PerformClick()
                 End Sub))
             Assert.Equal(oPara(0) & ": Komputer", oPara(0) & ": " & Lista())
+            ' The tabs follow the list to the one item left.
+            Assert.Equal(oPara(0) & ": Komputer", oPara(0) & ": " & frm.tbxNazwa.Text)
         Next
-    End Sub
-
-    <Fact>
-    Public Sub Filtruj_ZostajeInnyPrzedmiot_ZakladkiGoPokazuja()
-        Assert.Equal("Biurko", frm.tbxNazwa.Text)
-        Assert.Equal("", ZDialogiem(Of SysEwiZas.frmFiltrujKsiegaInwentarzowa)(AddressOf frm.tsbFiltruj.PerformClick,
-            Sub(d)
-                d.cbxPole.SelectedItem = "Lokalizacja"
-                d.cbxTekst.SelectedItem = "Pokój 2"
-                d.btnOK.PerformClick()
-            End Sub))
-        Assert.Equal("Komputer", frm.tbxNazwa.Text)
     End Sub
 
     <Fact>

@@ -554,7 +554,7 @@ Module Globalne
     ''' on a view sorted by the column being edited fails once the edited row moves, and the grid's
     ''' own row for new entries loses what is typed into it and leaves empty rows. So the list is
     ''' not sorted, it ends with an empty row of the table, a value typed into the last row adds
-    ''' the next one, and the rows left empty go when the editor closes.
+    ''' the next one, and when the editor closes what is typed is kept and the rows left empty go.
     ''' </summary>
     Public Function WidokSlownika(ByVal dgv As DataGridView, ByVal dt As DataTable) As DataView
         dgv.AllowUserToAddRows = False
@@ -565,11 +565,13 @@ Module Globalne
         AddHandler dgv.CellEndEdit, Sub(sender As Object, e As DataGridViewCellEventArgs)
                                         If e.RowIndex = dgv.Rows.Count - 1 AndAlso Convert.ToString(dgv(e.ColumnIndex, e.RowIndex).Value) <> "" Then dt.Rows.Add()
                                     End Sub
-        AddHandler dgv.FindForm.FormClosed, Sub()
-                                                For Each dr As DataRow In dt.Rows.Cast(Of DataRow).Where(Function(r) r.ItemArray.All(Function(o) Convert.ToString(o) = "")).ToList()
-                                                    dt.Rows.Remove(dr)
-                                                Next
-                                            End Sub
+        AddHandler dgv.FindForm.FormClosing, Sub()
+                                                 dgv.EndEdit()
+                                                 For Each dr As DataRow In dt.Rows.Cast(Of DataRow).ToList()
+                                                     dr.EndEdit()
+                                                     If dr.ItemArray.All(Function(o) Convert.ToString(o) = "") Then dt.Rows.Remove(dr)
+                                                 Next
+                                             End Sub
         Return New DataView(dt)
     End Function
 

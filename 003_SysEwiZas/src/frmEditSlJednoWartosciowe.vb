@@ -42,8 +42,9 @@ Public Class frmEditSlJednoWartosciowe
         Dim sWartoscNew As String = dgv.Item(e.ColumnIndex, e.RowIndex).Value.ToString
         Dim dvTemp As DataView
         Dim drvTemp As DataRowView
-        ' An emptied cell or an unchanged value asks nothing and changes no inventory record.
-        If sWartoscNew.Length <= 0 Then
+        ' An emptied cell, a new value or an unchanged value asks nothing and changes no inventory
+        ' record.
+        If sWartoscNew.Length <= 0 Or sWartoscOld.Length <= 0 Then
             Exit Sub
         ElseIf sWartoscOld = sWartoscNew Then
             Exit Sub

@@ -47,6 +47,11 @@ Public Class frmKontener
   End Sub
 
   Private Sub frmKontener_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    ' Windows still open, such as the dictionary editors, close first: an editor keeps what was
+    ' typed and drops its empty rows as it closes.
+    For Each oOkno As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot Me AndAlso f.MdiParent Is Nothing).ToList()
+      oOkno.Close()
+    Next
     '#F.I/18 - dodaj strukturę bazy i ich zapisanie
     dsEwiZas.AcceptChanges()
     ' The main file is written before the archive, so a failure while archiving does not undo this

@@ -118,6 +118,8 @@ Public Class KontenerTests
             Using oKontener As New SysEwiZas.frmKontener
                 oKontener.Show()
                 CType(oKontener.tlsGorny.Items(sWidok), ToolStripButton).PerformClick()
+                ' A dictionary editor left open keeps an empty row for a new entry.
+                Call New SysEwiZas.frmEditSlKST().Show()
                 oKontener.Close()
             End Using
         Finally
@@ -128,5 +130,6 @@ Public Class KontenerTests
         Dim dsZapisany As New DataSet
         dsZapisany.ReadXml(Path.Combine(sFolder, "EwiZas.xml"))
         Assert.Equal(2, dsZapisany.Tables("dtPrzedmiot").Rows.Count)
+        Assert.Empty(dsZapisany.Tables("dtSlKST").Rows)
     End Sub
 End Class

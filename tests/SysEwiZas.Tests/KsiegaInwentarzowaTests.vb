@@ -341,8 +341,8 @@ Public Class AuditKsiegaTests
 
     <Fact>
     Public Sub Lokalizacja_ZmianaNazwyWSlownikuPodajeLiczbePoprawionychPrzedmiotow()
-        For Each sNazwa As String In {"BIURKO", "SZAFA"}
-            Dim oPrzedmiot As New SysEwiZas.Przedmiot With {.Nazwa = sNazwa, .Pozycja = "1", .Lokalizacja = "POKÓJ 1"}
+        For Each sNazwa As String In {"BIURKO", "SZAFA", "KRZESŁO"}
+            Dim oPrzedmiot As New SysEwiZas.Przedmiot With {.Nazwa = sNazwa, .Pozycja = "1", .Lokalizacja = If(sNazwa = "KRZESŁO", "", "POKÓJ 1")}
             oPrzedmiot.AddNew()
         Next
         For Each sWartosc As String In {"POKÓJ 1", "POKÓJ 2"}
@@ -358,8 +358,14 @@ Public Class AuditKsiegaTests
             dgv.BeginEdit(True)
             dgv.EditingControl.Text = "POKÓJ 3"
             dgv.CurrentCell = dgv.Rows(1).Cells(0)
+            ' A value added in the empty last row renames nothing.
+            dgv.CurrentCell = dgv.Rows(dgv.Rows.Count - 1).Cells(0)
+            dgv.BeginEdit(True)
+            dgv.EditingControl.Text = "POKÓJ 4"
+            dgv.CurrentCell = dgv.Rows(0).Cells(0)
         End Using
         Assert.Equal(2, SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").Select("Lokalizacja = 'POKÓJ 3'").Length)
+        Assert.Single(SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").Select("Lokalizacja = ''"))
         Assert.Contains("Poprawiono 2 wierszy w Księdze Inwentarzowej", Komunikaty)
     End Sub
 

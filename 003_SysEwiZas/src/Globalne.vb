@@ -541,11 +541,11 @@ Module Globalne
 #End Region
 
     ''' <summary>
-    ''' A date as its box shows it. The save stores a date left empty as 01.01.0001, which CStr
-    ''' gives as "00:00:00"; that date is shown as an empty box.
+    ''' A date as its box shows it. An item saved with a date left empty stores 01.01.0001, which
+    ''' CStr gives as "00:00:00", and a policy stores no date at all; both are shown as an empty box.
     ''' </summary>
     Public Function TekstDaty(ByVal oData As Object) As String
-        If CDate(oData) = Nothing Then Return ""
+        If IsDBNull(oData) OrElse CDate(oData) = Nothing Then Return ""
         Return CStr(oData)
     End Function
 

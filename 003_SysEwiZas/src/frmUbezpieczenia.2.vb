@@ -326,8 +326,8 @@ Partial Public Class frmUbezpieczenia
                     Dim oDRVTemp As DataRowView
                     For Each oDRVTemp In oDV
                         tbxDokument.Text = CStr(oDRVTemp("Dokument"))
-                        mbxDataOd.Text = IIf(IsDBNull(oDRVTemp("DataOd")), "", oDRVTemp("DataOd"))
-                        mbxDataDo.Text = IIf(IsDBNull(oDRVTemp("DataDo")), "", oDRVTemp("DataDo"))
+                        mbxDataOd.Text = TekstDaty(oDRVTemp("DataOd"))
+                        mbxDataDo.Text = TekstDaty(oDRVTemp("DataDo"))
                         tbxSumaUbezpieczenia.Text = Format(oDRVTemp("SumaUbezpieczenia"), "##,###,##0.00")
                         tbxWysokoscSkladki.Text = Format(oDRVTemp("WysokoscSkladki"), "##,###,##0.00")
                         tbxZakres.Text = CStr(oDRVTemp("Zakres"))

@@ -127,9 +127,8 @@ Partial Public Class frmAmortyzacja
                                                                                                                       tbxWartoscKoncaAmortyzacji.Validated, _
                                                                                                                       tbxStawkaRocznaAmortyzacji.Validated, _
                                                                                                                       tbxPodwyzszenieStawkiAmortyzacji.Validated
-        ' With no fixed asset listed, or the view never shown, the boxes stay empty: there is
-        ' nothing to check.
-        If oDVAmortyzacja Is Nothing OrElse Me.BindingContext(oDVAmortyzacja).Count = 0 Then Exit Sub
+        ' Until an item is shown the boxes are empty: there is nothing to check.
+        If lblWartoscSzacunkowaOT.Text.Length = 0 Then Exit Sub
         ' The annual rate is capped at 100 percent, and a negative rate increase is replaced by 1.
         If CDec(tbxStawkaRocznaAmortyzacji.Text) > 100 Then tbxStawkaRocznaAmortyzacji.Text = 100
         If CDec(tbxPodwyzszenieStawkiAmortyzacji.Text) < 0 Then tbxPodwyzszenieStawkiAmortyzacji.Text = 1

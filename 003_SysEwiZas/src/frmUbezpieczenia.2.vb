@@ -130,9 +130,8 @@ Partial Public Class frmUbezpieczenia
     ''' </summary>
     Private Sub Formatownie_kontrola_Amortyzacji_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxWysokoscSkladki.Validated, tbxSumaUbezpieczenia.Validated
 
-        ' With no insured item listed, or the view never shown, the boxes stay empty: there is
-        ' nothing to check.
-        If oDVUbezpieczenia Is Nothing OrElse Me.BindingContext(oDVUbezpieczenia).Count = 0 Then Exit Sub
+        ' Until an item is shown the boxes are empty: there is nothing to check.
+        If lblWartoscSzacunkowaOT.Text.Length = 0 Then Exit Sub
         tbxSumaUbezpieczenia.Text = Format(CDec(tbxSumaUbezpieczenia.Text), "##,###,##0.00")
         tbxWysokoscSkladki.Text = Format(CDec(tbxWysokoscSkladki.Text), "##,###,##0.00")
 

@@ -102,6 +102,47 @@ Public Class KontenerTests
         Next
         SysEwiZas.Globalne.dsEwiZas.WriteXml(Path.Combine(sFolder, "EwiZas.xml"), XmlWriteMode.WriteSchema)
         Parametry(sFolder)
+        Dim Komunikaty As List(Of String) = KomunikatyPodczas(Sub()
+                                                                  Using oKontener As New SysEwiZas.frmKontener
+                                                                      oKontener.Show()
+                                                                      CType(oKontener.tlsGorny.Items(sWidok), ToolStripButton).PerformClick()
+                                                                      ' A dictionary editor left open keeps an empty row for a new entry.
+                                                                      Call New SysEwiZas.frmEditSlKST().Show()
+                                                                      oKontener.Close()
+                                                                  End Using
+                                                              End Sub)
+        Assert.Empty(Komunikaty)
+        Dim dsZapisany As New DataSet
+        dsZapisany.ReadXml(Path.Combine(sFolder, "EwiZas.xml"))
+        Assert.Equal(2, dsZapisany.Tables("dtPrzedmiot").Rows.Count)
+        Assert.Empty(dsZapisany.Tables("dtSlKST").Rows)
+    End Sub
+
+    <Fact>
+    Public Sub frmKontener_WidokiPokazaneNaPustejLiscieIPrzedmiotDodany_ZamkniecieNicNieRzuca()
+        Dim sFolder As String = NowyFolder()
+        Parametry(sFolder)
+        Dim Komunikaty As List(Of String) = KomunikatyPodczas(Sub()
+                                                                  Using oKontener As New SysEwiZas.frmKontener
+                                                                      oKontener.Show()
+                                                                      oKontener.tsbAmortyzacjaSrodkowTrwalych.PerformClick()
+                                                                      oKontener.tsbUbezpieczenia.PerformClick()
+                                                                      DodajPrzedmiot("SERWER", "Pozycja", 1S, "SrodekTrwaly", True, "Ubezpieczony", True, "WartoscSzacunkowaOT", 3500D)
+                                                                      oKontener.Close()
+                                                                  End Using
+                                                              End Sub)
+        Assert.Empty(Komunikaty)
+        Dim dsZapisany As New DataSet
+        dsZapisany.ReadXml(Path.Combine(sFolder, "EwiZas.xml"))
+        Assert.Equal("SERWER", dsZapisany.Tables("dtPrzedmiot").Rows(0)("Nazwa"))
+    End Sub
+
+    ''' <summary>
+    ''' Runs a step and returns the captions of the message boxes it opened (a timer closes them)
+    ''' and what its handlers threw into the message loop's ThreadException, as they do while a
+    ''' window closes.
+    ''' </summary>
+    Private Shared Function KomunikatyPodczas(oKrok As Action) As List(Of String)
         Dim Komunikaty As New List(Of String)
         Dim oZegar As New Timer With {.Interval = 50}
         AddHandler oZegar.Tick, Sub()
@@ -110,26 +151,15 @@ Public Class KontenerTests
                                         oKomunikat.Close()
                                     Next
                                 End Sub
-        ' What a handler throws while the window closes reaches the message loop's ThreadException.
         Dim oWyjatek As Threading.ThreadExceptionEventHandler = Sub(o, ev) Komunikaty.Add(ev.Exception.ToString)
         AddHandler Application.ThreadException, oWyjatek
         oZegar.Start()
         Try
-            Using oKontener As New SysEwiZas.frmKontener
-                oKontener.Show()
-                CType(oKontener.tlsGorny.Items(sWidok), ToolStripButton).PerformClick()
-                ' A dictionary editor left open keeps an empty row for a new entry.
-                Call New SysEwiZas.frmEditSlKST().Show()
-                oKontener.Close()
-            End Using
+            oKrok()
         Finally
             oZegar.Dispose()
             RemoveHandler Application.ThreadException, oWyjatek
         End Try
-        Assert.Empty(Komunikaty)
-        Dim dsZapisany As New DataSet
-        dsZapisany.ReadXml(Path.Combine(sFolder, "EwiZas.xml"))
-        Assert.Equal(2, dsZapisany.Tables("dtPrzedmiot").Rows.Count)
-        Assert.Empty(dsZapisany.Tables("dtSlKST").Rows)
-    End Sub
+        Return Komunikaty
+    End Function
 End Class

@@ -561,6 +561,9 @@ Module Globalne
         For Each oKolumna As DataGridViewColumn In dgv.Columns
             oKolumna.SortMode = DataGridViewColumnSortMode.NotSortable
         Next
+        ' The screens' lists, on the table's default view, leave the empty rows out: a list under
+        ' Mono 6.8 that sees a row removed may keep it, and reading it then throws.
+        dt.DefaultView.RowFilter = String.Join(" OR ", dt.Columns.Cast(Of DataColumn).Select(Function(c) "[" & c.ColumnName & "] <> ''"))
         dt.Rows.Add()
         AddHandler dgv.CellEndEdit, Sub(sender As Object, e As DataGridViewCellEventArgs)
                                         If e.RowIndex = dgv.Rows.Count - 1 AndAlso Convert.ToString(dgv(e.ColumnIndex, e.RowIndex).Value) <> "" Then dt.Rows.Add()

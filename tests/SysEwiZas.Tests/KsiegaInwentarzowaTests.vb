@@ -309,6 +309,33 @@ Public Class KsiegaInwentarzowaTests
             Assert.Equal("", ki.mbxDataLikwidacji.Text.Trim(" "c, "."c))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RodzajDopisanyWEdytorze_PoZamknieciuDodajGoWybiera()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Dodaj(ki, "KRZESŁO")
+            Using oEdit As New SysEwiZas.frmEditSlRodzajPrzedmiotu
+                oEdit.Show()
+                Dim dgv As DataGridView = oEdit.dgvtSlRodzajPrzedmiotu
+                Dim iWiersz As Integer = dgv.Rows.Count - 1
+                dgv.CurrentCell = dgv.Rows(iWiersz).Cells(0)
+                dgv.EditingControl.Text = "DRUKARKA"
+                dgv.CurrentCell = dgv.Rows(iWiersz).Cells(1)
+                dgv.EditingControl.Text = "491"
+                dgv.CurrentCell = dgv.Rows(0).Cells(0)
+                oEdit.Close()
+            End Using
+            Klik(ki, "btnAdd")
+            ki.chbSrodekTrwaly.Checked = True
+            ki.cbxRodzajPrzedmiotu.Text = "KRZ"
+            Assert.Equal("808", ki.tbxNrKSTiNT.Text)
+            ki.cbxRodzajPrzedmiotu.Text = "DRU"
+            Assert.Equal("491", ki.tbxNrKSTiNT.Text)
+            Klik(ki, "btnCancel")
+        End Using
+        Assert.Equal({"DRUKARKA", "KRZESŁO"}, SysEwiZas.Globalne.dsEwiZas.Tables("dtSlRodzajuPrzedmiotu").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("RodzajPrzedmiotu"))).OrderBy(Function(s) s))
+    End Sub
 End Class
 
 ''' <summary>

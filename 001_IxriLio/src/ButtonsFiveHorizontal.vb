@@ -51,11 +51,11 @@ Public Class ButtonsFiveHorizontal
         RaiseEvent ChangeButtonsFiveHorizontal(m_MyDialog)
     End Sub
     ''' <summary>
-    ''' Delete leaves every button enabled and does not reset the product, so further clicks keep
-    ''' multiplying until Write or Cancel.
+    ''' Delete leaves every button enabled and does not reset the product; further clicks find the
+    ''' 7 already there and leave it until Write or Cancel.
     ''' </summary>
     Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete.Click
-        m_Wylicz = m_Wylicz * 7
+        If m_Wylicz Mod 7 <> 0 Then m_Wylicz = m_Wylicz * 7
         m_MyDialog = "Delete"
         RaiseEvent DeleteButtonsFiveHorizontal(m_MyDialog)
     End Sub

@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Five-button record strip. m_Wylicz records the started action as a product of primes: Add
 ''' multiplies by 3, Change by 5, Delete by 7. Write and Cancel read it, then reset it to 1.
 ''' </summary>
@@ -61,10 +61,10 @@ Public Class ButtonsFiveHorizontal
     Public Event DeleteButtonsFiveHorizontal(ByVal text As String)
     ''' <summary>
     ''' Leaves every button unchanged, so Write and Cancel stay disabled unless Add or Change is
-    ''' pressed too. Each further click multiplies by 7 again.
+    ''' pressed too. A further click finds the 7 already there and leaves it.
     ''' </summary>
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        m_Wylicz *= 7
+        If m_Wylicz Mod 7 <> 0 Then m_Wylicz *= 7
         m_MyDialog = "Delete"
         RaiseEvent DeleteButtonsFiveHorizontal(m_MyDialog)
     End Sub

@@ -112,11 +112,12 @@ Partial Public Class frmKsiegaInwentarzowa
 
         cb = DirectCast(sender, ComboBox)
         ' Escape clears the choice. Escape and other control keys such as Backspace set the flag
-        ' so that TextChanged does not autocomplete, which lets the user delete characters.
+        ' so that TextChanged does not autocomplete, which lets the user delete characters. The
+        ' flag is set before the clearing, whose TextChanged would otherwise pick the first kind.
         If Asc(e.KeyChar) = Keys.Escape Then
+            ControlKeycbxRodzajPrzedmiotu = True
             cb.SelectedIndex = -1
             cb.Text = ""
-            ControlKeycbxRodzajPrzedmiotu = True
         ElseIf Char.IsControl(e.KeyChar) Then
             ControlKeycbxRodzajPrzedmiotu = True
         Else
@@ -203,7 +204,8 @@ Partial Public Class frmKsiegaInwentarzowa
         ' Until an item is shown or added the boxes are empty: there is nothing to check.
         If lblWartosc.Text.Length = 0 Then Exit Sub
         ' The rate is capped at 100 and shown with two decimals. For example, 150 becomes 100,00
-        ' and 12,5 becomes 12,50.
+        ' and 12,5 becomes 12,50. A rate that is no number (empty, or a lone comma) becomes 0,00.
+        If Not IsNumeric(tbxStawkaRocznaAmortyzacji.Text) Then tbxStawkaRocznaAmortyzacji.Text = 0
         If CDec(tbxStawkaRocznaAmortyzacji.Text) > 100 Then
             tbxStawkaRocznaAmortyzacji.Text = 100
         End If
@@ -213,14 +215,16 @@ Partial Public Class frmKsiegaInwentarzowa
     Private Sub tbxIlosc_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxIlosc.Validated
         ' Until an item is shown or added the boxes are empty: there is nothing to check.
         If lblWartosc.Text.Length = 0 Then Exit Sub
-        ' A quantity of zero or less becomes 1. It is shown with one decimal, so 3 becomes 3,0.
-        If CDec(tbxIlosc.Text) <= 0 Then tbxIlosc.Text = 1
+        ' A quantity that is no number (empty, or a lone comma), zero or less becomes 1. It is
+        ' shown with one decimal, so 3 becomes 3,0.
+        If Not IsNumeric(tbxIlosc.Text) OrElse CDec(tbxIlosc.Text) <= 0 Then tbxIlosc.Text = 1
         tbxIlosc.Text = CDec(Me.tbxIlosc.Text).ToString("##,###,##0.0")
     End Sub
 
     Private Sub tbxCena_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxCenaJednostkowa.Validated
-        ' An empty price becomes 0,00, and the item value is not recalculated.
-        If tbxCenaJednostkowa.Text.Length = 0 Then
+        ' A price that is no number (empty, or a lone comma) becomes 0,00, and the item value is
+        ' not recalculated.
+        If Not IsNumeric(tbxCenaJednostkowa.Text) Then
             tbxCenaJednostkowa.Text = CDec(0).ToString("##,###,##0.00")
             Exit Sub
         End If

@@ -5,15 +5,15 @@ Partial Public Class frmKsiegaInwentarzowa
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Shared by both amount fields. Costs are set to 0.00 first so the CDec on the costs field
-    ''' below never sees empty text. An empty acquisition value becomes 0.00 and skips the
-    ''' comparison with lblWartosc.
+    ''' Shared by both amount fields. Costs that are no number (empty, or a lone comma) are set to
+    ''' 0.00 first so the CDec on the costs field below never fails. Such an acquisition value
+    ''' becomes 0.00 and skips the comparison with lblWartosc.
     ''' </summary>
     Private Sub tbxWartoscNabycia_Koszty_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxWartoscNabyciaOT.Validated, tbxKosztyOT.Validated
         ' Until an item is shown or added the boxes are empty: there is nothing to check.
         If lblWartosc.Text.Length = 0 Then Exit Sub
-        If tbxKosztyOT.Text.Length = 0 Then tbxKosztyOT.Text = Format(0, "##,###,##0.00")
-        If tbxWartoscNabyciaOT.Text.Length = 0 Then
+        If Not IsNumeric(tbxKosztyOT.Text) Then tbxKosztyOT.Text = Format(0, "##,###,##0.00")
+        If Not IsNumeric(tbxWartoscNabyciaOT.Text) Then
             tbxWartoscNabyciaOT.Text = Format(0, "##,###,##0.00")
         Else
             ' Reformatting to "##,###,##0.00" gives two decimals and culture group separators.
@@ -30,9 +30,10 @@ Partial Public Class frmKsiegaInwentarzowa
                 If System.Windows.Forms.MessageBox.Show _
                     ("Wartośc nabycia nie jest równa wartosci środka. Czy chcesz naprawić błąd?", "Komunikat", MessageBoxButtons.OKCancel, _
                      MessageBoxIcon.Error, MessageBoxDefaultButton.Button1) = System.Windows.Forms.DialogResult.OK Then
-                    ' On OK the asset value takes the estimated sum. With the example above and a
-                    ' quantity of 3, lblWartosc becomes 1,200.00 and the unit price 400.00.
-                    lblWartosc.Text = lblWartoscSzacunkowaOT.Text
+                    ' On OK the asset value takes the acquisition value, so the two agree. With the
+                    ' example above and a quantity of 4, lblWartosc becomes 1,000.00 and the unit
+                    ' price 250.00.
+                    lblWartosc.Text = tbxWartoscNabyciaOT.Text
                     ' A quantity of 0 or non-numeric text in tbxIlosc makes this division throw.
                     tbxCenaJednostkowa.Text = Format(CDec(lblWartosc.Text) / CDec(tbxIlosc.Text), "##,###,##0.00")
                 End If
@@ -74,11 +75,12 @@ Partial Public Class frmKsiegaInwentarzowa
     End Sub
     Private Sub mbxDataOdGwarancja_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles mbxDataOdGwarancja.Validated, cbxOkresGwarancja.Validated
-        ' Only a full 10-character date is used, so a partly typed mask leaves the end date
-        ' unchanged; with no start there is no end.
+        ' Only a full 10-character valid date and a numeric period are used, so a partly typed
+        ' mask, a bad date kept or an empty period leaves the end date unchanged; with no start
+        ' there is no end.
         If mbxDataOdGwarancja.MaskedTextProvider.AssignedEditPositionCount = 0 Then lblDataDoGwarancja.Text = ""
-        If mbxDataOdGwarancja.Text.Length = 10 Then
-            ' The warranty period is in months. CInt throws on an empty or non-numeric period.
+        If mbxDataOdGwarancja.Text.Length = 10 AndAlso IsDate(mbxDataOdGwarancja.Text) AndAlso IsNumeric(cbxOkresGwarancja.Text) Then
+            ' The warranty period is in months.
             ' AddMonths clamps to the month's last day, so the 31st plus one month can give the
             ' 30th.
             lblDataDoGwarancja.Text = CDate(mbxDataOdGwarancja.Text).AddMonths(CInt(cbxOkresGwarancja.Text)).ToShortDateString

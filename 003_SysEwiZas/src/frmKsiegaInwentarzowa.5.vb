@@ -233,6 +233,7 @@ Partial Public Class frmKsiegaInwentarzowa
             If .Zapisz Then
                 m_EmailSprzedawca = .Wartosc
             End If
+            .Dispose()
         End With
 
     End Sub
@@ -250,6 +251,7 @@ Partial Public Class frmKsiegaInwentarzowa
             If .Zapisz Then
                 m_WWWSprzedawca = .Wartosc
             End If
+            .Dispose()
         End With
 
     End Sub
@@ -270,6 +272,7 @@ Partial Public Class frmKsiegaInwentarzowa
             If .Zapisz Then
                 m_EmailProducent = .Wartosc
             End If
+            .Dispose()
         End With
 
     End Sub
@@ -287,6 +290,7 @@ Partial Public Class frmKsiegaInwentarzowa
             If .Zapisz Then
                 m_WWWProducent = .Wartosc
             End If
+            .Dispose()
         End With
 
     End Sub
@@ -312,6 +316,7 @@ Partial Public Class frmKsiegaInwentarzowa
             If .Zapisz Then
                 m_PlikFoto = .Wartosc
             End If
+            .Dispose()
         End With
 
     End Sub
@@ -410,9 +415,9 @@ Partial Public Class frmKsiegaInwentarzowa
         wprz.Stanowisko = tbxStanowisko.Text
 
         wprz.FormaNabycja = tbxFormaNabycja.Text
-        ' A date is taken only when the mask text is exactly 10 characters long. Anything shorter
-        ' is stored as Nothing.
-        If mbxDataNabycia.Text.Length = 10 Then
+        ' A date is taken only when the mask text is exactly 10 characters long and a valid date.
+        ' Anything shorter, or a bad date kept after the check's question, is stored as Nothing.
+        If mbxDataNabycia.Text.Length = 10 AndAlso IsDate(mbxDataNabycia.Text) Then
             wprz.DataNabycja = CType(mbxDataNabycia.Text, Date)
         Else
             wprz.DataNabycja = Nothing
@@ -421,7 +426,7 @@ Partial Public Class frmKsiegaInwentarzowa
         wprz.NrFaktury = tbxNrFaktury.Text
         wprz.Paragraf = tbxParagraf.Text
         wprz.PozycjaKsiegowa = tbxPozycjaKsiegowa.Text
-        If mbxDataOdGwarancja.Text.Length = 10 Then
+        If mbxDataOdGwarancja.Text.Length = 10 AndAlso IsDate(mbxDataOdGwarancja.Text) Then
             wprz.DataOdGwarancja = CType(mbxDataOdGwarancja.Text, Date)
         Else
             wprz.DataOdGwarancja = Nothing
@@ -436,7 +441,7 @@ Partial Public Class frmKsiegaInwentarzowa
         wprz.RodzajGwarancja = cbxRodzajGwarancja.Text
 
         wprz.NrOT = tbxNrOT.Text
-        If mbxDataOT.Text.Length = 10 Then
+        If mbxDataOT.Text.Length = 10 AndAlso IsDate(mbxDataOT.Text) Then
             wprz.DataOT = CType(mbxDataOT.Text, Date)
         Else
             wprz.DataOT = Nothing
@@ -449,7 +454,7 @@ Partial Public Class frmKsiegaInwentarzowa
         wprz.StawkaRocznaAmortyzacji = CType(tbxStawkaRocznaAmortyzacji.Text, Decimal)
 
         wprz.PowodLikwidacji = tbxPowodLikwidacji.Text
-        If mbxDataLikwidacji.Text.Length = 10 Then
+        If mbxDataLikwidacji.Text.Length = 10 AndAlso IsDate(mbxDataLikwidacji.Text) Then
             wprz.DataLikwidacji = CType(mbxDataLikwidacji.Text, Date)
         Else
             wprz.DataLikwidacji = Nothing
@@ -479,9 +484,9 @@ Partial Public Class frmKsiegaInwentarzowa
         wprz.WwwSprzedawca = m_WWWSprzedawca
 
         ' Depreciation starts the month after acquisition. AddMonths(1) also rolls the year, so
-        ' month 12 of year N gives month 1 of year N+1. Without a full 10-character date both
+        ' month 12 of year N gives month 1 of year N+1. Without a full valid date both
         ' fields keep whatever Przedmiot starts with.
-        If mbxDataNabycia.Text.Length = 10 Then
+        If mbxDataNabycia.Text.Length = 10 AndAlso IsDate(mbxDataNabycia.Text) Then
             wprz.MiesiacOdAmortyzacja = CType(CType(mbxDataNabycia.Text, Date).AddMonths(1).Month, Short)
             wprz.RokOdAmortyzacja = CType(CType(mbxDataNabycia.Text, Date).AddMonths(1).Year, Short)
         End If

@@ -423,19 +423,19 @@ Partial Public Class frmKsiegaInwentarzowa
             ' person; an empty filter covers all items.
             If oParam.Lokalizacja.Length > 0 Then
                 sFiltr = "Lokalizacja = '" _
-                       & oParam.Lokalizacja _
+                       & oParam.Lokalizacja.Replace("'", "''") _
                        & "'"
             ElseIf oParam.Adres.Length > 0 Then
                 sFiltr = "Adres = '" _
-                       & oParam.Adres _
+                       & oParam.Adres.Replace("'", "''") _
                        & "'"
             ElseIf oParam.JednostkaOrganizacyjna.Length > 0 Then
                 sFiltr = "JednostkaOrganizacyjna = '" _
-                       & oParam.JednostkaOrganizacyjna _
+                       & oParam.JednostkaOrganizacyjna.Replace("'", "''") _
                        & "'"
             ElseIf oParam.NazwiskoImie.Length > 0 Then
                 sFiltr = "NazwiskoImie = '" _
-                       & oParam.NazwiskoImie _
+                       & oParam.NazwiskoImie.Replace("'", "''") _
                        & "'"
             End If
             TworzDokumentSpisZNatury(sFiltr _

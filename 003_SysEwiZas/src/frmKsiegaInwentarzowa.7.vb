@@ -17,9 +17,9 @@ Partial Public Class frmKsiegaInwentarzowa
         sDoc.Append("".PadRight(106, "-") & System.Environment.NewLine)
 
         For Each w As DataRowView In wd
-            ' Only rows with a non-empty DataLikwidacji are listed; all other rows add nothing to
-            ' the document.
-            If w("DataLikwidacji").ToString.Length > 0 Then
+            ' Only items still in use, with no disposal date (none stored, or the empty 01.01.0001),
+            ' are listed; disposed items add nothing to the document.
+            If TekstDaty(w("DataLikwidacji")).Length = 0 Then
                 ColIndex += 1
                 ' Numbers up to 9999 fit the 4-wide column; larger ones widen the row.
                 Linia = "|" & Format(ColIndex, "####0").PadLeft(4)    'lp.
@@ -92,6 +92,7 @@ Partial Public Class frmKsiegaInwentarzowa
                 .PrintPreviewControl.Zoom = 0.75
                 .PrintPreviewControl.StartPage = 0
                 .ShowDialog()
+                .Dispose()
             End With
 
         Catch ex As Exception
@@ -224,6 +225,7 @@ Partial Public Class frmKsiegaInwentarzowa
                     .PrintPreviewControl.Zoom = 0.75
                     .PrintPreviewControl.StartPage = 0
                     .ShowDialog()
+                    .Dispose()
                 End With
 
             Catch ex As Exception

@@ -135,6 +135,7 @@ Partial Public Class frmKsiegaInwentarzowa
                 .PrintPreviewControl.Zoom = 0.75
                 .PrintPreviewControl.StartPage = 0
                 .ShowDialog()
+                .Dispose()
             End With
 
         Catch ex As Exception

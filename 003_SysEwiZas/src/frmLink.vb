@@ -104,6 +104,7 @@ Public Class frmLink
 
     Private Sub ParametryUstaw()
         Wartosc_ = tbxWartosc.Text
+        llbWartosc.Text = Wartosc_
         ' An "@" anywhere clears CzyWWW. Without one, CzyWWW keeps the value the caller set.
         If tbxWartosc.Text.IndexOf("@") > -1 Then CzyWWW = False
         ' The caller reads Zapisz after the dialog closes to decide whether to store Wartosc.

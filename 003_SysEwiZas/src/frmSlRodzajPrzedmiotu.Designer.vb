@@ -230,7 +230,7 @@ Partial Class frmSlRodzajPrzedmiotu
         '
         Me.tbxStawkaRocznaAmortyzacji.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.tbxStawkaRocznaAmortyzacji.Location = New System.Drawing.Point(351, 78)
-        Me.tbxStawkaRocznaAmortyzacji.MaxLength = 3
+        Me.tbxStawkaRocznaAmortyzacji.MaxLength = 6
         Me.tbxStawkaRocznaAmortyzacji.Name = "tbxStawkaRocznaAmortyzacji"
         Me.tbxStawkaRocznaAmortyzacji.Size = New System.Drawing.Size(45, 20)
         Me.tbxStawkaRocznaAmortyzacji.TabIndex = 4

@@ -22,7 +22,8 @@ Public Class frmSlRodzajPrzedmiotu
             oSlRodPrz.ParagrafKST = tbxParagrafKST.Text
             oSlRodPrz.ParagrafKSNT = tbxParagrafKSNT.Text
             oSlRodPrz.Jm = tbxJm.Text
-            oSlRodPrz.StawkaRocznaAmortyzacji = CDec(tbxStawkaRocznaAmortyzacji.Text)
+            ' Enter saves before the rate box is checked, so a rate that is no number is saved as 0.
+            oSlRodPrz.StawkaRocznaAmortyzacji = If(IsNumeric(tbxStawkaRocznaAmortyzacji.Text), CDec(tbxStawkaRocznaAmortyzacji.Text), 0)
             If oSlRodPrz.AddNew Then
                 sMemo = tbxRodzajPrzedmiotu.Text
             Else
@@ -85,8 +86,10 @@ Public Class frmSlRodzajPrzedmiotu
         e.Handled = True
     End Sub
     Private Sub tbxStawkaRocznaAmortyzacji_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxStawkaRocznaAmortyzacji.Validated
-        ' Values above 100 are capped at 100, then reformatted with two decimals in the current
-        ' culture, e.g. "7,5" becomes "7,50".
+        ' A value that is no number (empty, a dot or several separators) becomes 0. Values above
+        ' 100 are capped at 100, then reformatted with two decimals in the current culture, e.g.
+        ' "7,5" becomes "7,50".
+        If Not IsNumeric(tbxStawkaRocznaAmortyzacji.Text) Then tbxStawkaRocznaAmortyzacji.Text = 0
         If CDec(tbxStawkaRocznaAmortyzacji.Text) > 100 Then tbxStawkaRocznaAmortyzacji.Text = 100
         tbxStawkaRocznaAmortyzacji.Text = Format(CDec(tbxStawkaRocznaAmortyzacji.Text), "#0.00")
     End Sub

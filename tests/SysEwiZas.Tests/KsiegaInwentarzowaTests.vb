@@ -228,6 +228,9 @@ Public Class KsiegaInwentarzowaTests
 
     <Fact>
     Public Sub SpisZNatury_KonczySieKomisjaIInnymiOsobami()
+        DodajPrzedmiot("BIURKO", "DataLikwidacji", DBNull.Value)
+        ' Disposed of on 2.1.2025.
+        DodajPrzedmiot("SZAFA")
         Using ki As New SysEwiZas.frmKsiegaInwentarzowa
             ki.Show()
             Dim sSpis As String = Spis(ki, Sub(oParam)
@@ -236,6 +239,8 @@ Public Class KsiegaInwentarzowaTests
                                                oParam.tbxInneOsoby2.Text = "Adam Kot"
                                            End Sub)
             Assert.EndsWith("Komisja: Jan Nowak, Ewa Lis" & Environment.NewLine & "Inne osoby: Adam Kot" & Environment.NewLine, sSpis)
+            Assert.Contains("BIURKO", sSpis)
+            Assert.DoesNotContain("SZAFA", sSpis)
         End Using
     End Sub
 
@@ -260,6 +265,20 @@ Public Class KsiegaInwentarzowaTests
             Assert.Equal("", ki.cbxRodzajPrzedmiotu.Text)
             Assert.Equal(2, SysEwiZas.Globalne.dsEwiZas.Tables("dtSlRodzajuPrzedmiotu").Rows.Count)
         End Using
+
+        ' A rate with a dot left, then a rate emptied and Enter.
+        Using oRodzaj As New SysEwiZas.frmSlRodzajPrzedmiotu
+            oRodzaj.Show()
+            oRodzaj.tbxRodzajPrzedmiotu.Text = "REGAŁ"
+            oRodzaj.tbxStawkaRocznaAmortyzacji.Focus()
+            oRodzaj.tbxStawkaRocznaAmortyzacji.Text = "12.5"
+            oRodzaj.tbxRodzajPrzedmiotu.Focus()
+            Assert.Equal("0,00", oRodzaj.tbxStawkaRocznaAmortyzacji.Text)
+            oRodzaj.tbxStawkaRocznaAmortyzacji.Focus()
+            oRodzaj.tbxStawkaRocznaAmortyzacji.Text = ""
+            oRodzaj.btnZapisz.PerformClick()
+        End Using
+        Assert.Equal(0D, SysEwiZas.Globalne.dsEwiZas.Tables("dtSlRodzajuPrzedmiotu").Select("RodzajPrzedmiotu = 'REGAŁ'")(0)("StawkaRocznaAmortyzacji"))
     End Sub
 
     <Fact>
@@ -311,6 +330,27 @@ Public Class KsiegaInwentarzowaTests
     End Sub
 
     <Fact>
+    Public Sub RodzajPrzedmiotu_PoWpisanejLiterzeEscape_OprozniaWybor()
+        Dim oRodzaj As New SysEwiZas.SlRodzajuPrzedmiotu With {.RodzajPrzedmiotu = "BIURKO", .NrKST = "802", .Jm = "SZT"}
+        oRodzaj.AddNew()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            Klik(ki, "btnAdd")
+            Dim oKlawisz As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            ' K typed: the kind is completed.
+            oKlawisz.Invoke(ki.cbxRodzajPrzedmiotu, {New KeyPressEventArgs("K"c)})
+            ki.cbxRodzajPrzedmiotu.Text = "K"
+            Assert.Equal("KRZESŁO", ki.cbxRodzajPrzedmiotu.Text)
+            oKlawisz.Invoke(ki.cbxRodzajPrzedmiotu, {New KeyPressEventArgs(ChrW(Keys.Escape))})
+            Assert.Equal("", ki.cbxRodzajPrzedmiotu.Text)
+            ' The first kind on the list was not picked on the way.
+            Assert.Equal("KRZESŁO", ki.tbxNazwa.Text)
+            Assert.Empty(Komunikaty)
+            Klik(ki, "btnCancel")
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RodzajDopisanyWEdytorze_PoZamknieciuDodajGoWybiera()
         Using ki As New SysEwiZas.frmKsiegaInwentarzowa
             ki.Show()
@@ -347,6 +387,7 @@ Public Class AuditKsiegaTests
 
     Private WithEvents Zegar As New Timer With {.Interval = 50}
     Private ReadOnly Komunikaty As New List(Of String)
+    Private Odpowiedz As DialogResult = DialogResult.OK
 
     Public Sub New()
         NowaBaza()
@@ -361,7 +402,7 @@ Public Class AuditKsiegaTests
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
                 Komunikaty.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
-                f.DialogResult = DialogResult.OK
+                f.DialogResult = Odpowiedz
             End If
         Next
     End Sub
@@ -423,6 +464,38 @@ Public Class AuditKsiegaTests
             ki.tbxIlosc.Focus()
             ki.tbxNrSeryjny.Focus()
             Assert.False(ki.tbxIlosc.Focused)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NowyPrzedmiot_PolaBezLiczbyIZlaDataGwarancji_NieRzucajaIPrzedmiotSieZapisuje()
+        Using ki As New SysEwiZas.frmKsiegaInwentarzowa
+            ki.Show()
+            CType(ki.ButtonsFiveHorizontalKI.Controls("btnAdd"), Button).PerformClick()
+            ' Each box as left with Tab: the box, its tab, what is typed, what it shows after.
+            For Each oPole In {Tuple.Create(ki.tbxIlosc, ki.tpgOpis, "", "1,0"),
+                               Tuple.Create(ki.tbxCenaJednostkowa, ki.tpgOpis, ",", "0,00"),
+                               Tuple.Create(ki.tbxStawkaRocznaAmortyzacji, ki.tpgNabycie, "", "0,00"),
+                               Tuple.Create(ki.tbxKosztyOT, ki.tpgNabycie, ",", "0,00")}
+                ki.tbcKsiegaInwentarzowa.SelectedTab = oPole.Item2
+                oPole.Item1.Focus()
+                oPole.Item1.Text = oPole.Item3
+                ki.SelectNextControl(oPole.Item1, True, True, True, True)
+                Assert.Equal(oPole.Item4, oPole.Item1.Text)
+            Next
+            Assert.Empty(Komunikaty)
+            ' A bad warranty start kept, the offer of today's date declined: no end date, and the
+            ' item is saved without a warranty.
+            Odpowiedz = DialogResult.Cancel
+            ki.tbxNazwa.Text = "BIURKO"
+            ki.mbxDataOdGwarancja.Focus()
+            ki.mbxDataOdGwarancja.Text = "31.02.2025"
+            ki.SelectNextControl(ki.mbxDataOdGwarancja, True, True, True, True)
+            Assert.Equal("", ki.lblDataDoGwarancja.Text)
+            CType(ki.ButtonsFiveHorizontalKI.Controls("btnWrite"), Button).PerformClick()
+            Dim drPrzedmiot As DataRow = SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").Rows(0)
+            Assert.Equal("BIURKO", drPrzedmiot("Nazwa"))
+            Assert.Equal(Date.MinValue, drPrzedmiot("DataOdGwarancja"))
         End Using
     End Sub
 End Class

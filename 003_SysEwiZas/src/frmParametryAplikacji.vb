@@ -17,9 +17,14 @@ Public Class frmParametryAplikacji
         nudIloscKopii.Value = CInt(clParametryAplikacji.Odczytaj("IloscKopii"))
 
         'Pobranie listy plików archiwum
-        DirInfo = New DirectoryInfo(clParametryAplikacji.Odczytaj("PathArchiwum"))
-        ' GetFiles throws if the folder does not exist. No matching files leaves the list empty.
-        FilInfo = DirInfo.GetFiles("EwiZasArchiwum*.xml", SearchOption.TopDirectoryOnly)
+        ' A folder not set or not there, like no matching files, leaves the list empty, so the
+        ' path can be set here.
+        If Directory.Exists(clParametryAplikacji.Odczytaj("PathArchiwum")) Then
+            DirInfo = New DirectoryInfo(clParametryAplikacji.Odczytaj("PathArchiwum"))
+            FilInfo = DirInfo.GetFiles("EwiZasArchiwum*.xml", SearchOption.TopDirectoryOnly)
+        Else
+            FilInfo = New FileInfo() {}
+        End If
 
         'Wypełnianie kontrolek
         cbxPlikiArchiwum.DataSource = FilInfo

@@ -26,7 +26,7 @@ Public Class frmTesty
                 ' gets StawkaRocznaAmortyzacji back as Decimal rather than as inferred text.
                 dsEwiZas.WriteXml(sPathBazaGlowna & "\EwiZas.xml", XmlWriteMode.WriteSchema)
                 MessageBox.Show("Kolumna StawkaRocznaAmortyzacji została DODANA do tabeli dtSLRodzajPrzedmiotu.")
-            Catch Ex As ApplicationException
+            Catch Ex As Exception
                 MessageBox.Show("Bład dodania kolumna StawkaRocznaAmortyzacji do tabeli dtSLRodzajPrzedmiotu. " & Ex.ToString)
             Finally
             End Try
@@ -118,7 +118,7 @@ Public Class frmTesty
             Try
                 dsEwiZas.WriteXml(sPathBazaGlowna & "\EwiZas.xml", XmlWriteMode.WriteSchema)
                 MessageBox.Show("Amartyzacja. Kolumny zostały DODANE.")
-            Catch Ex As ApplicationException
+            Catch Ex As Exception
                 MessageBox.Show("Amartyzacja. Błęd modyfikacji tabel. " & Ex.ToString)
             Finally
             End Try
@@ -177,7 +177,7 @@ Public Class frmTesty
             Try
                 dsEwiZas.WriteXml(sPathBazaGlowna & "\EwiZas.xml", XmlWriteMode.WriteSchema)
                 MessageBox.Show("Kolumn adresowe zostały DODANE do tabeli dtSLKontakty.")
-            Catch Ex As ApplicationException
+            Catch Ex As Exception
                 MessageBox.Show("Bład dodania kolumn adresowych do tabeli dtSLKontakty. " & Ex.ToString)
             Finally
             End Try
@@ -190,7 +190,7 @@ Public Class frmTesty
         Dim blnFound As Boolean = False
 
         For Each column As DataColumn In dsEwiZas.Tables("dtPrzedmiot").Columns
-            If column.ColumnName = "KodPocztowy" Then blnFound = True
+            If column.ColumnName = "KodPocztowySprzedawca" Then blnFound = True
         Next
         If Not blnFound Then
             Dim c As New DataColumn
@@ -238,7 +238,7 @@ Public Class frmTesty
             Try
                 dsEwiZas.WriteXml(sPathBazaGlowna & "\EwiZas.xml", XmlWriteMode.WriteSchema)
                 MessageBox.Show("Adresy kontrahentów do Tablicy Przedmoit. Kolumny zostały DODANE.")
-            Catch Ex As ApplicationException
+            Catch Ex As Exception
                 MessageBox.Show("Przedmiot. Błęd modyfikacji tabel. " & Ex.ToString)
             Finally
             End Try
@@ -249,17 +249,18 @@ Public Class frmTesty
 
     Private Sub btnAkualizujSlownikKST_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAkualizujSlownikKST.Click
         If System.IO.File.Exists(sPathBazaGlowna & "\KST.xml") Then
+            Dim ds As DataSet
+            ds = New DataSet
+            ' KST.xml must carry a table named KST with Kod and Opis columns, or the lookups below
+            ' fail. DBNull values become empty strings through ToString. It is read first, so a
+            ' file that cannot be read leaves the dictionary as it was.
+            ds.ReadXml(sPathBazaGlowna & "\KST.xml", XmlReadMode.ReadSchema)
             ' Clear empties the whole dictionary before the import, so the result holds exactly
             ' the rows of KST.xml, not a merge. No save follows, so the change stays in memory
             ' only.
             If dsEwiZas.Tables("dtSlKST").DefaultView.Count > 0 Then
                 dsEwiZas.Tables("dtSlKST").Clear()
             End If
-            Dim ds As DataSet
-            ds = New DataSet
-            ' KST.xml must carry a table named KST with Kod and Opis columns, or the lookups below
-            ' fail. DBNull values become empty strings through ToString.
-            ds.ReadXml(sPathBazaGlowna & "\KST.xml", XmlReadMode.ReadSchema)
             Dim dr1 As DataRow
             ' The DefaultView has no sort or filter set here, so rows are copied in source order.
             For i As Integer = 0 To ds.Tables("KST").DefaultView.Count - 1

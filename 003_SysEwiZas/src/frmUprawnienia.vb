@@ -69,6 +69,8 @@ Public Class frmUprawnienia
         Param.Zmien("EdycjaIT", cbxEdycjaIT.Checked, "T")
         Param.Zmien("KasacjaIT", cbxKasacjaIT.Checked, "T")
         Param.Zmien("PIN", tbxPIN.Text, "T")
+        Param.Zmien("UserName", tbxUserName.Text, "T")
+        Param.Zmien("ComputerName", tbxComputerName.Text, "T")
 
 
     End Sub

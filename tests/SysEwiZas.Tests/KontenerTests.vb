@@ -7,6 +7,8 @@ Public Class KontenerTests
             oPar.Dodaj(sNazwa, "True")
         Next
         oPar.Dodaj("PIN", "123")
+        oPar.Dodaj("UserName", "jan")
+        oPar.Dodaj("ComputerName", "biuro")
         oPar.Dodaj("PathBazaGlowna", sFolder)
         oPar.Dodaj("PathBazaZasobyIT", sFolder)
         oPar.Dodaj("PathArchiwum", sFolder)
@@ -56,10 +58,30 @@ Public Class KontenerTests
             oOkno.tsbZapisz.PerformClick()
             Assert.Equal("False", New VelleRix.ParametryAplikacji().Odczytaj("EdycjaAM"))
             oOkno.cbxKasacjaIT.Checked = False
+            oOkno.tbxUserName.Text = "ewa"
+            oOkno.tbxComputerName.Text = "kadry"
             oOkno.tsbZapiszZamknij.PerformClick()
             Assert.Equal("False", New VelleRix.ParametryAplikacji().Odczytaj("KasacjaIT"))
+            Assert.Equal("ewa", New VelleRix.ParametryAplikacji().Odczytaj("UserName"))
+            Assert.Equal("kadry", New VelleRix.ParametryAplikacji().Odczytaj("ComputerName"))
             Assert.True(oOkno.IsDisposed)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmParametryAplikacji_FolderArchiwumBrak_OtwieraSieIZapisujeNowy()
+        Dim sFolder As String = NowyFolder()
+        Parametry(sFolder).Zmien("PathArchiwum", Path.Combine(sFolder, "brak"))
+        NowaBaza()
+        Assert.Empty(KomunikatyPodczas(Sub()
+                                           Using oOkno As New SysEwiZas.frmParametryAplikacji
+                                               oOkno.Show()
+                                               oOkno.tbxPIN.Text = "123"
+                                               oOkno.tbxPathArchiwum.Text = sFolder
+                                               oOkno.tsbZapisz.PerformClick()
+                                           End Using
+                                       End Sub))
+        Assert.Equal(sFolder, New VelleRix.ParametryAplikacji().Odczytaj("PathArchiwum"))
     End Sub
 
     <Fact>

@@ -11,36 +11,38 @@ Partial Public Class frmAmortyzacja
                 ' Each search starts again from the base filter, so conditions from earlier
                 ' searches do not stack.
                 filtr = FiltrDgvAmortyzacja
+                ' Single quotes are doubled for the filter literal, e.g. O'BRIEN becomes 'O''BRIEN'.
+                Dim sTekst As String = fi.SzukanyTekst.Replace("'", "''")
                 Select Case fi.SzukanePole
                     Case "<Brak>"
                     Case "Adres"
-                        filtr += IIf(filtr = "", "", " and ") & "Adres = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "Adres = '" & sTekst & "'"
                     Case "Forma nabycja"
-                        filtr += IIf(filtr = "", "", " and ") & "FormaNabycja = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "FormaNabycja = '" & sTekst & "'"
                     Case "Jednostka organizacyjna"
-                        filtr += IIf(filtr = "", "", " and ") & "JednostkaOrganizacyjna = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "JednostkaOrganizacyjna = '" & sTekst & "'"
                     Case "KŚT"
-                        filtr += IIf(filtr = "", "", " and ") & "NrKSTiNT = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "NrKSTiNT = '" & sTekst & "'"
                     Case "Nazwa"
-                        filtr += IIf(filtr = "", "", " and ") & "Nazwa  = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "Nazwa  = '" & sTekst & "'"
                     Case "Nazwisko imie"
-                        filtr += IIf(filtr = "", "", " and ") & "NazwiskoImie = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "NazwiskoImie = '" & sTekst & "'"
                     Case "Lokalizacja"
-                        filtr += IIf(filtr = "", "", " and ") & "Lokalizacja = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "Lokalizacja = '" & sTekst & "'"
                     Case "Powód likwidacji"
-                        filtr += IIf(filtr = "", "", " and ") & "PowodLikwidacji = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "PowodLikwidacji = '" & sTekst & "'"
                     Case "Nazwisko imie"
-                        filtr += IIf(filtr = "", "", " and ") & "NazwiskoImie = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "NazwiskoImie = '" & sTekst & "'"
                     Case "Powod likwidacji"
-                        filtr += IIf(filtr = "", "", " and ") & "PowodLikwidacji = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "PowodLikwidacji = '" & sTekst & "'"
                     Case "Producent"
-                        filtr += IIf(filtr = "", "", " and ") & "NazwaProducent = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "NazwaProducent = '" & sTekst & "'"
                     Case "Rodzaj przedmiotu"
-                        filtr += IIf(filtr = "", "", " and ") & "RodzajPrzedmiotu = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "RodzajPrzedmiotu = '" & sTekst & "'"
                     Case "Stanowiska"
-                        filtr += IIf(filtr = "", "", " and ") & "Stanowisko = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "Stanowisko = '" & sTekst & "'"
                     Case "Sprzedawca"
-                        filtr += IIf(filtr = "", "", " and ") & "NazwaSprzedawca = '" & fi.SzukanyTekst & "'"
+                        filtr += IIf(filtr = "", "", " and ") & "NazwaSprzedawca = '" & sTekst & "'"
                 End Select
                 ' Without tables the "dtPrzedmiot" lookup would fail, so the filter is only set
                 ' when data is loaded.

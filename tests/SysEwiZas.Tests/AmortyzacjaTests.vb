@@ -156,6 +156,58 @@ Public Class AuditAmortyzacjaTests
         End With
     End Sub
 
+    ''' <summary>
+    ''' Runs klik while a timer, ticking inside the modal loop, hands the first dialog to akcja;
+    ''' any later modal window (a message box) is closed and its caption returned.
+    ''' </summary>
+    Private Shared Function ZDialogiem(Of T As Form)(klik As Action, akcja As Action(Of T)) As String
+        Dim sInne As String = "", bZrobione As Boolean = False
+        Using oTimer As New Timer With {.Interval = 50}
+            AddHandler oTimer.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                        If Not f.Modal OrElse Not f.Visible Then Continue For
+                        If bZrobione Then
+                            sInne &= f.Text & ";"
+                            f.Close()
+                        Else
+                            bZrobione = True
+                            akcja(CType(f, T))
+                        End If
+                    Next
+                End Sub
+            oTimer.Start()
+            klik()
+        End Using
+        Return sInne
+    End Function
+
+    <Fact>
+    Public Sub SzukajIFiltruj_DowodLikwidacjiINazwiskoZApostrofem()
+        NowaBaza()
+        DodajPrzedmiot("BIURKO", "SrodekTrwaly", True, "NazwiskoImie", "O'BRIEN", "PowodLikwidacji", "SPRZEDAŻ", "DowodLikwidacji", "LT 1/2024")
+        DodajPrzedmiot("LAMPA", "SrodekTrwaly", True)
+        dsEwiZas.Tables("dtSlNazwiskoImie").Rows.Add("O'BRIEN")
+        Using frm As New SysEwiZas.frmAmortyzacja
+            frm.Show()
+            frm.BindingContext(frm.dgvAmortyzacja.DataSource).Position = 1
+            Assert.Equal("", ZDialogiem(Of SysEwiZas.frmSzukajKsiegaInwentarzowa)(AddressOf frm.tsbSzukaj.PerformClick,
+                                        Sub(f)
+                                            f.cbxPole.Text = "Dowód likwidacji"
+                                            f.tbxTekst.Text = "LT 1/2024"
+                                            f.btnOK.PerformClick()
+                                        End Sub))
+            Assert.Equal("BIURKO", frm.tbxNazwa.Text)
+            Assert.Equal("", ZDialogiem(Of SysEwiZas.frmFiltrujKsiegaInwentarzowa)(AddressOf frm.tsbFiltruj.PerformClick,
+                                        Sub(f)
+                                            f.cbxPole.Text = "Nazwisko imie"
+                                            f.btnOK.PerformClick()
+                                        End Sub))
+            Assert.Equal(1, frm.dgvAmortyzacja.Rows.Count)
+            Assert.Equal("O'BRIEN", frm.tbxNazwiskoImie.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PustaLista_KlikniecieWKwoteIDalej_NieRzucaWyjatku()
         NowaBaza()

@@ -129,9 +129,12 @@ Partial Public Class frmAmortyzacja
                                                                                                                       tbxPodwyzszenieStawkiAmortyzacji.Validated
         ' Until an item is shown the boxes are empty: there is nothing to check.
         If lblWartoscSzacunkowaOT.Text.Length = 0 Then Exit Sub
-        ' The annual rate is capped at 100 percent, and a negative rate increase is replaced by 1.
+        ' Text that is not a number, as in an emptied box, counts as 0. The annual rate is capped at
+        ' 100 percent, and a rate increase that is negative or not a number is replaced by 1.
+        If Not IsNumeric(tbxWartoscKoncaAmortyzacji.Text) Then tbxWartoscKoncaAmortyzacji.Text = 0
+        If Not IsNumeric(tbxStawkaRocznaAmortyzacji.Text) Then tbxStawkaRocznaAmortyzacji.Text = 0
         If CDec(tbxStawkaRocznaAmortyzacji.Text) > 100 Then tbxStawkaRocznaAmortyzacji.Text = 100
-        If CDec(tbxPodwyzszenieStawkiAmortyzacji.Text) < 0 Then tbxPodwyzszenieStawkiAmortyzacji.Text = 1
+        If Not IsNumeric(tbxPodwyzszenieStawkiAmortyzacji.Text) OrElse CDec(tbxPodwyzszenieStawkiAmortyzacji.Text) < 0 Then tbxPodwyzszenieStawkiAmortyzacji.Text = 1
 
 
         ' All four fields are reformatted whichever one fired. The result has two decimals and

@@ -209,6 +209,24 @@ Public Class AuditAmortyzacjaTests
     End Sub
 
     <Fact>
+    Public Sub Zmien_KwotyWyczyszczone_LiczaSieJakoZeroIJeden()
+        NowaBaza()
+        DodajPrzedmiot("Komputer", "SrodekTrwaly", True, "WartoscSzacunkowaOT", 10000D, "StawkaRocznaAmortyzacji", 20D,
+                       "RokOdAmortyzacja", 2024, "MiesiacOdAmortyzacja", 1)
+        Using frm As New SysEwiZas.frmAmortyzacja
+            frm.Show()
+            frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()
+            frm.cbxRodzajAmortyzacji.Text = "DEGRESYWNA"
+            For Each tbx As TextBox In {frm.tbxWartoscKoncaAmortyzacji, frm.tbxStawkaRocznaAmortyzacji, frm.tbxPodwyzszenieStawkiAmortyzacji}
+                tbx.Focus()
+                tbx.Text = ""
+                frm.mbxRokOdAmortyzacja.Focus()
+            Next
+            Assert.Equal({"0,00", "0,00", "1,00"}, {frm.tbxWartoscKoncaAmortyzacji.Text, frm.tbxStawkaRocznaAmortyzacji.Text, frm.tbxPodwyzszenieStawkiAmortyzacji.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PustaLista_KlikniecieWKwoteIDalej_NieRzucaWyjatku()
         NowaBaza()
         Using frm As New SysEwiZas.frmAmortyzacja

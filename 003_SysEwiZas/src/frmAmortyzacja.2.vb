@@ -97,6 +97,8 @@ Partial Public Class frmAmortyzacja
            Me.dgvAmortyzacjaPodwyzszenie.CurrentCell.ColumnIndex = 1 Or
            Me.dgvAmortyzacjaPodwyzszenie.CurrentCell.ColumnIndex = 2 Then
             Dim nTB As TextBox = CType(e.Control, TextBox)
+            ' The grid reuses its editing box, so the handler is removed before it is added again.
+            RemoveHandler nTB.KeyPress, AddressOf tbxLiczby_KeyPress
             AddHandler nTB.KeyPress, AddressOf tbxLiczby_KeyPress
         Else
         End If

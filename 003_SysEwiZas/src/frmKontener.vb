@@ -76,8 +76,8 @@ Public Class frmKontener
     sPathArchiwum = oParAplikacji.Odczytaj("PathArchiwum")
 
     ' Archive parameters are read again on every close, so changes made in the settings window
-    ' apply at the next exit.
-    If CBool(oParAplikacji.Odczytaj("TworzArchiwum")) Then
+    ' apply at the next exit. An archive folder not set or not there gets no copy.
+    If CBool(oParAplikacji.Odczytaj("TworzArchiwum")) AndAlso IO.Directory.Exists(sPathArchiwum) Then
       '1. zapis pliku kopii bazy
       dsEwiZas.WriteXml(sPathArchiwum & "\EwiZasArchiwum" & Now.Year.ToString & "_" & Now.DayOfYear.ToString("000") & ".xml", System.Data.XmlWriteMode.WriteSchema)
 

@@ -46,6 +46,13 @@ Public Class KontenerTests
         Dim sDzisiaj As String = "EwiZasArchiwum" & Now.Year & "_" & Now.DayOfYear.ToString("000") & ".xml"
         Assert.Equal({"EwiZasArchiwum2020_004.xml", "EwiZasArchiwum2020_005.xml", "EwiZasArchiwum2020_006.xml", "EwiZasArchiwum2020_007.xml", sDzisiaj},
                      Directory.GetFiles(sFolder, "EwiZasArchiwum*.xml").Select(Function(s) Path.GetFileName(s)).OrderBy(Function(s) s, StringComparer.Ordinal))
+
+        ' An archive folder that is not there: the program still closes.
+        Call New VelleRix.ParametryAplikacji().Zmien("PathArchiwum", Path.Combine(sFolder, "brak"))
+        Using oKontener As New SysEwiZas.frmKontener
+            oKontener.Show()
+            oKontener.Close()
+        End Using
     End Sub
 
     <Fact>

@@ -279,7 +279,7 @@ Partial Public Class frmUbezpieczenia
                 Dim oDRV As DataRowView = CType(Me.BindingContext(oDVUbezpieczenia).Current, DataRowView)
 
                 ' Every column read with CStr must hold a value, since DBNull makes it throw;
-                ' KSTOpis uses ToString and may be null.
+                ' KSTOpis and the liquidation texts use ToString and may be null.
                 ID_Przedmiotu = CInt(oDRV("ID"))
                 chbIT.Checked = CBool(oDRV("IT"))
                 cbxRodzajPrzedmiotu.Text = CStr(oDRV("RodzajPrzedmiotu"))
@@ -311,11 +311,11 @@ Partial Public Class frmUbezpieczenia
                 lblWartoscSzacunkowaOT.Text = CStr(oDRV("WartoscSzacunkowaOT"))
                 tbxOpisOT.Text = CStr(oDRV("OpisOT"))
 
-                tbxPowodLikwidacji.Text = CStr(oDRV("PowodLikwidacji"))
+                tbxPowodLikwidacji.Text = oDRV("PowodLikwidacji").ToString
                 mbxDataLikwidacji.Text = TekstDaty(oDRV("DataLikwidacji"))
-                tbxDowodLikwidacji.Text = CStr(oDRV("DowodLikwidacji"))
-                tbxNrLikwidacji.Text = CStr(oDRV("NrLikwidacji"))
-                tbxOpisLikwidacji.Text = CStr(oDRV("OpisLikwidacji"))
+                tbxDowodLikwidacji.Text = oDRV("DowodLikwidacji").ToString
+                tbxNrLikwidacji.Text = oDRV("NrLikwidacji").ToString
+                tbxOpisLikwidacji.Text = oDRV("OpisLikwidacji").ToString
 
                 ' Insurance rows share the asset's ID. If several match, the fields end up holding
                 ' the last one in the view.

@@ -141,6 +141,20 @@ Public Class UbezpieczeniaTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Lista_PrzedmiotBezDanychLikwidacji_PokazujePustePola()
+        DodajPrzedmiot("Akwarium", "Ubezpieczony", True, "NrSeryjny", "SN-400", "PowodLikwidacji", DBNull.Value,
+                  "DowodLikwidacji", DBNull.Value, "NrLikwidacji", DBNull.Value, "OpisLikwidacji", DBNull.Value)
+        Assert.Equal("", ZDialogiem(Of SysEwiZas.frmSzukajKsiegaInwentarzowa)(AddressOf frm.tsbSzukaj.PerformClick,
+            Sub(d)
+                d.cbxPole.SelectedItem = "Nr seryjny"
+                d.tbxTekst.Text = "SN-400"
+                d.btnOK.PerformClick()
+            End Sub))
+        Assert.Equal("Akwarium", frm.tbxNazwa.Text)
+        Assert.Equal("", frm.tbxPowodLikwidacji.Text & frm.tbxDowodLikwidacji.Text & frm.tbxNrLikwidacji.Text & frm.tbxOpisLikwidacji.Text)
+    End Sub
+
     Private Function Lista() As String
         Return String.Join(",", frm.dgvUbezpieczenia.Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)("Nazwa")))
     End Function

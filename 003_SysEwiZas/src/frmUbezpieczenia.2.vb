@@ -125,13 +125,14 @@ Partial Public Class frmUbezpieczenia
 
     ''' <summary>
     ''' Both amounts are reformatted whenever either one validates, e.g. 1234,5 becomes 1 234,50
-    ''' with the culture's group and decimal signs. An empty or unreadable field makes CDec throw
-    ''' here.
+    ''' with the culture's group and decimal signs. An empty or unreadable field becomes 0,00.
     ''' </summary>
     Private Sub Formatownie_kontrola_Amortyzacji_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxWysokoscSkladki.Validated, tbxSumaUbezpieczenia.Validated
 
         ' Until an item is shown the boxes are empty: there is nothing to check.
         If lblWartoscSzacunkowaOT.Text.Length = 0 Then Exit Sub
+        If Not IsNumeric(tbxSumaUbezpieczenia.Text) Then tbxSumaUbezpieczenia.Text = 0
+        If Not IsNumeric(tbxWysokoscSkladki.Text) Then tbxWysokoscSkladki.Text = 0
         tbxSumaUbezpieczenia.Text = Format(CDec(tbxSumaUbezpieczenia.Text), "##,###,##0.00")
         tbxWysokoscSkladki.Text = Format(CDec(tbxWysokoscSkladki.Text), "##,###,##0.00")
 

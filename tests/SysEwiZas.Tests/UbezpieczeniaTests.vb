@@ -155,6 +155,16 @@ Public Class UbezpieczeniaTests
         Assert.Equal("", frm.tbxPowodLikwidacji.Text & frm.tbxDowodLikwidacji.Text & frm.tbxNrLikwidacji.Text & frm.tbxOpisLikwidacji.Text)
     End Sub
 
+    <Fact>
+    Public Sub Kwoty_PustaIZDwomaPrzecinkami_PoOpuszczeniuZera()
+        frm.ButtonsFiveHorizontalUB.btnChange.PerformClick()
+        frm.tbxSumaUbezpieczenia.Text = ""
+        frm.tbxWysokoscSkladki.Text = "1,,5"
+        frm.tbxSumaUbezpieczenia.Focus()
+        frm.tbxDokument.Focus()
+        Assert.Equal("0,00|0,00", frm.tbxSumaUbezpieczenia.Text & "|" & frm.tbxWysokoscSkladki.Text)
+    End Sub
+
     Private Function Lista() As String
         Return String.Join(",", frm.dgvUbezpieczenia.Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)("Nazwa")))
     End Function

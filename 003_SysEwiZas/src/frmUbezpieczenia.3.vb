@@ -90,6 +90,7 @@ Partial Public Class frmUbezpieczenia
     Private Sub tsbFiltruj_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbFiltruj.Click
         Dim SzukanePole As String
         Dim FiltrowaneDane As String
+        Dim sTekst As String
 
         ' Wyświetlenie okna dialogowego 
         Dim dlgFiltruj As New frmFiltrujKsiegaInwentarzowa
@@ -100,39 +101,41 @@ Partial Public Class frmUbezpieczenia
                 ' the checkbox filter alone.
                 FiltrowaneDane = FiltrDgvUbezpieczenia
                 SzukanePole = dlgFiltruj.SzukanePole
+                ' Single quotes are doubled for the filter literal, e.g. O'Neill becomes 'O''Neill'.
+                sTekst = dlgFiltruj.SzukanyTekst.Replace("'", "''")
                 Select Case SzukanePole
                     Case "<Brak>"
                         ' Wszystkie dane bez filtrowania
                     Case "Adres"
                         ' LIKE with a trailing % is a prefix match. For example, "Kra" matches
                         ' "Kraków" and "Krasna".
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Adres LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Adres LIKE '" & sTekst & "%'"
                     Case "Forma nabycja"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "FormaNabycja LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "FormaNabycja LIKE '" & sTekst & "%'"
                     Case "Jednostka organizacyjna"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "JednostkaOrganizacyjna LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "JednostkaOrganizacyjna LIKE '" & sTekst & "%'"
                     Case "Lokalizacja"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Lokalizacja LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Lokalizacja LIKE '" & sTekst & "%'"
                     Case "Nr produktu"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NrProduktu LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NrProduktu LIKE '" & sTekst & "%'"
                     Case "Nazwisko imie"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NazwiskoImie LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NazwiskoImie LIKE '" & sTekst & "%'"
                     Case "Paragraf"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Paragraf LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Paragraf LIKE '" & sTekst & "%'"
                     Case "KŚT"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NrKSTiNT = '" & dlgFiltruj.SzukanyTekst & "'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NrKSTiNT = '" & sTekst & "'"
                     Case "Nazwa"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Nazwa LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Nazwa LIKE '" & sTekst & "%'"
                     Case "Producent"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NazwaProducent LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NazwaProducent LIKE '" & sTekst & "%'"
                     Case "Stanowiska"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Stanowisko LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "Stanowisko LIKE '" & sTekst & "%'"
                     Case "Sprzedawca"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NazwaSprzedawca LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "NazwaSprzedawca LIKE '" & sTekst & "%'"
                     Case "Powód likwidacji"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "PowodLikwidacji LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "PowodLikwidacji LIKE '" & sTekst & "%'"
                     Case "Rodzaj przedmiotu"
-                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "RodzajPrzedmiotu LIKE '" & dlgFiltruj.SzukanyTekst & "%'"
+                        FiltrowaneDane = FiltrowaneDane & IIf(FiltrowaneDane = "", "", " and ") & "RodzajPrzedmiotu LIKE '" & sTekst & "%'"
                 End Select
                 If dsEwiZas.Tables.Count > 0 Then
                     oDVUbezpieczenia.RowFilter = FiltrowaneDane
@@ -194,13 +197,13 @@ Partial Public Class frmUbezpieczenia
             ' Only the first non-empty parameter is used, in this order: location, address, unit,
             ' person.
             If dlg.Lokalizacja.Length > 0 Then
-                Filtruj = "Lokalizacja = '" & dlg.Lokalizacja & "'"
+                Filtruj = "Lokalizacja = '" & dlg.Lokalizacja.Replace("'", "''") & "'"
             ElseIf dlg.Adres.Length > 0 Then
-                Filtruj = "Adres = '" & dlg.Adres & "'"
+                Filtruj = "Adres = '" & dlg.Adres.Replace("'", "''") & "'"
             ElseIf dlg.JednostkaOrganizacyjna.Length > 0 Then
-                Filtruj = "JednostkaOrganizacyjna = '" & dlg.JednostkaOrganizacyjna & "'"
+                Filtruj = "JednostkaOrganizacyjna = '" & dlg.JednostkaOrganizacyjna.Replace("'", "''") & "'"
             ElseIf dlg.NazwiskoImie.Length > 0 Then
-                Filtruj = "NazwiskoImie = '" & dlg.NazwiskoImie & "'"
+                Filtruj = "NazwiskoImie = '" & dlg.NazwiskoImie.Replace("'", "''") & "'"
             End If
             TworzDokumentSpisZNatury(Filtruj, dlg.WyswietlKwoty, String.Join(", ", {dlg.Komisja1, dlg.Komisja2, dlg.Komisja3}.Where(Function(s) s <> "")), _
                                      String.Join(", ", {dlg.InneOsoby1, dlg.InneOsoby2, dlg.InneOsoby3}.Where(Function(s) s <> "")))

@@ -165,6 +165,32 @@ Public Class UbezpieczeniaTests
         Assert.Equal("0,00|0,00", frm.tbxSumaUbezpieczenia.Text & "|" & frm.tbxWysokoscSkladki.Text)
     End Sub
 
+    <Fact>
+    Public Sub FiltrujISpis_MiejsceZApostrofem_ZawezajaListe()
+        DodajPrzedmiot("Regał", "Ubezpieczony", True, "Lokalizacja", "Pokój O'Neill")
+        SysEwiZas.Globalne.dsEwiZas.Tables("dtSlLokalizacja").Rows.Add("Pokój O'Neill")
+        Try
+            Assert.Equal("", ZDialogiem(Of SysEwiZas.frmFiltrujKsiegaInwentarzowa)(AddressOf frm.tsbFiltruj.PerformClick,
+                Sub(d)
+                    d.cbxPole.SelectedItem = "Lokalizacja"
+                    d.cbxTekst.SelectedItem = "Pokój O'Neill"
+                    d.btnOK.PerformClick()
+                End Sub))
+            Assert.Equal("Regał", Lista())
+            Assert.Equal("", ZDialogiem(Of SysEwiZas.frmSpisZNaturyParametry)(AddressOf frm.tsbDrukujSpis.PerformClick,
+                Sub(d)
+                    d.rbnLokalizacja.Checked = True
+                    d.cbxLokalizacja.Text = "Pokój O'Neill"
+                    d.tsbWykonaj.PerformClick()
+                End Sub))
+            Assert.Contains("|Regał ", PierwszaStrona(frm))
+        Finally
+            For Each f In Application.OpenForms.OfType(Of PrintPreviewDialog).ToArray
+                f.Dispose()
+            Next
+        End Try
+    End Sub
+
     Private Function Lista() As String
         Return String.Join(",", frm.dgvUbezpieczenia.Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)("Nazwa")))
     End Function

@@ -41,11 +41,11 @@ Partial Public Class frmUbezpieczenia
     Private sDocToPrint As String
 
     ''' <summary>
-    ''' The printed listing needs a fixed-width font so that text columns line up. If no family
-    ''' named Courier is installed, GDI+ substitutes a proportional default font and the columns
-    ''' drift apart.
+    ''' The printed listing needs a fixed-width font so that text columns line up. Courier New is
+    ''' the TrueType Courier: GDI+ cannot use Windows' bitmap Courier and would substitute a
+    ''' proportional default font, so the columns would drift apart.
     ''' </summary>
-    Private PrintFont As New Font("Courier", 8)
+    Private PrintFont As New Font("Courier New", 8)
 
     ''' <summary>
     ''' The item id starts at 0 and keeps that value until it is assigned.

@@ -220,11 +220,13 @@ Partial Public Class frmAmortyzacja
                     lblWartoscSzacunkowaOT.Text = .Item("WartoscSzacunkowaOT")
                     tbxOpisOT.Text = .Item("OpisOT")
 
-                    tbxPowodLikwidacji.Text = .Item("PowodLikwidacji")
+                    ' An item not disposed of may have no liquidation texts (DBNull), as the list
+                    ' painting allows; ToString shows them empty.
+                    tbxPowodLikwidacji.Text = .Item("PowodLikwidacji").ToString
                     mbxDataLikwidacji.Text = TekstDaty(.Item("DataLikwidacji"))
-                    tbxDowodLikwidacji.Text = .Item("DowodLikwidacji")
-                    tbxNrLikwidacji.Text = .Item("NrLikwidacji")
-                    tbxOpisLikwidacji.Text = .Item("OpisLikwidacji")
+                    tbxDowodLikwidacji.Text = .Item("DowodLikwidacji").ToString
+                    tbxNrLikwidacji.Text = .Item("NrLikwidacji").ToString
+                    tbxOpisLikwidacji.Text = .Item("OpisLikwidacji").ToString
 
                 End With
 

@@ -20,8 +20,9 @@ Partial Public Class frmKsiegaInwentarzowa
             If Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Count > 0 Then
                 With CType(Me.BindingContext(dsEwiZas.Tables("dtPrzedmiot").DefaultView).Current, DataRowView)
                     ' CType on a DBNull column throws InvalidCastException, so every column read
-                    ' with CType must hold a value. The producer, seller and KSTOpis columns use
-                    ' ToString instead, which turns DBNull into "".
+                    ' with CType must hold a value. The producer, seller, KSTOpis and liquidation
+                    ' text columns use ToString instead, which turns DBNull into "" (an item not
+                    ' disposed of may have no liquidation texts).
                     chbSrodekTrwaly.Checked = CType(.Item("SrodekTrwaly"), Boolean)
                     chbIT.Checked = CType(.Item("IT"), Boolean)
                     chbUbezpieczony.Checked = CType(.Item("Ubezpieczony"), Boolean)
@@ -68,11 +69,11 @@ Partial Public Class frmKsiegaInwentarzowa
                     ' "7.50".
                     tbxStawkaRocznaAmortyzacji.Text = Format(.Item("StawkaRocznaAmortyzacji"), "##0.00")
 
-                    tbxPowodLikwidacji.Text = CType(.Item("PowodLikwidacji"), String)
+                    tbxPowodLikwidacji.Text = .Item("PowodLikwidacji").ToString
                     mbxDataLikwidacji.Text = TekstDaty(.Item("DataLikwidacji"))
-                    tbxDowodLikwidacji.Text = CType(.Item("DowodLikwidacji"), String)
-                    tbxNrLikwidacji.Text = CType(.Item("NrLikwidacji"), String)
-                    tbxOpisLikwidacji.Text = CType(.Item("OpisLikwidacji"), String)
+                    tbxDowodLikwidacji.Text = .Item("DowodLikwidacji").ToString
+                    tbxNrLikwidacji.Text = .Item("NrLikwidacji").ToString
+                    tbxOpisLikwidacji.Text = .Item("OpisLikwidacji").ToString
 
                     ' This is read after the rate text is shown. It keeps the unformatted value;
                     ' the save takes the rate the form shows.

@@ -209,6 +209,21 @@ Public Class AuditAmortyzacjaTests
     End Sub
 
     <Fact>
+    Public Sub Lista_PrzedmiotBezTekstowLikwidacji_PokazujePustePola()
+        NowaBaza()
+        DodajPrzedmiot("BIURKO", "SrodekTrwaly", True)
+        ' No liquidation texts at all, as data written by older code.
+        DodajPrzedmiot("LAMPA", "SrodekTrwaly", True, "PowodLikwidacji", DBNull.Value, "DowodLikwidacji", DBNull.Value, "NrLikwidacji", DBNull.Value, "OpisLikwidacji", DBNull.Value)
+        Using frm As New SysEwiZas.frmAmortyzacja
+            frm.Show()
+            frm.BindingContext(frm.dgvAmortyzacja.DataSource).Position = 1
+            frm.Odswierz()
+            Assert.Equal("LAMPA", frm.tbxNazwa.Text)
+            Assert.Equal("", frm.tbxPowodLikwidacji.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Zmien_KwotyWyczyszczone_LiczaSieJakoZeroIJeden()
         NowaBaza()
         DodajPrzedmiot("Komputer", "SrodekTrwaly", True, "WartoscSzacunkowaOT", 10000D, "StawkaRocznaAmortyzacji", 20D,

@@ -326,6 +326,12 @@ Public Class KsiegaInwentarzowaTests
             ki.Show()
             Assert.Equal("BIURKO", ki.tbxNazwa.Text)
             Assert.Equal("", ki.mbxDataLikwidacji.Text.Trim(" "c, "."c))
+            ' An item with no liquidation texts at all, as data written by older code.
+            DodajPrzedmiot("SZAFA", "PowodLikwidacji", DBNull.Value, "DowodLikwidacji", DBNull.Value, "NrLikwidacji", DBNull.Value, "OpisLikwidacji", DBNull.Value)
+            ki.BindingContext(SysEwiZas.Globalne.dsEwiZas.Tables("dtPrzedmiot").DefaultView).Position = 1
+            ki.Odswierz()
+            Assert.Equal("SZAFA", ki.tbxNazwa.Text)
+            Assert.Equal("", ki.tbxPowodLikwidacji.Text)
         End Using
     End Sub
 

@@ -90,10 +90,11 @@ Partial Public Class frmAmortyzacja
     Dim StringToPrint As String
     Dim sDocToPrint As String
     ''' <summary>
-    ''' Courier is monospaced, so characters in printed lines keep fixed widths. If the family
-    ''' is not installed, GDI+ substitutes another font and the columns may no longer line up.
+    ''' Courier New is monospaced, so characters in printed lines keep fixed widths. It is the
+    ''' TrueType Courier: GDI+ cannot use Windows' bitmap Courier and would substitute another font,
+    ''' and the columns would no longer line up.
     ''' </summary>
-    Dim PrintFont As New System.Drawing.Font("Courier", 8)
+    Dim PrintFont As New System.Drawing.Font("Courier New", 8)
     ''' <summary>
     ''' The value starts at 0 and keeps it until code assigns an item identifier.
     ''' </summary>

@@ -10,7 +10,7 @@ Partial Public Class frmKsiegaInwentarzowa
 
     Dim FiltrDgvKsiegaInwentarzowa As String = ""  'utworzenie filtra dla dgvKsiegaInwentarzowa
     Dim PrintPageSettings As New PageSettings
-    Dim PrintFont As New Font("Courier", 8)
+    Dim PrintFont As New Font("Courier New", 8) ' the TrueType Courier: GDI+ cannot use Windows' bitmap Courier
     Dim ControlKeycbxRodzajPrzedmiotu As Boolean = False    ' zmienna pomaga w ustawieniu wartoœci cbxRodzajPrzedmiotu na [Towar]
 
     Public Sub New()

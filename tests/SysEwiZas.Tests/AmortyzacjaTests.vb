@@ -156,32 +156,6 @@ Public Class AuditAmortyzacjaTests
         End With
     End Sub
 
-    ''' <summary>
-    ''' Runs klik while a timer, ticking inside the modal loop, hands the first dialog to akcja;
-    ''' any later modal window (a message box) is closed and its caption returned.
-    ''' </summary>
-    Private Shared Function ZDialogiem(Of T As Form)(klik As Action, akcja As Action(Of T)) As String
-        Dim sInne As String = "", bZrobione As Boolean = False
-        Using oTimer As New Timer With {.Interval = 50}
-            AddHandler oTimer.Tick,
-                Sub()
-                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                        If Not f.Modal OrElse Not f.Visible Then Continue For
-                        If bZrobione Then
-                            sInne &= f.Text & ";"
-                            f.Close()
-                        Else
-                            bZrobione = True
-                            akcja(CType(f, T))
-                        End If
-                    Next
-                End Sub
-            oTimer.Start()
-            klik()
-        End Using
-        Return sInne
-    End Function
-
     <Fact>
     Public Sub SzukajIFiltruj_DowodLikwidacjiINazwiskoZApostrofem()
         NowaBaza()

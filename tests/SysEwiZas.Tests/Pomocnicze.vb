@@ -89,4 +89,30 @@ Module Pomocnicze
     Private Function PoleDruku(sPole As String) As Reflection.FieldInfo
         Return tDruk.GetField(sPole, Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
     End Function
+
+    ''' <summary>
+    ''' Runs klik while a timer, ticking inside the modal loop, hands the dialog of type T to akcja
+    ''' once; any other modal window (a message box) is closed and its caption returned.
+    ''' </summary>
+    Function ZDialogiem(Of T As Form)(klik As Action, akcja As Action(Of T)) As String
+        Dim sInne As String = "", bZrobione As Boolean = False
+        Using oTimer As New Timer With {.Interval = 50}
+            AddHandler oTimer.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                        If Not f.Modal OrElse Not f.Visible Then Continue For
+                        If Not TypeOf f Is T Then
+                            sInne &= f.Text & ";"
+                            f.Close()
+                        ElseIf Not bZrobione Then
+                            bZrobione = True
+                            akcja(CType(f, T))
+                        End If
+                    Next
+                End Sub
+            oTimer.Start()
+            klik()
+        End Using
+        Return sInne
+    End Function
 End Module

@@ -12,11 +12,11 @@ Public Class UbezpieczeniaTests
         bDrukarkaDodana = DodajDrukarkeTestowa()
         DodajPrzedmiot("Biurko", "RodzajPrzedmiotu", "Meble", "Ubezpieczony", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój 1", "NrSeryjny", "SN-100")
         DodajPrzedmiot("Komputer", "RodzajPrzedmiotu", "Komputery", "Ubezpieczony", True, "IT", True, "PowodLikwidacji", "SPRZEDAŻ",
-                  "Lokalizacja", "Pokój 2", "NrSeryjny", "SN-200", "NrKSTiNT", "491", "Stanowisko", "Księgowa",
+                  "Lokalizacja", "Pokój O'Neill", "NrSeryjny", "SN-200", "NrKSTiNT", "491", "Stanowisko", "Księgowa",
                   "NazwaProducent", "Firma P", "NazwaSprzedawca", "Firma S")
-        DodajPrzedmiot("Samochód", "RodzajPrzedmiotu", "Auta", "IT", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój 2", "NrSeryjny", "SN-300")
+        DodajPrzedmiot("Samochód", "RodzajPrzedmiotu", "Auta", "IT", True, "SrodekTrwaly", True, "Lokalizacja", "Pokój O'Neill", "NrSeryjny", "SN-300")
         With SysEwiZas.Globalne.dsEwiZas
-            .Tables("dtSlLokalizacja").Rows.Add("Pokój 2")
+            .Tables("dtSlLokalizacja").Rows.Add("Pokój O'Neill")
             .Tables("dtSlNazwa").Rows.Add("Komputer")
             .Tables("dtSlStanowisko").Rows.Add("Księgowa")
             .Tables("dtSlKST").Rows.Add("491", "Komputery")
@@ -93,18 +93,22 @@ Public Class UbezpieczeniaTests
 
     <Fact>
     Public Sub Szukaj_PoNrSeryjnym_PokazujePrzedmiot()
+        ' An item without liquidation data at all, as data written by older code.
+        DodajPrzedmiot("Akwarium", "Ubezpieczony", True, "NrSeryjny", "SN-400", "PowodLikwidacji", DBNull.Value,
+                  "DowodLikwidacji", DBNull.Value, "NrLikwidacji", DBNull.Value, "OpisLikwidacji", DBNull.Value)
         Assert.Equal("", ZDialogiem(Of SysEwiZas.frmSzukajKsiegaInwentarzowa)(AddressOf frm.tsbSzukaj.PerformClick,
             Sub(d)
                 d.cbxPole.SelectedItem = "Nr seryjny"
-                d.tbxTekst.Text = "SN-200"
+                d.tbxTekst.Text = "SN-400"
                 d.btnOK.PerformClick()
             End Sub))
-        Assert.Equal("Komputer", frm.tbxNazwa.Text)
+        Assert.Equal("Akwarium", frm.tbxNazwa.Text)
+        Assert.Equal("", frm.tbxPowodLikwidacji.Text & frm.tbxDowodLikwidacji.Text & frm.tbxNrLikwidacji.Text & frm.tbxOpisLikwidacji.Text)
     End Sub
 
     <Fact>
     Public Sub Filtruj_PoMiejscuIPozostalychPolach_ZawezaListe()
-        For Each sPara In {"Lokalizacja|Pokój 2", "KŚT|491 Komputery", "Nazwa|Komputer", "Powód likwidacji|SPRZEDAŻ",
+        For Each sPara In {"Lokalizacja|Pokój O'Neill", "KŚT|491 Komputery", "Nazwa|Komputer", "Powód likwidacji|SPRZEDAŻ",
                            "Producent|Firma P", "Stanowiska|Księgowa", "Sprzedawca|Firma S"}
             Dim oPara() As String = sPara.Split("|"c)
             Assert.Equal("", ZDialogiem(Of SysEwiZas.frmFiltrujKsiegaInwentarzowa)(AddressOf frm.tsbFiltruj.PerformClick,
@@ -125,12 +129,12 @@ Public Class UbezpieczeniaTests
             Dim sInne As String = ZDialogiem(Of SysEwiZas.frmSpisZNaturyParametry)(AddressOf frm.tsbDrukujSpis.PerformClick,
                 Sub(d)
                     d.rbnLokalizacja.Checked = True
-                    d.cbxLokalizacja.Text = "Pokój 2"
+                    d.cbxLokalizacja.Text = "Pokój O'Neill"
                     d.tsbWykonaj.PerformClick()
                 End Sub)
             Assert.Equal("", sInne)
             Dim sSpis As String = PierwszaStrona(frm)
-            Assert.Contains("Parametry: Lokalizacja = 'Pokój 2'", sSpis)
+            Assert.Contains("Parametry: Lokalizacja = 'Pokój O''Neill'", sSpis)
             Assert.Contains("|Komputer ", sSpis)
             Assert.DoesNotContain("Samochód", sSpis)
             Assert.DoesNotContain("Biurko", sSpis)
@@ -139,20 +143,6 @@ Public Class UbezpieczeniaTests
                 f.Dispose()
             Next
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub Lista_PrzedmiotBezDanychLikwidacji_PokazujePustePola()
-        DodajPrzedmiot("Akwarium", "Ubezpieczony", True, "NrSeryjny", "SN-400", "PowodLikwidacji", DBNull.Value,
-                  "DowodLikwidacji", DBNull.Value, "NrLikwidacji", DBNull.Value, "OpisLikwidacji", DBNull.Value)
-        Assert.Equal("", ZDialogiem(Of SysEwiZas.frmSzukajKsiegaInwentarzowa)(AddressOf frm.tsbSzukaj.PerformClick,
-            Sub(d)
-                d.cbxPole.SelectedItem = "Nr seryjny"
-                d.tbxTekst.Text = "SN-400"
-                d.btnOK.PerformClick()
-            End Sub))
-        Assert.Equal("Akwarium", frm.tbxNazwa.Text)
-        Assert.Equal("", frm.tbxPowodLikwidacji.Text & frm.tbxDowodLikwidacji.Text & frm.tbxNrLikwidacji.Text & frm.tbxOpisLikwidacji.Text)
     End Sub
 
     <Fact>
@@ -165,60 +155,8 @@ Public Class UbezpieczeniaTests
         Assert.Equal("0,00|0,00", frm.tbxSumaUbezpieczenia.Text & "|" & frm.tbxWysokoscSkladki.Text)
     End Sub
 
-    <Fact>
-    Public Sub FiltrujISpis_MiejsceZApostrofem_ZawezajaListe()
-        DodajPrzedmiot("Regał", "Ubezpieczony", True, "Lokalizacja", "Pokój O'Neill")
-        SysEwiZas.Globalne.dsEwiZas.Tables("dtSlLokalizacja").Rows.Add("Pokój O'Neill")
-        Try
-            Assert.Equal("", ZDialogiem(Of SysEwiZas.frmFiltrujKsiegaInwentarzowa)(AddressOf frm.tsbFiltruj.PerformClick,
-                Sub(d)
-                    d.cbxPole.SelectedItem = "Lokalizacja"
-                    d.cbxTekst.SelectedItem = "Pokój O'Neill"
-                    d.btnOK.PerformClick()
-                End Sub))
-            Assert.Equal("Regał", Lista())
-            Assert.Equal("", ZDialogiem(Of SysEwiZas.frmSpisZNaturyParametry)(AddressOf frm.tsbDrukujSpis.PerformClick,
-                Sub(d)
-                    d.rbnLokalizacja.Checked = True
-                    d.cbxLokalizacja.Text = "Pokój O'Neill"
-                    d.tsbWykonaj.PerformClick()
-                End Sub))
-            Assert.Contains("|Regał ", PierwszaStrona(frm))
-        Finally
-            For Each f In Application.OpenForms.OfType(Of PrintPreviewDialog).ToArray
-                f.Dispose()
-            Next
-        End Try
-    End Sub
-
     Private Function Lista() As String
         Return String.Join(",", frm.dgvUbezpieczenia.Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)("Nazwa")))
-    End Function
-
-    ''' <summary>
-    ''' Runs klik while a timer, ticking inside the modal loop, hands the dialog of type T to akcja
-    ''' once; any other modal window (a message box) is closed and its caption returned.
-    ''' </summary>
-    Private Shared Function ZDialogiem(Of T As Form)(klik As Action, akcja As Action(Of T)) As String
-        Dim sInne As String = "", bZrobione As Boolean = False
-        Using oTimer As New Timer With {.Interval = 50}
-            AddHandler oTimer.Tick,
-                Sub()
-                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                        If Not f.Modal OrElse Not f.Visible Then Continue For
-                        If Not TypeOf f Is T Then
-                            sInne &= f.Text & ";"
-                            f.Close()
-                        ElseIf Not bZrobione Then
-                            bZrobione = True
-                            akcja(CType(f, T))
-                        End If
-                    Next
-                End Sub
-            oTimer.Start()
-            klik()
-        End Using
-        Return sInne
     End Function
 End Class
 

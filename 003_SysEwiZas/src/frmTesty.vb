@@ -253,12 +253,12 @@ Public Class frmTesty
             ds = New DataSet
             ' KST.xml must carry a table named KST with Kod and Opis columns, or the lookups below
             ' fail. DBNull values become empty strings through ToString. It is read first, so a
-            ' file that cannot be read leaves the dictionary as it was.
+            ' file that cannot be read, or has no table KST, leaves the dictionary as it was.
             ds.ReadXml(sPathBazaGlowna & "\KST.xml", XmlReadMode.ReadSchema)
             ' Clear empties the whole dictionary before the import, so the result holds exactly
             ' the rows of KST.xml, not a merge. No save follows, so the change stays in memory
             ' only.
-            If dsEwiZas.Tables("dtSlKST").DefaultView.Count > 0 Then
+            If dsEwiZas.Tables("dtSlKST").DefaultView.Count > 0 And ds.Tables.Contains("KST") Then
                 dsEwiZas.Tables("dtSlKST").Clear()
             End If
             Dim dr1 As DataRow

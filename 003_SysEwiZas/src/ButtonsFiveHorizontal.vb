@@ -1,4 +1,4 @@
-﻿''' <summary>
+''' <summary>
 ''' Five-button record strip. m_Wylicz records the started action as a product of primes: Add
 ''' multiplies by 3, Change by 5, Delete by 7. Write and Cancel read it, then reset it to 1.
 ''' </summary>

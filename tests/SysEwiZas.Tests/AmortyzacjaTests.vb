@@ -18,7 +18,7 @@ Public Class AmortyzacjaTests
     End Function
 
     ''' <summary>Adds a fixed asset of 10 000 at 20 % from January 2024, every field filled.</summary>
-    Private Shared Function DodajSrodekTrwaly() As DataRow
+    Friend Shared Function DodajSrodekTrwaly() As DataRow
         Return DodajPrzedmiot("Komputer", "SrodekTrwaly", True, "KSTOpis", "Zestawy komputerowe", "WartoscSzacunkowaOT", 10000D,
                               "StawkaRocznaAmortyzacji", 20D, "RokOdAmortyzacja", 2024, "MiesiacOdAmortyzacja", 1, "RodzajAmortyzacji", "LINIOWA")
     End Function
@@ -200,8 +200,7 @@ Public Class AuditAmortyzacjaTests
     <Fact>
     Public Sub Zmien_KwotyWyczyszczone_LiczaSieJakoZeroIJeden()
         NowaBaza()
-        DodajPrzedmiot("Komputer", "SrodekTrwaly", True, "WartoscSzacunkowaOT", 10000D, "StawkaRocznaAmortyzacji", 20D,
-                       "RokOdAmortyzacja", 2024, "MiesiacOdAmortyzacja", 1)
+        AmortyzacjaTests.DodajSrodekTrwaly()
         Using frm As New SysEwiZas.frmAmortyzacja
             frm.Show()
             frm.ButtonsFiveHorizontalAM.btnChange.PerformClick()

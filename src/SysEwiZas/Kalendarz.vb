@@ -59,7 +59,7 @@ Public Class Kalendarz
     ''' Runs when a day is picked. The arrows that move to another month change the date too, but
     ''' raise only DateChanged, so the calendar stays open for other months.
     ''' </summary>
-    Private Sub mcaKalendarz_DateChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles mcaKalendarz.DateSelected
+    Private Sub mcaKalendarz_DateSelected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles mcaKalendarz.DateSelected
         ' ToShortDateString follows the current culture, so the text format depends on
         ' regional settings.
         DataToText_ = mcaKalendarz.SelectionStart.ToShortDateString

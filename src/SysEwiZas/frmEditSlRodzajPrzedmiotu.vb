@@ -1,6 +1,6 @@
 Public Class frmEditSlRodzajPrzedmiotu
 
-    Private Sub tsbEditSlRodzajPrzedmiotu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEditSlRodzajPrzedmiotu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'podpinam dana
         Dim dv As DataView
         dv = WidokSlownika(dgvtSlRodzajPrzedmiotu, dsEwiZas.Tables("dtSlRodzajuPrzedmiotu"))

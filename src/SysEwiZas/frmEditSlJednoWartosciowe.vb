@@ -11,8 +11,7 @@ Public Class frmEditSlJednoWartosciowe
             MessageBox.Show("Nie zdefinowano słownika jednowartosciowego", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
-        Dim vSortedView As DataView = WidokSlownika(dgvSlownikiJednowartosciowe, dsEwiZas.Tables(sTablica))
-        dgvSlownikiJednowartosciowe.DataSource = vSortedView
+        dgvSlownikiJednowartosciowe.DataSource = WidokSlownika(dgvSlownikiJednowartosciowe, dsEwiZas.Tables(sTablica))
     End Sub
 
     ''' <summary>

@@ -2,8 +2,6 @@ Public Class frmEditSlKST
 
     Private Sub frmEditSlKST_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'uzupełniam dane
-        Dim dv As DataView
-        dv = WidokSlownika(dgvtSlKST, dsEwiZas.Tables("dtSlKST"))
-        dgvtSlKST.DataSource = dv
+        dgvtSlKST.DataSource = WidokSlownika(dgvtSlKST, dsEwiZas.Tables("dtSlKST"))
     End Sub
 End Class

@@ -1,8 +1,7 @@
 Public Class frmEditSlKontakty
 
     Private Sub frmEditSlKontakty_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim vSortedView As DataView = WidokSlownika(dgvSlKontakty, dsEwiZas.Tables("dtSlKontakty"))
-        dgvSlKontakty.DataSource = vSortedView
+        dgvSlKontakty.DataSource = WidokSlownika(dgvSlKontakty, dsEwiZas.Tables("dtSlKontakty"))
     End Sub
 
     Private Sub dgvSlKontakty_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgvSlKontakty.EditingControlShowing

@@ -2,10 +2,7 @@ Public Class frmEditSlRodzajPrzedmiotu
 
     Private Sub frmEditSlRodzajPrzedmiotu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'podpinam dana
-        Dim dv As DataView
-        dv = WidokSlownika(dgvtSlRodzajPrzedmiotu, dsEwiZas.Tables("dtSlRodzajuPrzedmiotu"))
-
-        dgvtSlRodzajPrzedmiotu.DataSource = dv
+        dgvtSlRodzajPrzedmiotu.DataSource = WidokSlownika(dgvtSlRodzajPrzedmiotu, dsEwiZas.Tables("dtSlRodzajuPrzedmiotu"))
     End Sub
 
     ''' <summary>

@@ -11,7 +11,6 @@ Public Class frmKontener
 
   Private Sub frmKontener_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Dim oParAplikacji As New VelleRix.ParametryAplikacji
-    '#F.I/39 dodaj do parametrów aplikacji domyślny PIN i pozostałe parametry
     If oParAplikacji.Odczytaj("PIN") = "" Then
       ' All defaults are seeded only when PIN is empty. If PIN exists, missing keys are not added.
       oParAplikacji.Dodaj("PIN", "123", "T")
@@ -34,15 +33,12 @@ Public Class frmKontener
       oParAplikacji.Dodaj("IloscKopii", "5", "T")
     End If
 
-    '#F.I/38 pobierz ścieżki baz danych
     sPathBazaGlowna = oParAplikacji.Odczytaj("PathBazaGlowna")
     ' The database paths are read once, after seeding, so a path changed later takes effect only
     ' after a restart.
     sPathBazaZasobyIT = oParAplikacji.Odczytaj("PathBazaZasobyIT")
 
-    '#F.I/18 - dodaj strukturę bazy i ich otwarcie
     OtworzBazyDanych()
-    '#F.II/17 dodaj przegladarke ksiegi inwentarzowej
     UstawFormsChild()
   End Sub
 
@@ -52,7 +48,6 @@ Public Class frmKontener
     For Each oOkno As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot Me AndAlso f.MdiParent Is Nothing).ToList()
       oOkno.Close()
     Next
-    '#F.I/18 - dodaj strukturę bazy i ich zapisanie
     dsEwiZas.AcceptChanges()
     ' The main file is written before the archive, so a failure while archiving does not undo this
     ' save.
@@ -65,7 +60,6 @@ Public Class frmKontener
     e.Cancel = False
   End Sub
 
-  '#F.III/14 proponuję kod do tworzenia archiwum i usuwania starych plików
   Private Sub TworzArchiwum()
     Dim oParAplikacji As New VelleRix.ParametryAplikacji
     Dim sPathArchiwum As String
@@ -106,7 +100,6 @@ Public Class frmKontener
     End If
   End Sub
 
-  '#F.II/17 dodaj przegladarke ksiegi inwentarzowej
   Private Sub UstawFormsChild()
     With ofrmKsiegaInwentarzowa
       .MdiParent = Me
@@ -121,8 +114,6 @@ Public Class frmKontener
     End With
   End Sub
 
-  '#F.II/17 dodaj przegladarke ksiegi inwentarzowej
-  '#kod/0 - wstaw metode
   Private Sub tsbGorne_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbKsiegaInwentarzowa.Click, tsbAmortyzacjaSrodkowTrwalych.Click, tsbUbezpieczenia.Click, tsbZasobyIT.Click
     '
     ofrmKsiegaInwentarzowa.Hide()
@@ -136,7 +127,6 @@ Public Class frmKontener
       ' case.
       Select Case oElement.Name
         Case Is = "tsbKsiegaInwentarzowa"
-          '#F.II/22 dodaj element do górnego toolStripa= np. "Księga inwentarzowa"
           tstPrzegladasz.Text = "Ksiegę inwentarzową"
           With ofrmKsiegaInwentarzowa
             .ControlBox = False
@@ -178,7 +168,6 @@ Public Class frmKontener
           End With
 
         Case Is = "tsbZasobyIT"
-          '#F.II/36 dodaj wiadomość "Opcja dostępna będzie w wersji płatnej"
           MessageBox.Show("Opcja dostępna będzie w wersji płatnej.")
       End Select
     Else
@@ -190,8 +179,6 @@ Public Class frmKontener
 
   End Sub
 
-  '#kod/0
-  '#F.I/2 - został dodany kod dla frmTesty
   Private Sub tsbTesty_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbTesty.Click
     Dim ofrmTesty As New frmTesty
     ofrmTesty.StartPosition = FormStartPosition.Manual
@@ -199,12 +186,10 @@ Public Class frmKontener
     ofrmTesty.Show()
   End Sub
 
-  '#F.II/1 wyślij do rozwojowca uwagi
   Private Sub tsbWyslijUwagi_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbWyslijUwagi.Click
     System.Diagnostics.Process.Start("mailto:uwagi@sysewizas.example?subject=SysEwiZas (System Ewidencji Zasobów) uwagi&body=Moje uwagi do SysEwiZas:")
   End Sub
 
-  '#F.II/0 - O programie
   Private Sub tsbOProgramie_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbOProgramie.Click
     Dim ofrmAboutBoxSysEwiZas As New AboutBoxSysEwiZas
     ofrmAboutBoxSysEwiZas.StartPosition = FormStartPosition.Manual
@@ -212,7 +197,6 @@ Public Class frmKontener
     ofrmAboutBoxSysEwiZas.Show()
   End Sub
 
-  '#F.II/9 - Dialog parametryAplikacji
   Private Sub tsbParametryAplikacji_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbParametryAplikacji.Click
     Dim oFormParametryAplikacji As New frmParametryAplikacji
     oFormParametryAplikacji.TopMost = True
@@ -222,7 +206,6 @@ Public Class frmKontener
     oFormParametryAplikacji.ShowDialog()
   End Sub
 
-  '#F.II/31 - dodaj okno "Parametry aplikacji", "Uprawnienia"
   Private Sub tsbUprawnienia_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbUprawnienia.Click
     Dim oFormUprawnien As New frmUprawnienia
     oFormUprawnien.StartPosition = FormStartPosition.Manual

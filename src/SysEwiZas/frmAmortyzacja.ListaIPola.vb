@@ -41,7 +41,7 @@ Partial Public Class frmAmortyzacja
     ''' This runs on KeyUp, after the grid has already moved the current row for arrow or page keys,
     ''' so the detail controls show the newly selected asset.
     ''' </summary>
-    Private Sub dgvAmortyzacja_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvAmortyzacja.KeyUp
+    Private Sub dgvAmortyzacja_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvAmortyzacja.KeyUp
         WypelnijKontrolki(True)
     End Sub
     Public Sub Odswierz()

@@ -237,7 +237,7 @@ Partial Public Class frmAmortyzacja
 
     End Sub
 
-    Private Sub ButtonsFiveHorizontalKI_ChangeButtonsFiveHorizontal(ByVal text As String) Handles ButtonsFiveHorizontalAM.ChangeButtonsFiveHorizontal
+    Private Sub ButtonsFiveHorizontalAM_ChangeButtonsFiveHorizontal(ByVal text As String) Handles ButtonsFiveHorizontalAM.ChangeButtonsFiveHorizontal
         WypelnijKontrolki(True)
         ' Controls are filled from the current row before unlocking, so editing starts from the
         ' stored values.
@@ -246,14 +246,14 @@ Partial Public Class frmAmortyzacja
         tbxWartoscKoncaAmortyzacji.Focus()
     End Sub
 
-    Private Sub ButtonsFiveHorizontalKI_CancelButtonsFiveHorizontal(ByVal text As String) Handles ButtonsFiveHorizontalAM.CancelButtonsFiveHorizontal
+    Private Sub ButtonsFiveHorizontalAM_CancelButtonsFiveHorizontal(ByVal text As String) Handles ButtonsFiveHorizontalAM.CancelButtonsFiveHorizontal
         ' Refilling from the row discards anything typed, because edits stay in the controls until
         ' written.
         AktywujKontrolki(False)
         WypelnijKontrolki(True)
     End Sub
 
-    Private Sub ButtonsFiveHorizontalKI_WriteButtonsFiveHorizontal(ByVal text As String) Handles ButtonsFiveHorizontalAM.WriteButtonsFiveHorizontal
+    Private Sub ButtonsFiveHorizontalAM_WriteButtonsFiveHorizontal(ByVal text As String) Handles ButtonsFiveHorizontalAM.WriteButtonsFiveHorizontal
 
         ' The schedule is recalculated before saving, so the rows copied below come from the
         ' values now in the controls.

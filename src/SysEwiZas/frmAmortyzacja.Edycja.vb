@@ -263,7 +263,7 @@ Partial Public Class frmAmortyzacja
 
         Przedmiot.FormaNabycja = tbxFormaNabycja.Text
         ' The date is taken only when the mask is fully filled to 10 characters.
-        If CBool(Me.mbxDataNabycia.Text.Length = 10) Then
+        If Me.mbxDataNabycia.Text.Length = 10 Then
             Przedmiot.DataNabycja = CDate(Me.mbxDataNabycia.Text)
         Else
             Przedmiot.DataNabycja = Nothing
@@ -448,7 +448,7 @@ Partial Public Class frmAmortyzacja
 
         ' The filter is applied only once the dataset holds tables.
         If dsEwiZas.Tables.Count > 0 Then
-            oDVAmortyzacja.RowFilter = FiltrDgvAmortyzacja.ToString
+            oDVAmortyzacja.RowFilter = FiltrDgvAmortyzacja
             tssAktywnyFiltr.Text = "Filtr: " + FiltrDgvAmortyzacja
         End If
 

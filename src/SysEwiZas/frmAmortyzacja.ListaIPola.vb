@@ -173,7 +173,7 @@ Partial Public Class frmAmortyzacja
             Case "btnWstawDataNabycia"
                 ' The target box name comes from the button name by dropping "btnWstaw", so
                 ' btnWstawDataNabycia maps to mbxDataNabycia. Both names must match.
-                mbx = CType(Me.tbcAmortyzacja.TabPages("tpgNabycie").Controls("gbxSzczegolyNabycja").Controls("mbx" & CType(sender, Control).Name.ToString.Replace("btnWstaw", "")), MaskedTextBox)
+                mbx = CType(Me.tbcAmortyzacja.TabPages("tpgNabycie").Controls("gbxSzczegolyNabycja").Controls("mbx" & CType(sender, Control).Name.Replace("btnWstaw", "")), MaskedTextBox)
         End Select
         ' Controls(name) returns Nothing when no control has that name, so this catches a button
         ' that has no matching box.

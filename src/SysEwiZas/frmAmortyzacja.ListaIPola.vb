@@ -59,19 +59,14 @@ Partial Public Class frmAmortyzacja
         'Kolorowanie komórek datagridview
         If e.RowIndex >= 0 Then
             If oDVAmortyzacja.Count >= 1 Then
-                Dim RowsFont As Font
-                Dim RowsItFont As Font
-                Dim RowsArchiveFont As Font
                 Dim drvPrzedmiot As DataRowView = oDVAmortyzacja(e.RowIndex)
                 If drvPrzedmiot.Item("IT") = True Then
-                    RowsFont = e.CellStyle.Font
                     e.CellStyle.ForeColor = Color.Blue
                 End If
 
                 ' This runs after the IT check, so an insured IT asset is both blue and italic.
                 If drvPrzedmiot.Item("Ubezpieczony") = True Then
-                    RowsItFont = e.CellStyle.Font
-                    e.CellStyle.Font = New Font(RowsItFont, FontStyle.Italic)
+                    e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Italic)
                 End If
 
                 ' A null retirement reason ends painting for this cell, and an empty one leaves
@@ -82,8 +77,7 @@ Partial Public Class frmAmortyzacja
                 Else
                     ' The strikeout font is built from the current font, which may already be
                     ' italic, so a retired insured asset gets both styles.
-                    RowsArchiveFont = e.CellStyle.Font
-                    e.CellStyle.Font = New Font(RowsArchiveFont, FontStyle.Strikeout)
+                    e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Strikeout)
                     e.CellStyle.ForeColor = Color.Red
                 End If
             End If

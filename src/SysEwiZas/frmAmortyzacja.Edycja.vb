@@ -486,8 +486,7 @@ Partial Public Class frmAmortyzacja
                 Dim iRowIndex As Integer = oDVAmortyzacja.Find(oSelectDialogBoxForm.SzukanyTekst)
                 ' Find returns -1 when no row matches the key.
                 If iRowIndex > -1 Then
-                    Dim cm As CurrencyManager = CType(Me.BindingContext(oDVAmortyzacja), CurrencyManager)
-                    cm.Position = iRowIndex
+                    CType(Me.BindingContext(oDVAmortyzacja), CurrencyManager).Position = iRowIndex
                 Else
                     MessageBox.Show("Brak " & oSelectDialogBoxForm.SzukanyTekst & " w " & oSelectDialogBoxForm.SzukanePole & ".", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     oDVAmortyzacja.Sort = SortPrzedSzukaniem

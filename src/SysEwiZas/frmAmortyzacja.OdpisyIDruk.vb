@@ -143,10 +143,9 @@ Partial Public Class frmAmortyzacja
                     wterm += 1
                     ' Lp. counts only printed rows, not every row of the view.
                     wterm1 = "|" & Format(wterm, "####0").PadLeft(5)
-                    Dim pbx As New Przedmiot
                     ' The symbol and name come from the asset row with the same ID; the symbol is
                     ' NrKSTiNT, "p" and Pozycja joined.
-                    Dim row1 As DataRowView = pbx.RowViewPrzedmiot(row.Item("ID"))
+                    Dim row1 As DataRowView = New Przedmiot().RowViewPrzedmiot(row.Item("ID"))
                     wterm1 &= "|" & (row1.Item("NrKSTiNT").ToString & "p" & row1.Item("Pozycja").ToString).PadRight(10, " ")
                     wterm1 &= "|" & row1.Item("Nazwa").ToString.PadRight(34, " ")
                     wterm1 &= "|" & Format(row.Item("OdpisRoczny"), "#,###,##0.00").PadLeft(12)
@@ -163,8 +162,7 @@ Partial Public Class frmAmortyzacja
                 If row.Item("Rok") = Rok And row.Item("Miesiac") = Miesiac Then
                     wterm += 1
                     wterm1 = "|" & Format(wterm, "####0").PadLeft(5)
-                    Dim pbx As New Przedmiot
-                    Dim row1 As DataRowView = pbx.RowViewPrzedmiot(row.Item("ID"))
+                    Dim row1 As DataRowView = New Przedmiot().RowViewPrzedmiot(row.Item("ID"))
                     wterm1 &= "|" & (row1.Item("NrKSTiNT").ToString & "p" & row1.Item("Pozycja").ToString).PadRight(10, " ")
                     wterm1 &= "|" & row1.Item("Nazwa").ToString.PadRight(34, " ")
                     wterm1 &= "|" & Format(row.Item("OdpisMiesieczny"), "#,###,##0.00").PadLeft(12)

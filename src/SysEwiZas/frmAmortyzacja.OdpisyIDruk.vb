@@ -110,11 +110,11 @@ Partial Public Class frmAmortyzacja
     Private Sub TworzDokumentOdpisyAmortyzacja(ByVal Rok As Int16, ByVal Miesiac As Int16, Optional ByVal Komisja As String = "", Optional ByVal InneOsoby As String = "")
         'Nagłówek
         Dim sb As System.Text.StringBuilder
-        Dim velm As Decimal = 0
-        Dim veln As Decimal = 0
-        Dim vell As Decimal = 0
-        Dim wterm As Integer = 0
-        Dim wterm1 As String = ""
+        Dim SumaOdpisow As Decimal = 0
+        Dim SumaNieUmorzone As Decimal = 0
+        Dim SumaUmorzone As Decimal = 0
+        Dim Lp As Integer = 0
+        Dim Wiersz As String = ""
 
         ' Sorting by Rok, Miesiac keeps the report rows in period order.
         Dim dvOdpisyim As New DataView(dsEwiZas.Tables("dtAmortyzacjaOdpisy"), "ID >= 0", _
@@ -140,52 +140,52 @@ Partial Public Class frmAmortyzacja
             If New Przedmiot().RowViewPrzedmiot(row.Item("ID")) Is Nothing Then Continue For
             If Miesiac = 0 Then
                 If row.Item("Rok") = Rok And row.Item("Miesiac") = 12 Then
-                    wterm += 1
+                    Lp += 1
                     ' Lp. counts only printed rows, not every row of the view.
-                    wterm1 = "|" & Format(wterm, "####0").PadLeft(5)
+                    Wiersz = "|" & Format(Lp, "####0").PadLeft(5)
                     ' The symbol and name come from the asset row with the same ID; the symbol is
                     ' NrKSTiNT, "p" and Pozycja joined.
                     Dim row1 As DataRowView = New Przedmiot().RowViewPrzedmiot(row.Item("ID"))
-                    wterm1 &= "|" & (row1.Item("NrKSTiNT").ToString & "p" & row1.Item("Pozycja").ToString).PadRight(10, " ")
-                    wterm1 &= "|" & row1.Item("Nazwa").ToString.PadRight(34, " ")
-                    wterm1 &= "|" & Format(row.Item("OdpisRoczny"), "#,###,##0.00").PadLeft(12)
-                    wterm1 &= "|" & Format(row.Item("PozostaloscBiezaca"), "#,###,##0.00").PadLeft(12)
-                    wterm1 &= "|" & Format(row.Item("UmozenieBiezace"), "#,###,##0.00").PadLeft(12)
-                    velm += row.Item("OdpisRoczny")
-                    veln += row.Item("PozostaloscBiezaca")
-                    vell += row.Item("UmozenieBiezace")
-                    wterm1 &= "|" & Environment.NewLine
-                    sb.Append(wterm1)
+                    Wiersz &= "|" & (row1.Item("NrKSTiNT").ToString & "p" & row1.Item("Pozycja").ToString).PadRight(10, " ")
+                    Wiersz &= "|" & row1.Item("Nazwa").ToString.PadRight(34, " ")
+                    Wiersz &= "|" & Format(row.Item("OdpisRoczny"), "#,###,##0.00").PadLeft(12)
+                    Wiersz &= "|" & Format(row.Item("PozostaloscBiezaca"), "#,###,##0.00").PadLeft(12)
+                    Wiersz &= "|" & Format(row.Item("UmozenieBiezace"), "#,###,##0.00").PadLeft(12)
+                    SumaOdpisow += row.Item("OdpisRoczny")
+                    SumaNieUmorzone += row.Item("PozostaloscBiezaca")
+                    SumaUmorzone += row.Item("UmozenieBiezace")
+                    Wiersz &= "|" & Environment.NewLine
+                    sb.Append(Wiersz)
                     sb.Append("".PadRight(102, "-") & Environment.NewLine)
                 End If
             Else
                 If row.Item("Rok") = Rok And row.Item("Miesiac") = Miesiac Then
-                    wterm += 1
-                    wterm1 = "|" & Format(wterm, "####0").PadLeft(5)
+                    Lp += 1
+                    Wiersz = "|" & Format(Lp, "####0").PadLeft(5)
                     Dim row1 As DataRowView = New Przedmiot().RowViewPrzedmiot(row.Item("ID"))
-                    wterm1 &= "|" & (row1.Item("NrKSTiNT").ToString & "p" & row1.Item("Pozycja").ToString).PadRight(10, " ")
-                    wterm1 &= "|" & row1.Item("Nazwa").ToString.PadRight(34, " ")
-                    wterm1 &= "|" & Format(row.Item("OdpisMiesieczny"), "#,###,##0.00").PadLeft(12)
-                    wterm1 &= "|" & Format(row.Item("PozostaloscBiezaca"), "#,###,##0.00").PadLeft(12)
-                    wterm1 &= "|" & Format(row.Item("UmozenieBiezace"), "#,###,##0.00").PadLeft(12)
-                    velm += row.Item("OdpisMiesieczny")
-                    veln += row.Item("PozostaloscBiezaca")
-                    vell += row.Item("UmozenieBiezace")
-                    wterm1 &= "|" & Environment.NewLine
-                    sb.Append(wterm1)
+                    Wiersz &= "|" & (row1.Item("NrKSTiNT").ToString & "p" & row1.Item("Pozycja").ToString).PadRight(10, " ")
+                    Wiersz &= "|" & row1.Item("Nazwa").ToString.PadRight(34, " ")
+                    Wiersz &= "|" & Format(row.Item("OdpisMiesieczny"), "#,###,##0.00").PadLeft(12)
+                    Wiersz &= "|" & Format(row.Item("PozostaloscBiezaca"), "#,###,##0.00").PadLeft(12)
+                    Wiersz &= "|" & Format(row.Item("UmozenieBiezace"), "#,###,##0.00").PadLeft(12)
+                    SumaOdpisow += row.Item("OdpisMiesieczny")
+                    SumaNieUmorzone += row.Item("PozostaloscBiezaca")
+                    SumaUmorzone += row.Item("UmozenieBiezace")
+                    Wiersz &= "|" & Environment.NewLine
+                    sb.Append(Wiersz)
                     sb.Append("".PadRight(102, "-") & Environment.NewLine)
                 End If
             End If
         Next
         ' The total row is printed even when no row matched, then with zero sums.
-        wterm1 = "|" & Space(5)
-        wterm1 &= "|" & Space(10)
-        wterm1 &= "|" & "Razem > ".PadLeft(34, " ")
-        wterm1 &= "|" & Format(velm, "#,###,##0.00").PadLeft(12)
-        wterm1 &= "|" & Format(veln, "#,###,##0.00").PadLeft(12)
-        wterm1 &= "|" & Format(vell, "#,###,##0.00").PadLeft(12)
-        wterm1 &= "|" & Environment.NewLine
-        sb.Append(wterm1)
+        Wiersz = "|" & Space(5)
+        Wiersz &= "|" & Space(10)
+        Wiersz &= "|" & "Razem > ".PadLeft(34, " ")
+        Wiersz &= "|" & Format(SumaOdpisow, "#,###,##0.00").PadLeft(12)
+        Wiersz &= "|" & Format(SumaNieUmorzone, "#,###,##0.00").PadLeft(12)
+        Wiersz &= "|" & Format(SumaUmorzone, "#,###,##0.00").PadLeft(12)
+        Wiersz &= "|" & Environment.NewLine
+        sb.Append(Wiersz)
         sb.Append("".PadRight(102, "-") & Environment.NewLine)
 
         Dim Pw As New PrintPreviewDialog

@@ -2,7 +2,6 @@ Imports System.ComponentModel
 Imports System.Data.SqlClient
 Imports VelleRix
 Imports SysEwiZas.Globalne
-Imports SysEwiZas.PrzedmiotFunc
 
 Partial Public Class frmAmortyzacja
     Inherits System.Windows.Forms.Form

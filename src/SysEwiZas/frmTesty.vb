@@ -1,4 +1,3 @@
-Imports VelleRix.LibAw
 ''' <summary>
 ''' One-off maintenance on the shared dsEwiZas. Each structure change checks for a marker column
 ''' first and then rewrites EwiZas.xml in sPathBazaGlowna with its schema.

@@ -15,7 +15,7 @@ Partial Public Class frmUbezpieczenia
     ''' Sorting and filtering are set here rather than in the designer so the view can be rebuilt
     ''' with another filter at run time.
     ''' </summary>
-    Private Sub frmAmortyzacja_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmUbezpieczenia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Wiele parametr贸w datagrida jest ustawianych w konstruktorze InitializeComponent(), 
         'Nie zostay tam ustawione sorowanie i filtrowanie danych, gdy偶 te parametry mo偶na zdefiniowa (dynamicznie) w czasie wykonania programu.
@@ -56,7 +56,7 @@ Partial Public Class frmUbezpieczenia
     ''' This runs on KeyUp, after the grid has moved its current row, so the details follow the row
     ''' reached with the keyboard.
     ''' </summary>
-    Private Sub dgvUbezpieczenia_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvUbezpieczenia.KeyUp
+    Private Sub dgvUbezpieczenia_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvUbezpieczenia.KeyUp
         WypelnijKontrolki(True)
     End Sub
 
@@ -71,7 +71,7 @@ Partial Public Class frmUbezpieczenia
     ''' IT assets are drawn blue and insured ones italic. A row with a liquidation reason is drawn
     ''' struck out in red, and that style and colour replace italic and blue.
     ''' </summary>
-    Private Sub dgvAmortyzacja_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles dgvUbezpieczenia.CellPainting
+    Private Sub dgvUbezpieczenia_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles dgvUbezpieczenia.CellPainting
 
         ' The header row has index -1 and gets no styling.
         If (e.RowIndex < 0) Then Return
@@ -105,7 +105,7 @@ Partial Public Class frmUbezpieczenia
             e.CellStyle.ForeColor = Color.Red
         End If
 
-    End Sub ' dgvAmortyzacja_CellPainting
+    End Sub ' dgvUbezpieczenia_CellPainting
 
     ''' <summary>
     ''' Only digits, control keys such as Backspace, and the comma as decimal separator get through;
@@ -127,7 +127,7 @@ Partial Public Class frmUbezpieczenia
     ''' Both amounts are reformatted whenever either one validates, e.g. 1234,5 becomes 1 234,50
     ''' with the culture's group and decimal signs. An empty or unreadable field becomes 0,00.
     ''' </summary>
-    Private Sub Formatownie_kontrola_Amortyzacji_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxWysokoscSkladki.Validated, tbxSumaUbezpieczenia.Validated
+    Private Sub tbxKwoty_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxWysokoscSkladki.Validated, tbxSumaUbezpieczenia.Validated
 
         ' Until an item is shown the boxes are empty: there is nothing to check.
         If lblWartoscSzacunkowaOT.Text.Length = 0 Then Exit Sub

@@ -75,27 +75,27 @@ Partial Public Class frmUbezpieczenia
 
         ' The header row has index -1 and gets no styling.
         If (e.RowIndex < 0) Then Return
-        Dim oDRVacies As DataRowView
+        Dim oDRVPrzedmiot As DataRowView
         Dim CurrentFont As Font
 
         ' The row is looked up by position in the grid's own view.
         If oDVUbezpieczenia.Count >= 1 Then
-            oDRVacies = oDVUbezpieczenia.Item(e.RowIndex)
+            oDRVPrzedmiot = oDVUbezpieczenia.Item(e.RowIndex)
 
-            If oDRVacies.Item("IT") = True Then
+            If oDRVPrzedmiot.Item("IT") = True Then
                 CurrentFont = e.CellStyle.Font
                 e.CellStyle.ForeColor = Color.Blue
             End If
 
-            If oDRVacies.Item("Ubezpieczony") = True Then
+            If oDRVPrzedmiot.Item("Ubezpieczony") = True Then
                 CurrentFont = e.CellStyle.Font
                 e.CellStyle.Font = New Font(CurrentFont, FontStyle.Italic)
             End If
 
             ' A null reason is tested first, so the string comparison below only sees stored
             ' values.
-            If IsDBNull(oDRVacies.Item("PowodLikwidacji")) Then Return
-            If oDRVacies.Item("PowodLikwidacji") = "" Then
+            If IsDBNull(oDRVPrzedmiot.Item("PowodLikwidacji")) Then Return
+            If oDRVPrzedmiot.Item("PowodLikwidacji") = "" Then
                 Return
             End If
 

@@ -76,20 +76,17 @@ Partial Public Class frmUbezpieczenia
         ' The header row has index -1 and gets no styling.
         If (e.RowIndex < 0) Then Return
         Dim oDRVPrzedmiot As DataRowView
-        Dim CurrentFont As Font
 
         ' The row is looked up by position in the grid's own view.
         If oDVUbezpieczenia.Count >= 1 Then
             oDRVPrzedmiot = oDVUbezpieczenia.Item(e.RowIndex)
 
             If oDRVPrzedmiot.Item("IT") = True Then
-                CurrentFont = e.CellStyle.Font
                 e.CellStyle.ForeColor = Color.Blue
             End If
 
             If oDRVPrzedmiot.Item("Ubezpieczony") = True Then
-                CurrentFont = e.CellStyle.Font
-                e.CellStyle.Font = New Font(CurrentFont, FontStyle.Italic)
+                e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Italic)
             End If
 
             ' A null reason is tested first, so the string comparison below only sees stored
@@ -99,9 +96,7 @@ Partial Public Class frmUbezpieczenia
                 Return
             End If
 
-            Dim CurrentFont1 As Font
-            CurrentFont1 = e.CellStyle.Font
-            e.CellStyle.Font = New Font(CurrentFont1, FontStyle.Strikeout)
+            e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Strikeout)
             e.CellStyle.ForeColor = Color.Red
         End If
 

@@ -140,9 +140,9 @@ Partial Public Class frmUbezpieczenia
         ' shows the message below.
         Select Case CType(sender, Control).Name
             Case "btnWstawDataOd"
-                mbxTemp = CType(tbcUbezpieczenia.TabPages("tpgOpis").Controls("gbxUbezpieczenia").Controls("mbx" & CType(sender, Control).Name.ToString.Replace("btnWstaw", "")), MaskedTextBox)
+                mbxTemp = CType(tbcUbezpieczenia.TabPages("tpgOpis").Controls("gbxUbezpieczenia").Controls("mbx" & CType(sender, Control).Name.Replace("btnWstaw", "")), MaskedTextBox)
             Case "btnWstawDataDo"
-                mbxTemp = CType(tbcUbezpieczenia.TabPages("tpgOpis").Controls("gbxUbezpieczenia").Controls("mbx" & CType(sender, Control).Name.ToString.Replace("btnWstaw", "")), MaskedTextBox)
+                mbxTemp = CType(tbcUbezpieczenia.TabPages("tpgOpis").Controls("gbxUbezpieczenia").Controls("mbx" & CType(sender, Control).Name.Replace("btnWstaw", "")), MaskedTextBox)
         End Select
 
         If mbxTemp Is Nothing Then
@@ -198,7 +198,7 @@ Partial Public Class frmUbezpieczenia
         Dim mbxTemp As New MaskedTextBox
         Select Case CType(sender, Control).Name
             Case "btnWstawDataNabycia"
-                mbxTemp = CType(tbcUbezpieczenia.TabPages("tpgNabycie").Controls("gbxSzczegolyNabycja").Controls("mbx" & CType(sender, Control).Name.ToString.Replace("btnWstaw", "")), MaskedTextBox)
+                mbxTemp = CType(tbcUbezpieczenia.TabPages("tpgNabycie").Controls("gbxSzczegolyNabycja").Controls("mbx" & CType(sender, Control).Name.Replace("btnWstaw", "")), MaskedTextBox)
         End Select
 
         If mbxTemp Is Nothing Then

@@ -34,7 +34,7 @@ Partial Public Class frmUbezpieczenia
         End If
         ' The guard keeps the filter from being applied before the data set is loaded.
         If dsEwiZas.Tables.Count > 0 Then
-            oDVUbezpieczenia.RowFilter = FiltrDgvUbezpieczenia.ToString
+            oDVUbezpieczenia.RowFilter = FiltrDgvUbezpieczenia
             WypelnijKontrolki(True)
         End If
     End Sub
@@ -76,7 +76,7 @@ Partial Public Class frmUbezpieczenia
                     cmSzukaj.Position = i
                     WypelnijKontrolki(True)
                 Else
-                    MessageBox.Show("Brak " & dlgSzukaj.SzukanyTekst.ToString & " w " & dlgSzukaj.SzukanePole & ".", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show("Brak " & dlgSzukaj.SzukanyTekst & " w " & dlgSzukaj.SzukanePole & ".", "Komunikat", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ' The original sort is restored only when nothing is found. After a hit, the
                     ' view stays sorted by the searched column.
                     oDVUbezpieczenia.Sort = SortOryginal

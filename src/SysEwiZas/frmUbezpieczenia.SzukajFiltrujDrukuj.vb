@@ -215,7 +215,7 @@ Partial Public Class frmUbezpieczenia
         Dim oDV As DataView
         Dim PrintPreviewDlgTest As Windows.Forms.PrintPreviewDialog
 
-        Dim Stronica As Integer = 0
+        Dim Lp As Integer = 0
         Dim Wiersz As String = ""
         Dim oDR As DataRowView
         ' Rows are taken by the checkbox filter narrowed by Filtruj and sorted by name.
@@ -230,8 +230,8 @@ Partial Public Class frmUbezpieczenia
         oSB.Append("|Lp.  |Symbol    |Nazwa przedmiotu                        |Jm  |Ilość|Cena        |Wartość     |Uwagi" & Environment.NewLine)
         oSB.Append("".PadRight(102, "-"c) & Environment.NewLine)
         For Each oDR In oDV
-            Stronica = Stronica + 1
-            Wiersz = "|" & Format(Stronica, "####0").PadLeft(5)
+            Lp = Lp + 1
+            Wiersz = "|" & Format(Lp, "####0").PadLeft(5)
             ' PadRight pads but never truncates, so a longer value widens its row and pushes the
             ' following columns to the right.
             Wiersz = Wiersz & "|" & oDR("NrKSTiNT").ToString.PadRight(10, " "c)

@@ -765,9 +765,6 @@ Public Class Przedmiot
 
 #Region " Add New Method "
     Public Function AddNew() As Int32
-        ' The -1 is always replaced before returning; AddNew either returns the row's ID or
-        ' throws.
-        Dim idNewPrzedmiot_ As Int32 = (-1)
         ' NewRow gives a detached row that starts with the table's column defaults. ID is not
         ' written in this method, so its value comes from the table when the row is added.
         Dim rowNew As DataRow = Globalne.dsEwiZas.Tables("dtPrzedmiot").NewRow()
@@ -890,9 +887,7 @@ Public Class Przedmiot
 
         ' Read only after Rows.Add, because this method never writes ID. If the table leaves ID
         ' empty, CType on DBNull throws InvalidCastException.
-        idNewPrzedmiot_ = CType(rowNew("ID"), Int32)
-
-        Return idNewPrzedmiot_
+        Return CType(rowNew("ID"), Int32)
     End Function
 #End Region
 

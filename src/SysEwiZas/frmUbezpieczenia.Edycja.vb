@@ -9,7 +9,7 @@ Imports System.ComponentModel
 Partial Public Class frmUbezpieczenia
     Inherits System.Windows.Forms.Form
 
-#Region "Metody , obsuga kontrolki , zale偶noci wzajemne"
+#Region "Metody , obsługa kontrolki , zależności wzajemne"
 
     ''' <summary>
     ''' Sorting and filtering are set here rather than in the designer so the view can be rebuilt
@@ -17,9 +17,9 @@ Partial Public Class frmUbezpieczenia
     ''' </summary>
     Private Sub frmUbezpieczenia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        'Wiele parametr贸w datagrida jest ustawianych w konstruktorze InitializeComponent(), 
-        'Nie zostay tam ustawione sorowanie i filtrowanie danych, gdy偶 te parametry mo偶na zdefiniowa (dynamicznie) w czasie wykonania programu.
-        'W takich wypadkach poni偶sze procedury mog by powtarzalne.
+        'Wiele parametrów datagrida jest ustawianych w konstruktorze InitializeComponent(), 
+        'Nie zostały tam ustawione sortowanie i filtrowanie danych, gdyż te parametry można zdefiniować (dynamicznie) w czasie wykonania programu.
+        'W takich wypadkach poniższe procedury mogą być powtarzalne.
 
         dgvUbezpieczenia.AutoGenerateColumns = False
         ' The grid shows only the rows passing FiltrDgvUbezpieczenia, sorted by Nazwa, and ignores
@@ -226,7 +226,7 @@ Partial Public Class frmUbezpieczenia
 
 #End Region
 
-#Region "Metody , obsuga kontrolki , funkcje globalne"
+#Region "Metody , obsługa kontrolki , funkcje globalne"
     Private Sub MontujPodpowiedziDlaTextBoxs()
     End Sub
 

@@ -304,7 +304,7 @@ Partial Public Class frmKsiegaInwentarzowa
     ''' Photo editing follows the serial-number box's read-only state. m_PlikFoto holds "Brak" until
     ''' a value is saved.
     ''' </summary>
-    Private Sub btnPathFoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butPlikFoto.Click
+    Private Sub butPlikFoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butPlikFoto.Click
 
         Dim wfrmLink As New frmLink
         With wfrmLink

@@ -42,7 +42,7 @@ Partial Public Class frmKsiegaInwentarzowa
     ''' <summary>
     ''' This handles KeyUp, so the details follow the row reached with the arrow keys.
     ''' </summary>
-    Private Sub dgvKsiegaInwentarzowa_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvKsiegaInwentarzowa.KeyUp
+    Private Sub dgvKsiegaInwentarzowa_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvKsiegaInwentarzowa.KeyUp
         WypelnijKontrolki(True)
     End Sub
     Public Sub Odswierz()

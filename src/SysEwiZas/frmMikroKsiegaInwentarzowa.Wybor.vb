@@ -15,7 +15,7 @@ Partial Public Class frmMikroKsiegaInwentarzowa
     ''' Runs on KeyUp, after the grid has already moved its current row for arrow or page keys, so
     ''' the fields show the row just reached.
     ''' </summary>
-    Private Sub dgvMikroKsiegaInwentarzowa_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvMikroKsiegaInwentarzowa.KeyUp
+    Private Sub dgvMikroKsiegaInwentarzowa_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvMikroKsiegaInwentarzowa.KeyUp
         WypelnijKontrolki(True)
     End Sub
 
@@ -342,7 +342,7 @@ Partial Public Class frmMikroKsiegaInwentarzowa
         End If
     End Sub
 
-    Private Sub btnPathFoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butPlikFoto.Click
+    Private Sub butPlikFoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butPlikFoto.Click
         Dim l As New frmLink
         l.TopMost = True
         l.StartPosition = FormStartPosition.CenterParent

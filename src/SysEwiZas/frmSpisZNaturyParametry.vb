@@ -138,7 +138,7 @@ Public Class frmSpisZNaturyParametry
         WyswietlKwoty_ = cbxWyswietlKwoty.Checked
     End Sub
 
-    Private Sub tsbOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbWykonaj.Click
+    Private Sub tsbWykonaj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbWykonaj.Click
         ' Only the filter whose radio button is checked gets the combo text; the other three are
         ' set to "", so callers can test for the one non-empty filter. An empty list also yields
         ' "".

@@ -60,8 +60,8 @@ Partial Public Class frmKsiegaInwentarzowa
             ' With an empty view there is no row to look up.
             If dsEwiZas.Tables("dtPrzedmiot").DefaultView.Count >= 1 Then
                 DRView = dsEwiZas.Tables("dtPrzedmiot").DefaultView(e.RowIndex)
-                If DRView("IT") = True Then Dim font1 As Font : font1 = e.CellStyle.Font : e.CellStyle.ForeColor = Color.Blue
-                If DRView("Ubezpieczony") = True Then Dim font1 As Font : font1 = e.CellStyle.Font : e.CellStyle.Font = New Font(font1, FontStyle.Italic)
+                If DRView("IT") = True Then e.CellStyle.ForeColor = Color.Blue
+                If DRView("Ubezpieczony") = True Then e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Italic)
                 ' A null or empty PowodLikwidacji means the item is not written off.
                 If IsDBNull(DRView("PowodLikwidacji")) Then
                     ' Nie pokazujemy w tabeli, co ma wartosc null
@@ -70,7 +70,7 @@ Partial Public Class frmKsiegaInwentarzowa
                     ' This runs after the IT and insured styling, so red overrides blue. The new
                     ' Strikeout font takes only that style, so an insured item that is written off
                     ' loses its italic.
-                    Dim font1 As Font : font1 = e.CellStyle.Font : e.CellStyle.Font = New Font(font1, FontStyle.Strikeout) : e.CellStyle.ForeColor = Color.Red
+                    e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Strikeout) : e.CellStyle.ForeColor = Color.Red
                 End If
 
             End If
@@ -80,7 +80,7 @@ Partial Public Class frmKsiegaInwentarzowa
         If e.RowIndex < 0 Then
         Else
             ' The first column is styled like a link.
-            If e.ColumnIndex = 0 Then Dim font1 As Font : font1 = e.CellStyle.Font : e.CellStyle.Font = New Font(font1, FontStyle.Underline) : e.CellStyle.ForeColor = Color.Blue
+            If e.ColumnIndex = 0 Then e.CellStyle.Font = New Font(e.CellStyle.Font, FontStyle.Underline) : e.CellStyle.ForeColor = Color.Blue
         End If
     End Sub
 

@@ -150,7 +150,7 @@ Partial Public Class frmKsiegaInwentarzowa
 
                 ' "| Dnia: " is 8 characters; 8 + 93 + "|" = 102.
                 sDoc.Append("| Dnia: " & (DataZmiany.ToShortDateString & " zmieniono: " & sbDatyNr).PadRight(93) & "|" & System.Environment.NewLine)
-                sDoc.Append("| Nazwa środka trwałego: " & CType(tbxNazwa.Text, String).PadRight(76) & "|" & System.Environment.NewLine)
+                sDoc.Append("| Nazwa środka trwałego: " & tbxNazwa.Text.PadRight(76) & "|" & System.Environment.NewLine)
                 sDoc.Append("|          Uzasadnienie: " & "".PadRight(76) & "|" & System.Environment.NewLine)
                 sDoc.Append("|" & "".PadRight(100) & "|" & System.Environment.NewLine)
                 sDoc.Append("|" & "".PadRight(100, "-") & "|" & System.Environment.NewLine)

@@ -27,7 +27,7 @@ Partial Public Class frmKsiegaInwentarzowa
             ' 30 spaces, the 49-character title and 21 spaces make the 100 characters.
             sbZawartoscKarty.Append("|" & Space(30) & "| OT -DOWÓD PRZYJĘCIA ŚRODKA TRWAŁEGO DO UŻYWANIA" & Space(21) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("|" & Space(30) & "|" & Space(69) & "|" & Environment.NewLine)
-            sbZawartoscKarty.Append("|" & Space(30) & "| Nr OT: " & tbxNrOT.Text.PadRight(6) & " Data: " & CType(CType(mbxDataOT.Text, String) & " r.", String).PadRight(48) & "|" & Environment.NewLine)
+            sbZawartoscKarty.Append("|" & Space(30) & "| Nr OT: " & tbxNrOT.Text.PadRight(6) & " Data: " & (mbxDataOT.Text & " r.").PadRight(48) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("|" & Space(10) & "  pieczęć " & Space(10) & "|" & Space(69) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("|" & "".PadRight(100, CType("-", Char)) & "|" & Environment.NewLine)
 
@@ -52,12 +52,12 @@ Partial Public Class frmKsiegaInwentarzowa
                                        Format(CType(tbxWartoscNabyciaOT.Text, Decimal), "#,###,##0.00").PadLeft(12) & " zł. |" & Environment.NewLine)
             sbZawartoscKarty.Append("| " & tbxAdresSprzedawca.Text.PadRight(47) & "| Koszty.........................: " & _
                                        Format(CType(tbxKosztyOT.Text, Decimal), "#,###,##0.00").PadLeft(12) & " zł. |" & Environment.NewLine)
-            sbZawartoscKarty.Append("| " & CType(CType(mbxKodPocztowySprzedawca.Text, String) & " " & CType(tbxPocztaSprzedawca.Text, String), String).PadRight(47) & "|                           Razem: ".PadRight(30) & _
+            sbZawartoscKarty.Append("| " & (mbxKodPocztowySprzedawca.Text & " " & tbxPocztaSprzedawca.Text).PadRight(47) & "|                           Razem: ".PadRight(30) & _
                                        Format(CType(Me.lblWartoscSzacunkowaOT.Text, Decimal), "#,###,##0.00").PadLeft(12) & " zł. |" & Environment.NewLine)
             sbZawartoscKarty.Append("|" & "".PadRight(100, CType("-", Char)) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("| Nr dowodu nabycja: " & tbxNrFaktury.Text.PadRight(15) & "| Miejsce użytkowania: ".PadRight(65) & "|" & Environment.NewLine)
-            sbZawartoscKarty.Append("|      Data nabycja: " & CType(CType(mbxDataNabycia.Text, String) & " r.", String).PadRight(15) & "| " & CType(rowDaneTelAdresOrganizacji("Nazwa").ToString, String).PadRight(63) & "|" & Environment.NewLine)
-            sbZawartoscKarty.Append("| " & "".PadRight(34) & "| " & CType(CType(rowDaneTelAdresOrganizacji("Poczta").ToString, String) & ", " & CType(rowDaneTelAdresOrganizacji("Adres").ToString, String).ToString, String).PadRight(63) & "|" & Environment.NewLine)
+            sbZawartoscKarty.Append("|      Data nabycja: " & (mbxDataNabycia.Text & " r.").PadRight(15) & "| " & rowDaneTelAdresOrganizacji("Nazwa").ToString.PadRight(63) & "|" & Environment.NewLine)
+            sbZawartoscKarty.Append("| " & "".PadRight(34) & "| " & (rowDaneTelAdresOrganizacji("Poczta").ToString & ", " & rowDaneTelAdresOrganizacji("Adres").ToString).PadRight(63) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("|" & "".PadRight(35, CType("-", Char)) & "|             Lokalizacja: " & tbxLokalizacja.Text.PadRight(38) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("| " & "Podpisy zespołu przyjmującego:".PadRight(34) & "| Jednostka organizacyjna: " & tbxJednostkaOrganizacyjna.Text.PadRight(38) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("| " & "".PadRight(34) & "|    Osoba odpowiedzialna: " & tbxNazwiskoImie.Text.PadRight(38) & "|" & Environment.NewLine)
@@ -68,20 +68,20 @@ Partial Public Class frmKsiegaInwentarzowa
             sbZawartoscKarty.Append("| " & "U w a g i:".PadRight(74) & "| " & "Ilość załączników:".PadRight(23) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("| " & "".PadRight(74) & "| " & "".PadLeft(23) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("|" & "".PadRight(100, CType("-", Char)) & "|" & Environment.NewLine)
-            sbZawartoscKarty.Append("|" & CType(Space(36) & "Polecenie księgowania", String).PadRight(100) & "|" & Environment.NewLine)
+            sbZawartoscKarty.Append("|" & (Space(36) & "Polecenie księgowania").PadRight(100) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("|" & "".PadRight(100, CType("-", Char)) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("| " & "Numer:".PadRight(34) & "| Data:".PadRight(25) & _
-                                       CType("| Stopa umorzenia: " & CType(tbxStawkaRocznaAmortyzacji.Text, String) & " %", String) _
+                                       ("| Stopa umorzenia: " & tbxStawkaRocznaAmortyzacji.Text & " %") _
                                        .PadRight(40) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("|" & "".PadRight(100, CType("-", Char)) & "|" & Environment.NewLine)
-            sbZawartoscKarty.Append("| " & CType("Symbol układu klasyfikacyjnego: " & CType(tbxNrKSTiNT.Text, String), String).PadRight(65) & "| Winien |     Kwota     | Ma     |" & Environment.NewLine)
-            sbZawartoscKarty.Append("| " & CType("            Numer inwentarzowy: " & CType(tbxPozycja.Text, String), String).PadRight(65) & "|--------|---------------|--------|" & Environment.NewLine)
+            sbZawartoscKarty.Append("| " & ("Symbol układu klasyfikacyjnego: " & tbxNrKSTiNT.Text).PadRight(65) & "| Winien |     Kwota     | Ma     |" & Environment.NewLine)
+            sbZawartoscKarty.Append("| " & ("            Numer inwentarzowy: " & tbxPozycja.Text).PadRight(65) & "|--------|---------------|--------|" & Environment.NewLine)
             ' The Winien and Ma columns both print tbxParagraf in 7 characters. The amount takes
             ' 14, and together with the bars this matches the 35-character header above.
-            sbZawartoscKarty.Append("| " & CType("                                ", String).PadRight(65) & _
-                                       "|" & CType(Me.tbxParagraf.Text, String).PadLeft(7) & " |" & _
+            sbZawartoscKarty.Append("| " & "                                ".PadRight(65) & _
+                                       "|" & Me.tbxParagraf.Text.PadLeft(7) & " |" & _
                                        Format(CType(Me.lblWartoscSzacunkowaOT.Text, Decimal), "###,###,##0.00").PadLeft(14) & " |" & _
-                                       CType(Me.tbxParagraf.Text, String).PadLeft(7) & " |" & Environment.NewLine)
+                                       Me.tbxParagraf.Text.PadLeft(7) & " |" & Environment.NewLine)
 
             sbZawartoscKarty.Append("|" & "".PadRight(100, CType("-", Char)) & "|" & Environment.NewLine)
             sbZawartoscKarty.Append("| " & "Stanowisko kosztów:".PadRight(30) & "Zaksięgowano dnia:                  Podpis:         ".PadLeft(69) & "|" & Environment.NewLine)

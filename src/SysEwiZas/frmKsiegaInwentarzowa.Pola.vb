@@ -205,13 +205,13 @@ btnWstawDataLikwidacji.Click
         Dim DWU As frmDataWstawUsun
         Select Case CType(sender, Control).Name
             Case "btnWstawDataLikwidacji"
-                mbx = CType(Me.tbcKsiegaInwentarzowa.TabPages("tpgZbycie").Controls("gbxLikwidacja").Controls("mbx" + CType(sender, Control).Name.ToString.Replace("btnWstaw", "")), MaskedTextBox)
+                mbx = CType(Me.tbcKsiegaInwentarzowa.TabPages("tpgZbycie").Controls("gbxLikwidacja").Controls("mbx" + CType(sender, Control).Name.Replace("btnWstaw", "")), MaskedTextBox)
             Case "btnWstawDataNabycia"
-                mbx = CType(Me.tbcKsiegaInwentarzowa.TabPages("tpgNabycie").Controls("gbxSzczegolyNabycja").Controls("mbx" + CType(sender, Control).Name.ToString.Replace("btnWstaw", "")), MaskedTextBox)
+                mbx = CType(Me.tbcKsiegaInwentarzowa.TabPages("tpgNabycie").Controls("gbxSzczegolyNabycja").Controls("mbx" + CType(sender, Control).Name.Replace("btnWstaw", "")), MaskedTextBox)
             Case "btnWstawDataOT"
-                mbx = CType(Me.tbcKsiegaInwentarzowa.TabPages("tpgNabycie").Controls("gbxOT").Controls("mbx" + CType(sender, Control).Name.ToString.Replace("btnWstaw", "")), MaskedTextBox)
+                mbx = CType(Me.tbcKsiegaInwentarzowa.TabPages("tpgNabycie").Controls("gbxOT").Controls("mbx" + CType(sender, Control).Name.Replace("btnWstaw", "")), MaskedTextBox)
             Case "btnWstawDataOdGwarancja"
-                mbx = CType(Me.tbcKsiegaInwentarzowa.TabPages("tpgNabycie").Controls("gbxGwarancja").Controls("mbx" + CType(sender, Control).Name.ToString.Replace("btnWstaw", "")), MaskedTextBox)
+                mbx = CType(Me.tbcKsiegaInwentarzowa.TabPages("tpgNabycie").Controls("gbxGwarancja").Controls("mbx" + CType(sender, Control).Name.Replace("btnWstaw", "")), MaskedTextBox)
         End Select
         If mbx Is Nothing Then
             MessageBox.Show("Nazwa kontrolki MTB nie jest zgodna z nazwą przycisku inicjonującego.")

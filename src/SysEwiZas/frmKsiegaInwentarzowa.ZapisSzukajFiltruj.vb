@@ -16,7 +16,7 @@ Partial Public Class frmKsiegaInwentarzowa
             oDataRow.Item("Bylo") = oDRVBylo.Item("Status")
             oDataRow.Item("NowyWpis") = oPrzedmiot.Status
             ' Records the Windows user and computer in the form "user / computer".
-            oDataRow.Item("Kto") = SystemInformation.UserName.ToString & " / " & SystemInformation.ComputerName.ToString
+            oDataRow.Item("Kto") = SystemInformation.UserName & " / " & SystemInformation.ComputerName
             ' Date only, without time, so changes made on the same day carry the same date.
             oDataRow.Item("Data") = Today()
             oDataRow.EndEdit()
@@ -30,7 +30,7 @@ Partial Public Class frmKsiegaInwentarzowa
             oDataRow.Item("Opis") = "Adres"
             oDataRow.Item("Bylo") = oDRVBylo.Item("Adres")
             oDataRow.Item("NowyWpis") = oPrzedmiot.Adres
-            oDataRow.Item("Kto") = SystemInformation.UserName.ToString & " / " & SystemInformation.ComputerName.ToString
+            oDataRow.Item("Kto") = SystemInformation.UserName & " / " & SystemInformation.ComputerName
             oDataRow.Item("Data") = Today()
             oDataRow.EndEdit()
             dsEwiZas.Tables("dtHistoria").Rows.Add(oDataRow)
@@ -43,7 +43,7 @@ Partial Public Class frmKsiegaInwentarzowa
             oDataRow.Item("Opis") = "Lokalizacja"
             oDataRow.Item("Bylo") = oDRVBylo.Item("Lokalizacja")
             oDataRow.Item("NowyWpis") = oPrzedmiot.Lokalizacja
-            oDataRow.Item("Kto") = SystemInformation.UserName.ToString & " / " & SystemInformation.ComputerName.ToString
+            oDataRow.Item("Kto") = SystemInformation.UserName & " / " & SystemInformation.ComputerName
             oDataRow.Item("Data") = Today()
             oDataRow.EndEdit()
             dsEwiZas.Tables("dtHistoria").Rows.Add(oDataRow)
@@ -56,7 +56,7 @@ Partial Public Class frmKsiegaInwentarzowa
             oDataRow.Item("Opis") = "Jednostka organizacyjna"
             oDataRow.Item("Bylo") = oDRVBylo.Item("JednostkaOrganizacyjna")
             oDataRow.Item("NowyWpis") = oPrzedmiot.JednostkaOrganizacyjna
-            oDataRow.Item("Kto") = SystemInformation.UserName.ToString & " / " & SystemInformation.ComputerName.ToString
+            oDataRow.Item("Kto") = SystemInformation.UserName & " / " & SystemInformation.ComputerName
             oDataRow.Item("Data") = Today()
             oDataRow.EndEdit()
             dsEwiZas.Tables("dtHistoria").Rows.Add(oDataRow)
@@ -70,7 +70,7 @@ Partial Public Class frmKsiegaInwentarzowa
             oDataRow.Item("Opis") = "Użytkownik"
             oDataRow.Item("Bylo") = oDRVBylo.Item("NazwiskoImie")
             oDataRow.Item("NowyWpis") = oPrzedmiot.NazwiskoImie
-            oDataRow.Item("Kto") = SystemInformation.UserName.ToString & " / " & SystemInformation.ComputerName.ToString
+            oDataRow.Item("Kto") = SystemInformation.UserName & " / " & SystemInformation.ComputerName
             oDataRow.Item("Data") = Today()
             oDataRow.EndEdit()
             dsEwiZas.Tables("dtHistoria").Rows.Add(oDataRow)
@@ -214,7 +214,7 @@ Partial Public Class frmKsiegaInwentarzowa
         ' While the data set has no tables, only the field is updated; the view filter and status
         ' label are left as they were.
         If dsEwiZas.Tables.Count > 0 Then
-            dsEwiZas.Tables("dtPrzedmiot").DefaultView.RowFilter = FiltrDgvKsiegaInwentarzowa.ToString
+            dsEwiZas.Tables("dtPrzedmiot").DefaultView.RowFilter = FiltrDgvKsiegaInwentarzowa
             tssAktywnyFiltr.Text = "Filtr: " & FiltrDgvKsiegaInwentarzowa
         End If
 

@@ -105,7 +105,6 @@ Partial Public Class frmKsiegaInwentarzowa
     Private Sub btnDrukujDokumentPrzeniesienia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDrukujDokumentPrzeniesienia.Click
         If dgvKsiegaInwentarzowaHistoria.Rows.Count > 0 Then
             Dim ilosc As Integer = 1
-            Dim sQuery As String = ""
             Dim sDoc As New System.Text.StringBuilder("")
             Dim drUS As DataRow = dsSetup.Tables("dtUSParam").Rows(0)
             Dim DataZmiany As Date

@@ -8,7 +8,6 @@ Partial Public Class frmKsiegaInwentarzowa
 
     Private Sub btnDrukujOT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDrukujOT.Click
         Dim PPD As PrintPreviewDialog
-        Dim Find As String = ""
 
         Dim sbZawartoscKarty As StringBuilder = New StringBuilder("")
 

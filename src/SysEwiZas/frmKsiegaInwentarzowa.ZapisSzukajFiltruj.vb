@@ -250,8 +250,7 @@ Partial Public Class frmKsiegaInwentarzowa
                 iIndex = dsEwiZas.Tables("dtPrzedmiot").DefaultView.Find(oFind.SzukanyTekst)
 
                 If iIndex > -1 Then
-                    Dim oCurrencyManager As CurrencyManager = Me.BindingContext.Item(dsEwiZas.Tables("dtPrzedmiot").DefaultView)
-                    oCurrencyManager.Position = iIndex
+                    CType(Me.BindingContext.Item(dsEwiZas.Tables("dtPrzedmiot").DefaultView), CurrencyManager).Position = iIndex
                 Else
                     MessageBox.Show("Brak " _
                                     & oFind.SzukanyTekst _
@@ -288,8 +287,7 @@ Partial Public Class frmKsiegaInwentarzowa
             dsEwiZas.Tables("dtPrzedmiot").DefaultView.Sort = "ID"
             iIndex = dsEwiZas.Tables("dtPrzedmiot").DefaultView.Find(ID)
             If iIndex > -1 Then
-                Dim oCurrencyManager As CurrencyManager = Me.BindingContext.Item(dsEwiZas.Tables("dtPrzedmiot").DefaultView)
-                oCurrencyManager.Position = iIndex
+                CType(Me.BindingContext.Item(dsEwiZas.Tables("dtPrzedmiot").DefaultView), CurrencyManager).Position = iIndex
             Else
 
             End If

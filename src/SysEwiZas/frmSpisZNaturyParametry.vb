@@ -120,9 +120,7 @@ Public Class frmSpisZNaturyParametry
 
         ' Matching is by control name, so renaming a radio button in the designer silently stops
         ' its combo from being shown.
-        Dim RadioCrntButton As String = CType(sender, Control).Name
-
-        Select Case RadioCrntButton
+        Select Case CType(sender, Control).Name
             Case "rbnLokalizacja"
                 cbxLokalizacja.Visible = True
             Case "rbnAdres"

@@ -3,7 +3,7 @@ Partial Public Class frmKsiegaInwentarzowa
 
     Private Sub TworzDokumentSpisZNatury(ByVal Filtruj As String, ByVal WyswietlKwoty As Boolean, ByVal SortujWg As String, _
                                          Optional Komisja As String = "", Optional InneOsoby As String = "")
-        Dim ColIndex As Integer = 0, Linia As String = "", wd As DataView
+        Dim Lp As Integer = 0, Linia As String = "", wd As DataView
         ' The grid filter is added only when it is longer than 3 characters, so an empty or very
         ' short filter leaves the criteria unchanged.
         If FiltrDgvKsiegaInwentarzowa.Length > 3 Then Filtruj &= IIf(Filtruj = "", "", " and ") & FiltrDgvKsiegaInwentarzowa
@@ -20,9 +20,9 @@ Partial Public Class frmKsiegaInwentarzowa
             ' Only items still in use, with no disposal date (none stored, or the empty 01.01.0001),
             ' are listed; disposed items add nothing to the document.
             If TekstDaty(w("DataLikwidacji")).Length = 0 Then
-                ColIndex += 1
+                Lp += 1
                 ' Numbers up to 9999 fit the 4-wide column; larger ones widen the row.
-                Linia = "|" & Format(ColIndex, "####0").PadLeft(4)    'lp.
+                Linia = "|" & Format(Lp, "####0").PadLeft(4)    'lp.
                 Linia &= "|" & (w("NrKSTiNT").ToString & "p" & w("Pozycja").ToString).PadRight(14)
                 ' Pad then cut so the name column is always exactly 40 characters wide.
                 Linia &= "|" & w("Nazwa").ToString.PadRight(40, " ").Substring(0, 40)

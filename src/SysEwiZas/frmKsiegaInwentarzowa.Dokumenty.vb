@@ -68,7 +68,7 @@ Partial Public Class frmKsiegaInwentarzowa
         If InneOsoby <> "" Then sDoc.Append("Inne osoby: " & InneOsoby & System.Environment.NewLine)
 
         'printDocument
-        Dim PrintDocument As New PrintPreviewDialog
+        Dim PPD As New PrintPreviewDialog
         ' Margins are in hundredths of an inch. PrintPageSettings must be assigned before this
         ' runs. Both documents change this one shared object, so each sets its own margins before
         ' printing.
@@ -83,7 +83,7 @@ Partial Public Class frmKsiegaInwentarzowa
             Me.PrintDocument1.PrintController = New Printing.StandardPrintController ' without it Mono shows no page in a second preview
             sDocToPrint = StringToPrint
 
-            With PrintDocument
+            With PPD
                 .Document = Me.PrintDocument1
                 .StartPosition = FormStartPosition.CenterScreen
                 .WindowState = FormWindowState.Normal
@@ -203,7 +203,7 @@ Partial Public Class frmKsiegaInwentarzowa
 
             Next
 
-            Dim PrintDocument As New PrintPreviewDialog
+            Dim PPD As New PrintPreviewDialog
             PrintPageSettings.Margins.Right = 30
             PrintPageSettings.Margins.Left = 60
             PrintPageSettings.Margins.Top = 40
@@ -215,7 +215,7 @@ Partial Public Class frmKsiegaInwentarzowa
                 Me.PrintDocument1.PrintController = New Printing.StandardPrintController ' without it Mono shows no page in a second preview
                 sDocToPrint = StringToPrint
 
-                With PrintDocument
+                With PPD
                     .Document = Me.PrintDocument1
                     .StartPosition = FormStartPosition.CenterScreen
                     .WindowState = FormWindowState.Normal

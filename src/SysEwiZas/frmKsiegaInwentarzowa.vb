@@ -81,8 +81,6 @@ Partial Public Class frmKsiegaInwentarzowa
     Private m_PlikFoto As String
 #End Region
 
-    'Required by the Windows Form Designer
-
     Dim FiltrDgvKsiegaInwentarzowa As String = ""  'utworzenie filtra dla dgvKsiegaInwentarzowa
     Dim PrintPageSettings As New PageSettings
     Dim PrintFont As New Font("Courier New", 8) ' the TrueType Courier: GDI+ cannot use Windows' bitmap Courier

@@ -84,7 +84,7 @@ Partial Public Class frmKsiegaInwentarzowa
     Dim FiltrDgvKsiegaInwentarzowa As String = ""  'utworzenie filtra dla dgvKsiegaInwentarzowa
     Dim PrintPageSettings As New PageSettings
     Dim PrintFont As New Font("Courier New", 8) ' the TrueType Courier: GDI+ cannot use Windows' bitmap Courier
-    Dim ControlKeycbxRodzajPrzedmiotu As Boolean = False    ' zmienna pomaga w ustawieniu wartoœci cbxRodzajPrzedmiotu na [Towar]
+    Dim ControlKeycbxRodzajPrzedmiotu As Boolean = False    ' zmienna pomaga w ustawieniu wartości cbxRodzajPrzedmiotu na [Towar]
 
     Public Sub New()
         InitializeComponent()

@@ -1,4 +1,3 @@
-Imports VelleRix.Funkcje
 Imports VelleRix
 Partial Public Class frmKsiegaInwentarzowa
     Inherits System.Windows.Forms.Form
